@@ -1,0 +1,59 @@
+Partial Class Calculator
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents m3lab As System.Windows.Forms.Label
+    Public WithEvents m2lab As System.Windows.Forms.Label
+    Public WithEvents m1lab As System.Windows.Forms.Label
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents hyp As System.Windows.Forms.Label
+    Public WithEvents itan As System.Windows.Forms.Label
+    Public WithEvents nlabel As System.Windows.Forms.Label
+    Public WithEvents shlight As System.Windows.Forms.Label
+    Public WithEvents lrad As System.Windows.Forms.Label
+    Public WithEvents ldeg As System.Windows.Forms.Label
+    Public WithEvents lmem As System.Windows.Forms.Label
+    Public WithEvents Readout As System.Windows.Forms.Label
+    Public WithEvents mnudeg As System.Windows.Forms.MenuItem
+    Public WithEvents mnuhyp As System.Windows.Forms.MenuItem
+    Public WithEvents mnurad As System.Windows.Forms.MenuItem
+    Public WithEvents mnumode As System.Windows.Forms.MenuItem
+    Public WithEvents mnuexp As System.Windows.Forms.MenuItem
+    Public WithEvents munhype As System.Windows.Forms.MenuItem
+    Public WithEvents mnucopy As System.Windows.Forms.MenuItem
+    Public WithEvents mnupaste As System.Windows.Forms.MenuItem
+    Public WithEvents mnuhype1 As System.Windows.Forms.MenuItem
+    Public WithEvents mnuexit As System.Windows.Forms.MenuItem
+    Public WithEvents mnumain As System.Windows.Forms.MenuItem
+    Public WithEvents mnusqrt As System.Windows.Forms.MenuItem
+    Public WithEvents mnusqr As System.Windows.Forms.MenuItem
+    Public WithEvents mnupower As System.Windows.Forms.MenuItem
+    Public WithEvents mnuoneon As System.Windows.Forms.MenuItem
+    Public WithEvents mnuxfact As System.Windows.Forms.MenuItem
+    Public WithEvents mnulog As System.Windows.Forms.MenuItem
+    Public WithEvents mnunatlog As System.Windows.Forms.MenuItem
+    Public WithEvents mnuexpx As System.Windows.Forms.MenuItem
+    Public WithEvents mnupow10 As System.Windows.Forms.MenuItem
+    Public WithEvents mnupercent As System.Windows.Forms.MenuItem
+    Public WithEvents mnuhyp9 As System.Windows.Forms.MenuItem
+    Public WithEvents mnufix As System.Windows.Forms.MenuItem
+    Public WithEvents mnusinx As System.Windows.Forms.MenuItem
+    Public WithEvents mnucosx1 As System.Windows.Forms.MenuItem
+    Public WithEvents mnutan As System.Windows.Forms.MenuItem
+    Public WithEvents mnusci As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumzero As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumone As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumtwo As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumthree As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumfour As System.Windows.Forms.MenuItem
+    Public WithEvents mnufive As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumsix As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumseven As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumeight As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumnine As System.Windows.Forms.MenuItem
+    Public WithEvents mnunumbers As System.Windows.Forms.MenuItem
+    Public WithEvents mnuplus As System.Windows.Forms.MenuItem
+    Public WithEvents mnuminus As System.Windows.Forms.MenuItem
+    Public WithEvents mnux As System.Windows.Forms.MenuItem
+    Public WithEvents mnudiv As System.Windows.Forms.MenuItem
+#End Region
+End Class

@@ -1,0 +1,612 @@
+Partial Class matform
+	Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required for the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart9()
+        Me._smat_8.Location = New System.Drawing.Point(328, 144)
+        Me._smat_8.Name = "_smat_8"
+        Me._smat_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_8.Size = New System.Drawing.Size(0, 16)
+        Me._smat_8.TabIndex = 350
+        Me._smat_8.Visible = False
+        Me._smat_9.AutoSize = True
+        Me._smat_9.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_9.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_9.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_9.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_9, CType(9, Short))
+        Me._smat_9.Location = New System.Drawing.Point(380, 156)
+        Me._smat_9.Name = "_smat_9"
+        Me._smat_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_9.Size = New System.Drawing.Size(0, 16)
+        Me._smat_9.TabIndex = 349
+        Me._smat_9.Visible = False
+        Me._smat_10.AutoSize = True
+        Me._smat_10.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_10.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_10.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_10.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_10, CType(10, Short))
+        Me._smat_10.Location = New System.Drawing.Point(351, 32)
+        Me._smat_10.Name = "_smat_10"
+        Me._smat_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_10.Size = New System.Drawing.Size(0, 16)
+        Me._smat_10.TabIndex = 348
+        Me._smat_10.Visible = False
+        Me._smat_11.AutoSize = True
+        Me._smat_11.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_11.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_11.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_11.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_11, CType(11, Short))
+        Me._smat_11.Location = New System.Drawing.Point(281, 39)
+        Me._smat_11.Name = "_smat_11"
+        Me._smat_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_11.Size = New System.Drawing.Size(0, 16)
+        Me._smat_11.TabIndex = 347
+        Me._smat_11.Visible = False
+        Me._smat_12.AutoSize = True
+        Me._smat_12.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_12.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_12.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_12.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_12, CType(12, Short))
+        Me._smat_12.Location = New System.Drawing.Point(335, 51)
+        Me._smat_12.Name = "_smat_12"
+        Me._smat_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_12.Size = New System.Drawing.Size(0, 16)
+        Me._smat_12.TabIndex = 346
+        Me._smat_12.Visible = False
+        Me._smat_13.AutoSize = True
+        Me._smat_13.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_13.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_13.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_13.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_13, CType(13, Short))
+        Me._smat_13.Location = New System.Drawing.Point(437, 83)
+        Me._smat_13.Name = "_smat_13"
+        Me._smat_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_13.Size = New System.Drawing.Size(0, 16)
+        Me._smat_13.TabIndex = 345
+        Me._smat_13.Visible = False
+        Me._smat_14.AutoSize = True
+        Me._smat_14.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_14.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_14.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_14.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_14, CType(14, Short))
+        Me._smat_14.Location = New System.Drawing.Point(284, 67)
+        Me._smat_14.Name = "_smat_14"
+        Me._smat_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_14.Size = New System.Drawing.Size(0, 16)
+        Me._smat_14.TabIndex = 344
+        Me._smat_14.Visible = False
+        Me._smat_15.AutoSize = True
+        Me._smat_15.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_15.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_15.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_15.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_15, CType(15, Short))
+        Me._smat_15.Location = New System.Drawing.Point(319, 96)
+        Me._smat_15.Name = "_smat_15"
+        Me._smat_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_15.Size = New System.Drawing.Size(0, 16)
+        Me._smat_15.TabIndex = 343
+        Me._smat_15.Visible = False
+        Me._smat_16.AutoSize = True
+        Me._smat_16.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_16.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_16.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_16.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_16, CType(16, Short))
+        Me._smat_16.Location = New System.Drawing.Point(328, 131)
+        Me._smat_16.Name = "_smat_16"
+        Me._smat_16.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_16.Size = New System.Drawing.Size(0, 16)
+        Me._smat_16.TabIndex = 342
+        Me._smat_16.Visible = False
+        Me._smat_17.AutoSize = True
+        Me._smat_17.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_17.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_17.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_17.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_17, CType(17, Short))
+        Me._smat_17.Location = New System.Drawing.Point(396, 134)
+        Me._smat_17.Name = "_smat_17"
+        Me._smat_17.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_17.Size = New System.Drawing.Size(0, 16)
+        Me._smat_17.TabIndex = 341
+        Me._smat_17.Visible = False
+        Me._smat_18.AutoSize = True
+        Me._smat_18.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_18.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_18.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_18.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_18, CType(18, Short))
+        Me._smat_18.Location = New System.Drawing.Point(335, 150)
+        Me._smat_18.Name = "_smat_18"
+        Me._smat_18.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_18.Size = New System.Drawing.Size(0, 16)
+        Me._smat_18.TabIndex = 340
+        Me._smat_18.Visible = False
+        Me._smat_19.AutoSize = True
+        Me._smat_19.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_19.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_19.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_19.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_19, CType(19, Short))
+        Me._smat_19.Location = New System.Drawing.Point(357, 160)
+        Me._smat_19.Name = "_smat_19"
+        Me._smat_19.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_19.Size = New System.Drawing.Size(0, 16)
+        Me._smat_19.TabIndex = 339
+        Me._smat_19.Visible = False
+        Me._smat_20.AutoSize = True
+        Me._smat_20.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_20.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_20.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_20.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_20, CType(20, Short))
+        Me._smat_20.Location = New System.Drawing.Point(383, 44)
+        Me._smat_20.Name = "_smat_20"
+        Me._smat_20.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_20.Size = New System.Drawing.Size(0, 16)
+        Me._smat_20.TabIndex = 338
+        Me._smat_20.Visible = False
+        Me._smat_21.AutoSize = True
+        Me._smat_21.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_21.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_21.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_21.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_21, CType(21, Short))
+        Me._smat_21.Location = New System.Drawing.Point(373, 64)
+        Me._smat_21.Name = "_smat_21"
+        Me._smat_21.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_21.Size = New System.Drawing.Size(0, 16)
+        Me._smat_21.TabIndex = 337
+        Me._smat_21.Visible = False
+        Me._smat_22.AutoSize = True
+        Me._smat_22.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_22.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_22.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_22.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_22, CType(22, Short))
+        Me._smat_22.Location = New System.Drawing.Point(332, 102)
+        Me._smat_22.Name = "_smat_22"
+        Me._smat_22.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_22.Size = New System.Drawing.Size(0, 16)
+        Me._smat_22.TabIndex = 336
+        Me._smat_22.Visible = False
+        Me._smat_23.AutoSize = True
+        Me._smat_23.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_23.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_23.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_23.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_23, CType(23, Short))
+        Me._smat_23.Location = New System.Drawing.Point(348, 121)
+        Me._smat_23.Name = "_smat_23"
+        Me._smat_23.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_23.Size = New System.Drawing.Size(0, 16)
+        Me._smat_23.TabIndex = 335
+        Me._smat_23.Visible = False
+        Me._smat_24.AutoSize = True
+        Me._smat_24.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_24.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_24.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_24.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_24, CType(24, Short))
+        Me._smat_24.Location = New System.Drawing.Point(325, 147)
+        Me._smat_24.Name = "_smat_24"
+        Me._smat_24.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_24.Size = New System.Drawing.Size(0, 16)
+        Me._smat_24.TabIndex = 334
+        Me._smat_24.Visible = False
+        Me._smat_25.AutoSize = True
+        Me._smat_25.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_25.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_25.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_25.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_25, CType(25, Short))
+        Me._smat_25.Location = New System.Drawing.Point(402, 163)
+        Me._smat_25.Name = "_smat_25"
+        Me._smat_25.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_25.Size = New System.Drawing.Size(0, 16)
+        Me._smat_25.TabIndex = 333
+        Me._smat_25.Visible = False
+        Me._smat_26.AutoSize = True
+        Me._smat_26.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_26.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_26.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_26.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_26, CType(26, Short))
+        Me._smat_26.Location = New System.Drawing.Point(373, 150)
+        Me._smat_26.Name = "_smat_26"
+        Me._smat_26.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_26.Size = New System.Drawing.Size(0, 16)
+        Me._smat_26.TabIndex = 332
+        Me._smat_26.Visible = False
+        Me._smat_27.AutoSize = True
+        Me._smat_27.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_27.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_27.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_27.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_27, CType(27, Short))
+        Me._smat_27.Location = New System.Drawing.Point(389, 140)
+        Me._smat_27.Name = "_smat_27"
+        Me._smat_27.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_27.Size = New System.Drawing.Size(0, 16)
+        Me._smat_27.TabIndex = 331
+        Me._smat_27.Visible = False
+        Me._smat_28.AutoSize = True
+        Me._smat_28.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_28.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_28.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_28.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_28, CType(28, Short))
+        Me._smat_28.Location = New System.Drawing.Point(418, 150)
+        Me._smat_28.Name = "_smat_28"
+        Me._smat_28.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_28.Size = New System.Drawing.Size(0, 16)
+        Me._smat_28.TabIndex = 330
+        Me._smat_28.Visible = False
+        Me._smat_29.AutoSize = True
+        Me._smat_29.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_29.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_29.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_29.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_29, CType(29, Short))
+        Me._smat_29.Location = New System.Drawing.Point(383, 147)
+        Me._smat_29.Name = "_smat_29"
+        Me._smat_29.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_29.Size = New System.Drawing.Size(0, 16)
+        Me._smat_29.TabIndex = 329
+        Me._smat_29.Visible = False
+        Me._smat_30.AutoSize = True
+        Me._smat_30.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_30.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_30.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_30.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_30, CType(30, Short))
+        Me._smat_30.Location = New System.Drawing.Point(370, 32)
+        Me._smat_30.Name = "_smat_30"
+        Me._smat_30.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_30.Size = New System.Drawing.Size(0, 16)
+        Me._smat_30.TabIndex = 328
+        Me._smat_30.Visible = False
+        Me._smat_31.AutoSize = True
+        Me._smat_31.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_31.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_31.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_31.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_31, CType(31, Short))
+        Me._smat_31.Location = New System.Drawing.Point(402, 41)
+        Me._smat_31.Name = "_smat_31"
+        Me._smat_31.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_31.Size = New System.Drawing.Size(0, 16)
+        Me._smat_31.TabIndex = 327
+        Me._smat_31.Visible = False
+        Me._smat_32.AutoSize = True
+        Me._smat_32.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_32.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_32.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_32.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_32, CType(32, Short))
+        Me._smat_32.Location = New System.Drawing.Point(418, 60)
+        Me._smat_32.Name = "_smat_32"
+        Me._smat_32.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_32.Size = New System.Drawing.Size(0, 16)
+        Me._smat_32.TabIndex = 326
+        Me._smat_32.Visible = False
+        Me._smat_33.AutoSize = True
+        Me._smat_33.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_33.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_33.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_33.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_33, CType(33, Short))
+        Me._smat_33.Location = New System.Drawing.Point(389, 70)
+        Me._smat_33.Name = "_smat_33"
+        Me._smat_33.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_33.Size = New System.Drawing.Size(0, 16)
+        Me._smat_33.TabIndex = 325
+        Me._smat_33.Visible = False
+        Me._smat_34.AutoSize = True
+        Me._smat_34.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_34.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_34.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_34.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_34, CType(34, Short))
+        Me._smat_34.Location = New System.Drawing.Point(389, 86)
+        Me._smat_34.Name = "_smat_34"
+        Me._smat_34.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_34.Size = New System.Drawing.Size(0, 16)
+        Me._smat_34.TabIndex = 324
+        Me._smat_34.Visible = False
+        Me._smat_35.AutoSize = True
+        Me._smat_35.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_35.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_35.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_35.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_35, CType(35, Short))
+        Me._smat_35.Location = New System.Drawing.Point(383, 105)
+        Me._smat_35.Name = "_smat_35"
+        Me._smat_35.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_35.Size = New System.Drawing.Size(0, 16)
+        Me._smat_35.TabIndex = 323
+        Me._smat_35.Visible = False
+        Me._smat_36.AutoSize = True
+        Me._smat_36.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_36.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_36.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_36.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_36, CType(36, Short))
+        Me._smat_36.Location = New System.Drawing.Point(389, 121)
+        Me._smat_36.Name = "_smat_36"
+        Me._smat_36.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_36.Size = New System.Drawing.Size(0, 16)
+        Me._smat_36.TabIndex = 322
+        Me._smat_36.Visible = False
+        Me._smat_37.AutoSize = True
+        Me._smat_37.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_37.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_37.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_37.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_37, CType(37, Short))
+        Me._smat_37.Location = New System.Drawing.Point(389, 137)
+        Me._smat_37.Name = "_smat_37"
+        Me._smat_37.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_37.Size = New System.Drawing.Size(0, 16)
+        Me._smat_37.TabIndex = 321
+        Me._smat_37.Visible = False
+        Me._smat_38.AutoSize = True
+        Me._smat_38.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_38.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_38.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_38.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_38, CType(38, Short))
+        Me._smat_38.Location = New System.Drawing.Point(386, 150)
+        Me._smat_38.Name = "_smat_38"
+        Me._smat_38.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_38.Size = New System.Drawing.Size(0, 16)
+        Me._smat_38.TabIndex = 320
+        Me._smat_38.Visible = False
+        Me._smat_39.AutoSize = True
+        Me._smat_39.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_39.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_39.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_39.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_39, CType(39, Short))
+        Me._smat_39.Location = New System.Drawing.Point(399, 166)
+        Me._smat_39.Name = "_smat_39"
+        Me._smat_39.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_39.Size = New System.Drawing.Size(0, 16)
+        Me._smat_39.TabIndex = 319
+        Me._smat_39.Visible = False
+        Me._smat_40.AutoSize = True
+        Me._smat_40.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_40.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_40.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_40.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_40, CType(40, Short))
+        Me._smat_40.Location = New System.Drawing.Point(399, 22)
+        Me._smat_40.Name = "_smat_40"
+        Me._smat_40.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_40.Size = New System.Drawing.Size(0, 16)
+        Me._smat_40.TabIndex = 318
+        Me._smat_40.Visible = False
+        Me._smat_41.AutoSize = True
+        Me._smat_41.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_41.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_41.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_41.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_41, CType(41, Short))
+        Me._smat_41.Location = New System.Drawing.Point(396, 41)
+        Me._smat_41.Name = "_smat_41"
+        Me._smat_41.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_41.Size = New System.Drawing.Size(0, 16)
+        Me._smat_41.TabIndex = 317
+        Me._smat_41.Visible = False
+        Me._smat_42.AutoSize = True
+        Me._smat_42.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_42.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_42.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_42.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_42, CType(42, Short))
+        Me._smat_42.Location = New System.Drawing.Point(367, 67)
+        Me._smat_42.Name = "_smat_42"
+        Me._smat_42.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_42.Size = New System.Drawing.Size(0, 16)
+        Me._smat_42.TabIndex = 316
+        Me._smat_42.Visible = False
+        Me._smat_43.AutoSize = True
+        Me._smat_43.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_43.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_43.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_43.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_43, CType(43, Short))
+        Me._smat_43.Location = New System.Drawing.Point(373, 83)
+        Me._smat_43.Name = "_smat_43"
+        Me._smat_43.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_43.Size = New System.Drawing.Size(0, 16)
+        Me._smat_43.TabIndex = 315
+        Me._smat_43.Visible = False
+        Me._smat_44.AutoSize = True
+        Me._smat_44.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_44.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_44.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_44.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_44, CType(44, Short))
+        Me._smat_44.Location = New System.Drawing.Point(364, 108)
+        Me._smat_44.Name = "_smat_44"
+        Me._smat_44.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_44.Size = New System.Drawing.Size(0, 16)
+        Me._smat_44.TabIndex = 314
+        Me._smat_44.Visible = False
+        Me._smat_45.AutoSize = True
+        Me._smat_45.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_45.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_45.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_45.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_45, CType(45, Short))
+        Me._smat_45.Location = New System.Drawing.Point(370, 128)
+        Me._smat_45.Name = "_smat_45"
+        Me._smat_45.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_45.Size = New System.Drawing.Size(0, 16)
+        Me._smat_45.TabIndex = 313
+        Me._smat_45.Visible = False
+        Me._smat_46.AutoSize = True
+        Me._smat_46.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_46.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_46.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_46.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_46, CType(46, Short))
+        Me._smat_46.Location = New System.Drawing.Point(373, 163)
+        Me._smat_46.Name = "_smat_46"
+        Me._smat_46.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_46.Size = New System.Drawing.Size(0, 16)
+        Me._smat_46.TabIndex = 312
+        Me._smat_46.Visible = False
+        Me._smat_47.AutoSize = True
+        Me._smat_47.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_47.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_47.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_47.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_47, CType(47, Short))
+        Me._smat_47.Location = New System.Drawing.Point(386, 150)
+        Me._smat_47.Name = "_smat_47"
+        Me._smat_47.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_47.Size = New System.Drawing.Size(0, 16)
+        Me._smat_47.TabIndex = 311
+        Me._smat_47.Visible = False
+        Me._smat_48.AutoSize = True
+        Me._smat_48.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_48.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_48.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_48.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_48, CType(48, Short))
+        Me._smat_48.Location = New System.Drawing.Point(376, 182)
+        Me._smat_48.Name = "_smat_48"
+        Me._smat_48.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_48.Size = New System.Drawing.Size(0, 16)
+        Me._smat_48.TabIndex = 310
+        Me._smat_48.Visible = False
+        Me._smat_49.AutoSize = True
+        Me._smat_49.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_49.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_49.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_49.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_49, CType(49, Short))
+        Me._smat_49.Location = New System.Drawing.Point(367, 195)
+        Me._smat_49.Name = "_smat_49"
+        Me._smat_49.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_49.Size = New System.Drawing.Size(0, 16)
+        Me._smat_49.TabIndex = 309
+        Me._smat_49.Visible = False
+        Me._smat_50.AutoSize = True
+        Me._smat_50.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_50.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_50.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_50.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_50, CType(50, Short))
+        Me._smat_50.Location = New System.Drawing.Point(396, 22)
+        Me._smat_50.Name = "_smat_50"
+        Me._smat_50.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_50.Size = New System.Drawing.Size(0, 16)
+        Me._smat_50.TabIndex = 308
+        Me._smat_50.Visible = False
+        Me._smat_51.AutoSize = True
+        Me._smat_51.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_51.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_51.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_51.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_51, CType(51, Short))
+        Me._smat_51.Location = New System.Drawing.Point(424, 44)
+        Me._smat_51.Name = "_smat_51"
+        Me._smat_51.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_51.Size = New System.Drawing.Size(0, 16)
+        Me._smat_51.TabIndex = 307
+        Me._smat_51.Visible = False
+        Me._smat_52.AutoSize = True
+        Me._smat_52.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_52.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_52.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_52.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_52, CType(52, Short))
+        Me._smat_52.Location = New System.Drawing.Point(437, 64)
+        Me._smat_52.Name = "_smat_52"
+        Me._smat_52.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_52.Size = New System.Drawing.Size(0, 16)
+        Me._smat_52.TabIndex = 306
+        Me._smat_52.Visible = False
+        Me._smat_53.AutoSize = True
+        Me._smat_53.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_53.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_53.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_53.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_53, CType(53, Short))
+        Me._smat_53.Location = New System.Drawing.Point(415, 80)
+        Me._smat_53.Name = "_smat_53"
+        Me._smat_53.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_53.Size = New System.Drawing.Size(0, 16)
+        Me._smat_53.TabIndex = 305
+        Me._smat_53.Visible = False
+        Me._smat_54.AutoSize = True
+        Me._smat_54.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_54.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_54.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_54.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_54, CType(54, Short))
+        Me._smat_54.Location = New System.Drawing.Point(383, 96)
+        Me._smat_54.Name = "_smat_54"
+        Me._smat_54.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_54.Size = New System.Drawing.Size(0, 16)
+        Me._smat_54.TabIndex = 304
+        Me._smat_54.Visible = False
+        Me._smat_55.AutoSize = True
+        Me._smat_55.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_55.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_55.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_55.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_55, CType(55, Short))
+        Me._smat_55.Location = New System.Drawing.Point(405, 115)
+        Me._smat_55.Name = "_smat_55"
+        Me._smat_55.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_55.Size = New System.Drawing.Size(0, 16)
+        Me._smat_55.TabIndex = 303
+        Me._smat_55.Visible = False
+        Me._smat_56.AutoSize = True
+        Me._smat_56.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_56.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_56.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_56.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_56, CType(56, Short))
+        Me._smat_56.Location = New System.Drawing.Point(383, 147)
+        Me._smat_56.Name = "_smat_56"
+        Me._smat_56.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_56.Size = New System.Drawing.Size(0, 16)
+        Me._smat_56.TabIndex = 302
+        Me._smat_56.Visible = False
+        Me._smat_57.AutoSize = True
+        Me._smat_57.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_57.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_57.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_57.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_57, CType(57, Short))
+        Me._smat_57.Location = New System.Drawing.Point(373, 153)
+        Me._smat_57.Name = "_smat_57"
+        Me._smat_57.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._smat_57.Size = New System.Drawing.Size(0, 16)
+        Me._smat_57.TabIndex = 301
+        Me._smat_57.Visible = False
+        Me._smat_58.AutoSize = True
+        Me._smat_58.BackColor = System.Drawing.SystemColors.Window
+        Me._smat_58.Cursor = System.Windows.Forms.Cursors.Default
+        Me._smat_58.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._smat_58.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.smat.SetIndex(Me._smat_58, CType(58, Short))
+        Me._smat_58.Location = New System.Drawing.Point(415, 153)
+        Me._smat_58.Name = "_smat_58"
+    End Sub
+End Class

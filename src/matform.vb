@@ -1,0 +1,35 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Partial Friend Class matform
+    Inherits System.Windows.Forms.Form
+    ' Determination of a Matrix
+#Region "Windows Form Designer generated code "
+    Private components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' ToolTip1 is Public, so code outside this form can set tips on its controls.
+    ''' </summary>
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    ''' <summary>
+    ''' These two fields are Shared, so a single value exists for every matform instance, not one
+    ''' per form.
+    ''' </summary>
+    Private Shared m_vb6FormDefInstance As matform
+    Private Shared m_InitializingDefInstance As Boolean
+#End Region
+    ''' <summary>
+    ''' All seven names here are Short, because in a VB.NET Dim list the trailing As applies to
+    ''' every name before it. Short holds -32768 to 32767, and a fractional value stored in one is
+    ''' rounded to the nearest whole number with ties going to even, so 2.5 becomes 2 and 3.5
+    ''' becomes 4. As fields, they start at 0 when the form is created and keep their last value
+    ''' between handler calls, so a routine that reads one before assigning it sees whatever the
+    ''' previous routine left.
+    ''' </summary>
+    Dim jd, diff, xy, xm, j, td, scal As Short
+    ''' <summary>
+    ''' det1, det and det2 are also Short, so they can only hold whole numbers from -32768 to 32767,
+    ''' and 7.5 would be stored as 8. A result outside that range, such as 200 * 200 = 40000, throws
+    ''' OverflowException rather than wrapping around.
+    ''' </summary>
+    Dim det1, det, det2 As Short
+End Class
