@@ -9,8 +9,8 @@ Partial Public Class MainForm
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         On Error GoTo pr
         With AxMSFlexGrid_heat
-            .ColWidth(1) = .ColWidth(1) - 1500
-            .ColWidth(1) = .ColWidth(2) - 1500
+            .set_ColWidth(1, .get_ColWidth(1) - 1500)
+            .set_ColWidth(1, .get_ColWidth(2) - 1500)
             .Cols = 2
             .Rows = 2
 
@@ -102,7 +102,7 @@ pr:
             Exit Sub
         End If
         With molgrid
-            .ColWidth(0) = 2000
+            .set_ColWidth(0, 2000)
             .Col = 0
             .Row = 0
             .Text = "Component "
@@ -221,7 +221,7 @@ pr:
 
         ' Widths are not reset first, so every click widens columns 1 to 8 by another 500.
         For i = 1 To 8
-            molgrid.ColWidth(i) = molgrid.ColWidth(i) + 500
+            molgrid.set_ColWidth(i, molgrid.get_ColWidth(i) + 500)
         Next
         ' With one component, mol_okay stays enabled and next_comp keeps its caption.
         If compn.Text > 1 Then

@@ -108,6 +108,113 @@ Partial Public Class MainForm
     Public Sub CreateMyMenu()
     End Sub
 
+    ''' <summary>
+    ''' Joins the click and select handlers to every item of the menu, at every depth.
+    ''' </summary>
+    Private Sub InitializeMenuEvents(ByVal menu As Menu, ByVal click As EventHandler, ByVal select_ As EventHandler)
+        For Each item As MenuItem In menu.MenuItems
+            AddHandler item.Click, click
+            AddHandler item.Select, select_
+            InitializeMenuEvents(item, click, select_)
+        Next
+    End Sub
+
+    Private Sub MenuItem_Select(ByVal sender As Object, ByVal e As EventArgs)
+        mnuselect = CType(sender, MenuItem).Text
+    End Sub
+
+    ''' <summary>
+    ''' Items that rebuild the tree become the mode that the tree pick and Calculate read.
+    ''' </summary>
+    Private Sub MenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim item_text As String = CType(sender, MenuItem).Text
+        Select Case item_text
+            Case "&Unitset"
+                setup_unitset()
+            Case "&Exit"
+                Me.Close()
+            Case "&CALCULATOR"
+                Calculator.DefInstance.ShowDialog()
+            Case "Matrics"
+                matform.DefInstance.ShowDialog()
+            Case "Chemical Data", "Chemical Designer", "Equations", "Situation solvers", "&Units", "Informational Charts"
+                mnuselect_previous = item_text
+                Select Case item_text
+                    Case "Chemical Data" : chemical_setup(item_text)
+                    Case "Chemical Designer" : Drawing_setup()
+                    Case "Equations" : equation_solvers_setup()
+                    Case "Situation solvers" : heat_solvers_setup()
+                    Case "&Units" : setup_units()
+                    Case "Informational Charts" : info_chart_setup()
+                End Select
+        End Select
+    End Sub
+
+    Private Sub treeView1_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles treeView1.AfterSelect
+        If mnuselect_previous Is Nothing Then Exit Sub
+        Select Case mnuselect_previous.ToUpper()
+            Case "&UNITS"
+                setup_units_options(e.Node.Text)
+            Case "SITUATION SOLVERS"
+                setup_heat_options(e.Node.Text, treeView1)
+            Case "EQUATIONS"
+                If Not IsNothing(e.Node.Parent) Then setup_equations(e.Node.Text, e.Node.Parent.Index, e.Node.Index, treeView1)
+            Case "CHEMICAL DATA", "CHEMICAL DESIGNER"
+                chemical_node_select(e.Node.Text)
+            Case "INFORMATIONAL CHARTS"
+                If IsNothing(e.Node.Parent) Then Exit Sub
+                If e.Node.Parent.Text = "Options" Then
+                    load_image(e.Node.Index + 2, "")
+                Else
+                    load_image(1, "\" & e.Node.Text & ".gif")
+                End If
+        End Select
+    End Sub
+
+    Private Sub chemical_node_select(ByVal node_text As String)
+        Select Case node_text.ToUpper()
+            Case "CHEMICAL INORGANIC PROPERTIES" : pro_fill_dat("\chemdata.dat")
+            Case "CHEMICAL ORGANIC PROPERTIES" : pro_fill_dat("\organicdata.txt")
+            Case "PHYSICAL CHEMICAL DATA" : pro_fill_dat("\hbaldta.dat")
+            Case "LIQUIDS" : pro_fill_dat("\liquids.txt")
+            Case "GASES" : pro_fill_dat("\gases.txt")
+            Case "SOLIDS" : pro_fill_dat("\solids.txt")
+            Case "COMPOUND" : pro_fill_dat("\therm1.dat")
+            Case "ELEMENT" : pro_fill_dat("\therm.dat")
+            Case "CRITICAL CONSTANTS PROPERTIES" : critical_constants_setup(1)
+            Case "LIQUID DIFFUSIVITIES CALCULATIONS" : critical_constants_setup(2)
+            Case "GAS DIFFUSIVITIES CALCULATIONS" : critical_constants_setup(3)
+            Case "PRED. LIQUID HEAT CAP. CALCULATIONS" : critical_constants_setup(4)
+            Case "VISCOSITY CALCULATIONS" : critical_constants_setup(5)
+            Case "THERM LIQUIDS" : critical_constants_setup(6)
+            Case "THERM GASES" : critical_constants_setup(7)
+            Case "SURFACE TENSION CALCULATIONS" : surface_ten_visible()
+            Case "PERIODIC TABLE" : periodic.DefInstance.ShowDialog()
+            Case "CHEMICAL STOIC." : show_chem_frame(Frame9)
+            Case "DILUTIONS" : show_chem_frame(Frame3)
+            Case "DISTILLATION - SMOKER" : show_chem_frame(Frame8)
+            Case "HEAT CALCULATIONS" : show_chem_frame(Frame1)
+            Case "MOLE CALCULATIONS" : show_chem_frame(Frame2)
+            Case "SITUATION SOLVERS"
+                mnuselect_previous = "Situation solvers"
+                heat_solvers_setup()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Shows one chemical calculation frame alone in pan_heat.
+    ''' </summary>
+    Public Sub show_chem_frame(ByVal frame As GroupBox)
+        For Each c As Control In New Control() {grpbox_chemical, GroupBox2, GroupBox3, panel_units, panel_equations, truss_pa1, impan}
+            c.Visible = False
+        Next
+        For Each f As GroupBox In New GroupBox() {Frame1, Frame2, Frame3, Frame8, Frame9}
+            f.Visible = f Is frame
+        Next
+        pan_heat.Visible = True
+        pan_heat.BringToFront()
+    End Sub
+
 #End Region
 
 End Class

@@ -17,6 +17,19 @@ Partial Friend Class matform
     Private Shared m_vb6FormDefInstance As matform
     Private Shared m_InitializingDefInstance As Boolean
 #End Region
+    Public Shared Property DefInstance() As matform
+        Get
+            If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+                m_InitializingDefInstance = True
+                m_vb6FormDefInstance = New matform()
+                m_InitializingDefInstance = False
+            End If
+            DefInstance = m_vb6FormDefInstance
+        End Get
+        Set(ByVal Value As matform)
+            m_vb6FormDefInstance = Value
+        End Set
+    End Property
     ''' <summary>
     ''' All seven names here are Short, because in a VB.NET Dim list the trailing As applies to
     ''' every name before it. Short holds -32768 to 32767, and a fractional value stored in one is

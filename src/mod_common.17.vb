@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Module mod_common
+Partial Module mod_common
     ''' <summary>
     ''' Holds the last result, which each routine below sets. If no "?" field matches, or a branch
     ''' only shows a message, the previous value stays.
@@ -61,6 +61,24 @@ Public Sub bv(Optional ByVal h_1 As Double = 1, Optional ByVal h_2 As Double = 1
         End With
 err_:
     error_pro()
+End Sub
+
+''' <summary>
+''' Outlet velocity u = phi * Sqrt(2 * g * h) (boxes u, phi, g, h), solved by bu for the "?" box.
+''' The caller's arguments are placeholders: the values are read from the boxes.
+''' </summary>
+Public Sub potential_atvejis(ByVal h_1 As Double, ByVal h_2 As Double, ByVal h_3 As Double, ByVal h_4 As Double, ByVal h_5 As Double)
+    With MainForm.DefInstance
+        bu(Val(.TextBox_equ1.Text), Val(.TextBox_equ2.Text), Val(.TextBox_equ3.Text), Val(.TextBox_equ4.Text))
+    End With
+End Sub
+''' <summary>
+''' Outlet volume V = mu * A * Sqrt(2 * g * h) (boxes V, mu, A, g, h), solved by bv for the "?" box.
+''' </summary>
+Public Sub potential_atvejis2(ByVal h_1 As Double, ByVal h_2 As Double, ByVal h_3 As Double, ByVal h_4 As Double, ByVal h_5 As Double)
+    With MainForm.DefInstance
+        bv(Val(.TextBox_equ1.Text), Val(.TextBox_equ2.Text), Val(.TextBox_equ3.Text), Val(.TextBox_equ4.Text), Val(.TextBox_equ5.Text))
+    End With
 End Sub
 
 ''' <summary>

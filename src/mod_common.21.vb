@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Module mod_common
+Partial Module mod_common
 	''' <summary>
 	''' Shows only the inputs the chosen problem needs: 0 free force, 1 simple support, 2 UDL, 3
 	''' point load, 4 trapezoidal load, 5 free force in the x-y plane, 6 concurrent forces in space,

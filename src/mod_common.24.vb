@@ -415,13 +415,13 @@ error_handler:
 					.AxMSFlexGrid_heat.Col = k
 					.AxMSFlexGrid_heat.Row = 0
 					.AxMSFlexGrid_heat.Text = "Feed stream " & CStr(k)
-					.AxMSFlexGrid_heat.ColWidth(k) = .AxMSFlexGrid_heat.ColWidth(k) + 1500
+					.AxMSFlexGrid_heat.set_ColWidth(k, .AxMSFlexGrid_heat.get_ColWidth(k) + 1500)
 				Next k
 				For j = 1 To Val(.pstreams.Text)
 					.AxMSFlexGrid_heat.Col = Val(.fstreams.Text) + j
 					.AxMSFlexGrid_heat.Row = 0
 					.AxMSFlexGrid_heat.Text = "Product stream " & CStr(j)
-					.AxMSFlexGrid_heat.ColWidth(j + Val(.fstreams.Text)) = .AxMSFlexGrid_heat.ColWidth(j + Val(.fstreams.Text)) + 1500
+					.AxMSFlexGrid_heat.set_ColWidth(j + Val(.fstreams.Text), .AxMSFlexGrid_heat.get_ColWidth(j + Val(.fstreams.Text)) + 1500)
 				Next j
 				wid_col = 1
 			End If

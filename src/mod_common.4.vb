@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Module mod_common
+Partial Module mod_common
     Private n As Integer
     Private root1, root2, root3 As TreeNode
 

@@ -396,6 +396,8 @@ Partial Module mod_common
     ''' An upper bound of 23 gives 24 elements, indexed 0 to 23.
     ''' </summary>
     Public am1_(23) As Double
+    Public db1_(6) As Double
+    Public st1_(9) As Double
 
     ''' <summary>
     ''' Bounds of (1, 1) give a 2 by 2 array, four elements indexed 0 to 1 in each dimension.
