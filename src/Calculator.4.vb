@@ -77,7 +77,7 @@ Partial Friend Class Calculator
     End Sub
 
     Public Sub mnumem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnumem4.Click
-
+        mc4_Click(Me, New System.EventArgs())
     End Sub
     Public Sub mnuminus_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuminus.Popup
         mnuminus_Click(eventSender, eventArgs)
@@ -283,28 +283,28 @@ Partial Friend Class Calculator
 	End Sub
 	
 	Public Sub mnurmem1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem1.Click
-		
+		mr1_Click(Me, New System.EventArgs())
 	End Sub
 	Public Sub mnurmem2_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem2.Popup
 		mnurmem2_Click(eventSender, eventArgs)
 	End Sub
 	
 	Public Sub mnurmem2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem2.Click
-		
+		mr2_Click(Me, New System.EventArgs())
 	End Sub
 	Public Sub mnurmem3_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem3.Popup
 		mnurmem3_Click(eventSender, eventArgs)
 	End Sub
 	
 	Public Sub mnurmem3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem3.Click
-		
+		mr3_Click(Me, New System.EventArgs())
 	End Sub
 	Public Sub mnurmem4_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem4.Popup
 		mnurmem4_Click(eventSender, eventArgs)
 	End Sub
 	
 	Public Sub mnurmem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnurmem4.Click
-	
+		mr4_Click(Me, New System.EventArgs())
 	End Sub
 	Public Sub mnuryd_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuryd.Popup
 		mnuryd_Click(eventSender, eventArgs)
@@ -370,7 +370,7 @@ Partial Friend Class Calculator
 	End Sub
 	
 	Public Sub mnux_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnux.Click
-		Operator_Click(3)
+		Operator_Click(2)
 	End Sub
 	Public Sub mnuxfact_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuxfact.Popup
 		
@@ -379,7 +379,7 @@ Partial Friend Class Calculator
 	''' The visibility of ldeg holds the angle mode. Each branch sets both labels and both menu
 	''' checks, so the display and the menu always agree after a toggle.
 	''' </summary>
-	Private Sub mo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub mo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mo.Click
 		If ldeg.Visible Then
 			ldeg.Visible = False
 			mnudeg.Checked = False
@@ -393,7 +393,7 @@ Partial Friend Class Calculator
 		End If
 		
 	End Sub
-	Private Sub mprocon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub mprocon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mprocon.Click
 		nlabel.Text = "Proton mass (kg)"
 		AddExp("1.672623 * 10 ^ -27")
 	End Sub
@@ -427,9 +427,9 @@ Partial Friend Class Calculator
 		AddExp((m4lab.Text))
 	End Sub
 	
-	Private Sub mve_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub mve_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mve.Click
 		nlabel.Text = "Neutron mass (kg)"
-		AddExp("1.672623 * 10 ^ -27")
+		AddExp("1.6749286 * 10 ^ -27")
 	End Sub
 	Private Sub Number_Click(ByVal num_option As Object)
 		' Str puts a leading space before a non-negative number, for example Str(7) = " 7". Taking
@@ -500,7 +500,7 @@ p10_Error:
 Percent_Error:
 		cal_error()
 	End Sub
-	Private Sub planke_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub planke_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles planke.Click
 		nlabel.Text = "Planck constant (J.s)"
 		AddExp("6.6260754 * 10 ^ -34")
 	End Sub
@@ -508,23 +508,23 @@ Percent_Error:
 		
 	End Sub
 
-    Private Sub pmeacon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub pmeacon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pmeacon.Click
         nlabel.Text = "Permeability constant (H/m)"
         AddExp("1.25663706143 * 10 ^ -6")
     End Sub
-	Private Sub remecon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub remecon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles remecon.Click
 		nlabel.Text = "Electron charge to mass ratio (C/kg)"
 		AddExp("1.75881961 * 10 ^ 11")
 	End Sub
-	Private Sub rgas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub rgas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rgas.Click
 		nlabel.Text = "Universal gas constant (J/mol.k)"
 		' This constant has no power-of-ten part, so the plain value is inserted.
 		AddExp(("8.31451"))
 	End Sub
 
-    Private Sub rybergcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub rybergcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rybergcon.Click
         nlabel.Text = "Rydberg constant (m^-1)"
-        AddExp(("1.0973731534 * 10 ^ -1"))
+        AddExp(("1.0973731534 * 10 ^ 7"))
     End Sub
 	Private Sub sinin_Click()
 		On Error GoTo sinin_Error
@@ -545,7 +545,7 @@ sinin_Error:
         AddExp("^0.5")
     End Sub
 
-    Private Sub ttan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub ttan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ttan.Click
         On Error GoTo ttan_Error
         ' As with invsin, the user closes the bracket. The error label is also reached on success,
         ' when Err.Number is 0.
@@ -553,7 +553,7 @@ sinin_Error:
 ttan_Error:
         cal_error()
     End Sub
-    Private Sub volmcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub volmcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles volmcon.Click
 		nlabel.Text = "Molar volume of ideal gas at STP (m^3/mol)"
 		AddExp("2.24 * 10 ^ -2")
 	End Sub
@@ -665,27 +665,27 @@ xfact_Error:
 		richtxt_readout.Focus()
 		
 	End Sub
-	Private Sub _Operator_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_1.Click
 		
 		Operator_Click(1)
 		
 	End Sub
-	Private Sub _Operator_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_0.Click
 		
 		Operator_Click(0)
 		
 	End Sub
-	Private Sub _Operator_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_2.Click
 		
 		Operator_Click(2)
 		
 	End Sub
-	Private Sub _Operator_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_3.Click
 		
 		Operator_Click(3)
 		
 	End Sub
-	Private Sub _Operator_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_5.Click
 		
 		Operator_Click(5)
 		
@@ -695,58 +695,58 @@ xfact_Error:
 		Operator_Click(6)
 
 	End Sub
-	Private Sub _Operator_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Operator_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Operator_4.Click
 		
 		Operator_Click(4)
 		
 	End Sub
-	Private Sub _Number_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_7.Click
 		
 		Number_Click(7)
 		
 	End Sub
-	Private Sub _Number_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_8.Click
 		
 		Number_Click(8)
 		
 	End Sub
-	Private Sub _Number_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_9.Click
 		
 		Number_Click(9)
 		
 	End Sub
-	Private Sub _Number_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_4.Click
 		
 		Number_Click(4)
 		
 	End Sub
-	Private Sub _Number_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_5.Click
 		
 		Number_Click(5)
 		
 	End Sub
 
-	Private Sub _Number_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_6.Click
 		
 		Number_Click(6)
 		
 	End Sub
-	Private Sub _Number_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_3.Click
 		
 		Number_Click(3)
 		
 	End Sub
-	Private Sub _Number_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_2.Click
 		
 		Number_Click(2)
 		
 	End Sub
-	Private Sub _Number_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_1.Click
 		
 		Number_Click(1)
 		
 	End Sub
-	Private Sub _Number_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub _Number_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_0.Click
 		
 		Number_Click(0)
 		

@@ -42,17 +42,17 @@ Partial Friend Class Calculator
         richtxt_readout.Focus()
     End Sub
 
-    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bohrcon.Click
         nlabel.Text = "Bohr radius (m)"
         AddExp("5.29177249 * 10 ^ -11")
     End Sub
 
-    Private Sub boltcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub boltcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles boltcon.Click
         nlabel.Text = "Boltzmann constant (J/k)"
         AddExp("1.380657 * 10 ^ -23")
     End Sub
 
-    Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
         richtxt_readout.Text = ""
         op1 = 0
         op2 = 0
@@ -60,20 +60,20 @@ Partial Friend Class Calculator
         Calculator_Load(Me, New System.EventArgs())
     End Sub
 
-    Private Sub cancelentry_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cancelentry_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelEntry.Click
         richtxt_readout.Text = ""
         ' The backspace keystroke goes to whichever control has focus, not necessarily the
         ' readout.
         SendKeys.Send("{BS}")
     End Sub
 
-    Private Sub cav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cav.Click
         nlabel.Text = "Avogadros Number"
         AddExp("6.0221367 * 10 ^ 23")
     End Sub
 
 	
-	Private Sub cccos_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cccos_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cccos.Click
 		On Error GoTo eh
 		AddExp("Cos(")
 		Exit Sub
@@ -81,7 +81,7 @@ eh:
 		cal_error()
 	End Sub
 	
-	Private Sub ccdone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ccdone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ccdone.Click
 		' Closes the shared default instance. If none exists yet, the getter creates one first.
 		DefInstance.Close()
 	End Sub
@@ -90,7 +90,7 @@ eh:
 		AddExp("3.14159265359")
 	End Sub
 	
-	Private Sub ccsin_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ccsin_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ccsin.Click
 		On Error GoTo eh
 		AddExp("Sin(")
 		Exit Sub
@@ -98,7 +98,7 @@ eh:
 		cal_error()
 	End Sub
 	
-	Private Sub ce_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ce_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ce.Click
 		nlabel.Text = "Elementary charge (C)"
 		AddExp("1.60217738 * 10 ^ -19")
 	End Sub
@@ -123,12 +123,12 @@ eh:
 		End If
 	End Sub
 	
-	Private Sub cme_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cme_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cme.Click
 		nlabel.Text = "Electron mass (kg)"
 		AddExp("9.1093897 * 10 ^ -31")
 	End Sub
 	
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		nlabel.Text = "Ratio proton mass to electron mass"
 		AddExp("1836.152701")
 	End Sub
@@ -197,17 +197,17 @@ eh:
 		
 	End Sub
 	
-	Private Sub curie_const_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub curie_const_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles curie_const.Click
 		nlabel.Text = "Curie constant disintegrations s^-1"
 		AddExp("3.7 * 10 ^ 10")
 	End Sub
 	
-    Private Sub dalton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub dalton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles dalton.Click
         nlabel.Text = "Atomic mass unit constant g"
         AddExp("1.661 * 10 ^ -24")
     End Sub
 	
-	Private Sub Decimal_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Decimal_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Decimal_Renamed.Click
 		AddExp(".")
 	End Sub
 	
@@ -227,7 +227,7 @@ eh:
 		End If
 	End Sub
 	
-	Private Sub epson_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub epson_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles epson.Click
 		nlabel.Text = "Permittivity constant (F/m)"
 		AddExp("8.85418781762 * 10 ^ -12")
 	End Sub
@@ -249,7 +249,7 @@ eh:
 		cal_error()
 	End Sub
 	
-	Private Sub facon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub facon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles facon.Click
 		nlabel.Text = "Faraday constant (C/mol)"
 		AddExp("9.6485309 * 10 ^ 4")
     End Sub
@@ -304,17 +304,17 @@ eh:
 		
 	End Sub
 	
-	Private Sub gav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub gav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles gav.Click
 		nlabel.Text = "Gravitational constant (m^3/s^2.kg)"
 		AddExp("6.6726 * 10 ^ -11")
 	End Sub
 	
-	Private Sub grav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub grav_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles grav.Click
 		nlabel.Text = "Gravitational constant (m/s^2)"
 		AddExp("9.81")
 	End Sub
 	
-	Private Sub hy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub hy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hy.Click
 		' hyp.Visible is the toggle state. The captions set below are read back by Command4_Click
 		' as the trig mode.
 		If hyp.Visible = True Then
@@ -389,12 +389,12 @@ eh:
 		End If
 	End Sub
 	
-	Private Sub kn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub kn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kn.Click
 		nlabel.Text = "Stefan-Bottzman constant (W/m^2.K^4)"
 		AddExp("5.6705 * 10 ^ -8")
 	End Sub
 	
-	Private Sub lght_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lght_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lght.Click
 		nlabel.Text = "Speed of light,vacuum (m/s)"
 		AddExp("299792458")
 	End Sub
