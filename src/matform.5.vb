@@ -19,7 +19,7 @@ Partial Friend Class matform
         j = 0
         ' These are Object so they can hold either the guess text or a computed number. Arithmetic
         ' on them is late bound, which converts strings to Double when they are used.
-        Dim xn1, xn2, xn3, xn4, xn5, xn6, xn7, xn8, xn9 As Object
+        Dim xn1, xn2, xn3, xn4, xn5, xn6, xn7, xn8, xn9, xn10 As Object
         ' x1 to x10 hold the previous pass's values. They are read in every pass, so they must all
         ' be set before the loop starts.
         Dim x1, x2, x3, x4, x5, x6, x7, x8, x9, x10 As Object
@@ -45,7 +45,7 @@ Partial Friend Class matform
 
                 ' This is Cramer's rule, det = a11*a22 - a21*a12. For 2x1 + x2 = 5 and x1 + 3x2 =
                 ' 10, det = 2*3 - 1*1 = 5.
-                det = CShort(CDbl((Me.m1.Item(0).Text)) * CDbl((Me.m1.Item(11).Text)) - CDbl((Me.m1.Item(10).Text)) * CDbl((Me.m1.Item(1).Text)))
+                det = CDbl((Me.m1.Item(0).Text)) * CDbl((Me.m1.Item(11).Text)) - CDbl((Me.m1.Item(10).Text)) * CDbl((Me.m1.Item(1).Text))
 
                 ' A zero determinant means the two equations have no single solution. The routine
                 ' stops before any division by det.
@@ -56,10 +56,10 @@ Partial Friend Class matform
 
                 ' det1 replaces the first column with the right-hand sides: b1*a22 - b2*a12. In
                 ' the example above, 5*3 - 10*1 = 5, so x1 = 5 / 5 = 1.
-                det1 = CShort(CDbl((Me.x11.Item(0).Text)) * CDbl((Me.m1.Item(11).Text)) - CDbl((Me.x11.Item(1).Text)) * CDbl((Me.m1.Item(10).Text)))
+                det1 = CDbl((Me.x11.Item(0).Text)) * CDbl((Me.m1.Item(11).Text)) - CDbl((Me.x11.Item(1).Text)) * CDbl((Me.m1.Item(10).Text))
                 ' det2 replaces the second column: b2*a11 - b1*a21. In the example, 10*2 - 5*1 =
                 ' 15, so x2 = 15 / 5 = 3.
-                det2 = CShort(CDbl((Me.x11.Item(1).Text)) * CDbl((Me.m1.Item(0).Text)) - CDbl((Me.x11.Item(0).Text)) * CDbl((Me.m1.Item(1).Text)))
+                det2 = CDbl((Me.x11.Item(1).Text)) * CDbl((Me.m1.Item(0).Text)) - CDbl((Me.x11.Item(0).Text)) * CDbl((Me.m1.Item(1).Text))
 
                 ' With this format, 1 shows as "1.0000". Only row 0 of the result columns is
                 ' written for two equations.
@@ -404,6 +404,7 @@ Partial Friend Class matform
                             Me.La9.Item(j).Text = CStr(xn6)
                             Me.Lal5.Item(j).Text = CStr(xn7)
                             Me.Lal6.Item(j).Text = CStr(xn8)
+                            Me.Lal7.Item(j).Text = CStr(xn9)
                             j = j + 1
                         End If
 
@@ -461,7 +462,7 @@ Partial Friend Class matform
                                                                 CDbl((Me.m1.Item(28).Text)) * x3 - CDbl((Me.m1.Item(38).Text)) * x4 - CDbl((Me.m1.Item(48).Text)) * x5 - _
                                                                 CDbl((Me.m1.Item(58).Text)) * x6 - CDbl((Me.m1.Item(68).Text)) * x7 - CDbl((Me.m1.Item(78).Text)) * x8 - _
                                                                 CDbl((Me.m1.Item(98).Text)) * x10)
-                        xn9 = 1 / CDbl((Me.m1.Item(99).Text)) * (CDbl((Me.x11.Item(9).Text)) - CDbl((Me.m1.Item(9).Text)) * x1 - CDbl((Me.m1.Item(19).Text)) * x2 - _
+                        xn10 = 1 / CDbl((Me.m1.Item(99).Text)) * (CDbl((Me.x11.Item(9).Text)) - CDbl((Me.m1.Item(9).Text)) * x1 - CDbl((Me.m1.Item(19).Text)) * x2 - _
                                                                 CDbl((Me.m1.Item(29).Text)) * x3 - CDbl((Me.m1.Item(39).Text)) * x4 - CDbl((Me.m1.Item(49).Text)) * x5 - _
                                                                 CDbl((Me.m1.Item(59).Text)) * x6 - CDbl((Me.m1.Item(69).Text)) * x7 - CDbl((Me.m1.Item(79).Text)) * x8 - _
                                                                 CDbl((Me.m1.Item(89).Text)) * x9)
@@ -477,11 +478,12 @@ Partial Friend Class matform
                             Me.La9.Item(j).Text = CStr(xn6)
                             Me.Lal5.Item(j).Text = CStr(xn7)
                             Me.Lal6.Item(j).Text = CStr(xn8)
-                            Me.Lal8.Item(j).Text = CStr(xn9)
+                            Me.Lal7.Item(j).Text = CStr(xn9)
+                            Me.Lal8.Item(j).Text = CStr(xn10)
                             j = j + 1
                         End If
 
-                        ' The copies into x1 to x9 happen only after every value in the pass is
+                        ' The copies into x1 to x10 happen only after every value in the pass is
                         ' computed.
                         x1 = xn1
                         x2 = xn2
@@ -492,6 +494,7 @@ Partial Friend Class matform
                         x7 = xn7
                         x8 = xn8
                         x9 = xn9
+                        x10 = xn10
 
                     Next k
                 End If

@@ -103,6 +103,25 @@ L0:
         Call error_pro()
     End Sub
 
+    ''' <summary>
+    ''' Character codes 47 and 32-44, 58-62 and 64-126 go to ascii_check. Digits (48-57), "-" (45),
+    ''' "." (46), "?" (63) and control keys below 32, such as backspace, pass through untouched.
+    ''' </summary>
+    Private Sub amat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles amat.KeyPress
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+
+        Select Case KeyAscii
+
+            Case 47
+                Call ascii_check()
+            Case 32 To 44, 58 To 62, 64 To 126
+                Call ascii_check()
+        End Select
+        If KeyAscii = 0 Then
+            eventArgs.Handled = True
+        End If
+    End Sub
+
     Private Sub dmat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles dmat.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Select Case KeyAscii

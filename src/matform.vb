@@ -40,9 +40,8 @@ Partial Friend Class matform
     ''' </summary>
     Dim jd, diff, xy, xm, j, td, scal As Short
     ''' <summary>
-    ''' det1, det and det2 are also Short, so they can only hold whole numbers from -32768 to 32767,
-    ''' and 7.5 would be stored as 8. A result outside that range, such as 200 * 200 = 40000, throws
-    ''' OverflowException rather than wrapping around.
+    ''' det1, det and det2 are Double, so the 2x2 solve keeps fractional determinants such as 0.5
+    ''' and 2.5 as they are.
     ''' </summary>
-    Dim det1, det, det2 As Short
+    Dim det1, det, det2 As Double
 End Class
