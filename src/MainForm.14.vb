@@ -1,6 +1,202 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
+    Private Sub radioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioButton1.CheckedChanged
+        units_check()
+        Select Case radioButton1.Text
+            Case "mm^2"
+                units_solutions(CDbl(txtunitinput.Text), 0.000001)
+            Case "g/m^3"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "ft pdl"
+                units_solutions(CDbl(txtunitinput.Text), 0.04214)
+            Case "dyne"
+                units_solutions(CDbl(txtunitinput.Text), 0.00001)
+            Case "Angstrom"
+                units_solutions(CDbl(txtunitinput.Text), 0.0000000001)
+            Case "carat"
+                units_solutions(CDbl(txtunitinput.Text), 0.0002)
+            Case "ft pdl/s"
+                units_solutions(CDbl(txtunitinput.Text), 0.04214)
+            Case "pdl/ft^2"
+                units_solutions(CDbl(txtunitinput.Text), 1.4882)
+            Case "ft/h"
+                units_solutions(CDbl(txtunitinput.Text), 0.000084667)
+            Case "mm^3"
+                units_solutions(CDbl(txtunitinput.Text), 0.000000001)
+            Case "kcal/m^3"
+                units_solutions(CDbl(txtunitinput.Text), 4186.8)
+            Case "kJ/kg"
+                units_solutions(CDbl(txtunitinput.Text), 1000)
+            Case "l/h"
+                units_solutions(CDbl(txtunitinput.Text), 0.00000027778)
+            Case "W/m^2"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+            Case "W/m^2 C"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+            Case "ton/day(short)"
+                units_solutions(CDbl(txtunitinput.Text), 0.0105)
+            Case "kg/h m^2"
+                units_solutions(CDbl(txtunitinput.Text), 0.00027778)
+            Case "cm^3/g"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "J/k C"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+            Case "W/m C"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+            Case "kg/m h"
+                units_solutions(CDbl(txtunitinput.Text), 0.00027778)
+            Case "ft^2/h"
+                units_solutions(CDbl(txtunitinput.Text), 0.000025806)
+            Case "lb/h ft"
+                units_solutions(CDbl(txtunitinput.Text), 0.00041338)
+            Case "kg/h m^2 atm"
+                units_solutions(CDbl(txtunitinput.Text), 0.0000000027414)
+            Case "Year"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Year"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Day"
+                        units_solutions(CDbl(txtunitinput.Text), 0.0027379)
+                    Case "Hour"
+                        units_solutions(CDbl(txtunitinput.Text), 0.00011408)
+                    Case "Minute"
+                        units_solutions(CDbl(txtunitinput.Text), 0.0000019013)
+                    Case "Second"
+                        units_solutions(CDbl(txtunitinput.Text), 0.000000031688)
+                End Select
+            Case "Degree"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Degree"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Minute"
+                        units_solutions(CDbl(txtunitinput.Text), 0.016667)
+                    Case "Second"
+                        units_solutions(CDbl(txtunitinput.Text), 0.00027778)
+                    Case "Radian"
+                        units_solutions(CDbl(txtunitinput.Text), 57.296)
+                    Case "Revolution"
+                        units_solutions(CDbl(txtunitinput.Text), 360)
+                End Select
+            Case "Kelvin"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Kelvin"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Rankine"
+                        label3.Text = CStr((5 / 9) * CDbl(txtunitinput.Text))
+                        Label4.Text = "5/9 * X"
+                    Case "Celsius"
+                        label3.Text = CStr(CDbl(txtunitinput.Text) + 273.15)
+                        Label4.Text = "X + 273.15"
+                    Case "Fahrenheit"
+                        label3.Text = CStr((5 / 9) * (CDbl(txtunitinput.Text) - 32) + 273.15)
+                        Label4.Text = "5/9 * (X - 32) + 273.15"
+                End Select
+            Case "N m/kg"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+        End Select
+        radioButton1.Checked = False
+        units_label(radioButton1.Text)
+    End Sub
+
+    Private Sub radioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioButton2.CheckedChanged
+        units_check()
+        Select Case radioButton2.Text
+            Case "km^2"
+                units_solutions(CDbl(txtunitinput.Text), 1000000)
+            Case "mg/l"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "erg"
+                units_solutions(CDbl(txtunitinput.Text), 0.0000001)
+            Case "mN"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "cm"
+                units_solutions(CDbl(txtunitinput.Text), 0.01)
+            Case "dram"
+                units_solutions(CDbl(txtunitinput.Text), 0.0017718)
+            Case "Btu/hr"
+                units_solutions(CDbl(txtunitinput.Text), 0.29307)
+            Case "kgf/m^2"
+                units_solutions(CDbl(txtunitinput.Text), 9.8067)
+            Case "mm/s"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "cm^3"
+                units_solutions(CDbl(txtunitinput.Text), 0.000001)
+            Case "Btu/ft^3"
+                units_solutions(CDbl(txtunitinput.Text), 37259)
+            Case "Btu/lb"
+                units_solutions(CDbl(txtunitinput.Text), 2326)
+            Case "US gal/h"
+                units_solutions(CDbl(txtunitinput.Text), 0.0000010515)
+            Case "kcal/h ft^2"
+                units_solutions(CDbl(txtunitinput.Text), 12.518)
+            Case "J/sm^2k"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+            Case "tonne/day"
+                units_solutions(CDbl(txtunitinput.Text), 0.011574)
+            Case "lb/h ft^2"
+                units_solutions(CDbl(txtunitinput.Text), 0.0013562)
+            Case "l/kg"
+                units_solutions(CDbl(txtunitinput.Text), 0.001)
+            Case "kJ/k C"
+                units_solutions(CDbl(txtunitinput.Text), 1000)
+            Case "kcal/h m C"
+                units_solutions(CDbl(txtunitinput.Text), 1.163)
+            Case "lb/ft h"
+                units_solutions(CDbl(txtunitinput.Text), 0.00041338)
+            Case "cm^2/s (or stroke)"
+                units_solutions(CDbl(txtunitinput.Text), 0.0001)
+            Case "kg/h m^2"
+                units_solutions(CDbl(txtunitinput.Text), 0.00027778)
+            Case "kg/h m^2 bar"
+                units_solutions(CDbl(txtunitinput.Text), 0.0000000027778)
+            Case "Day"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Year"
+                        units_solutions(CDbl(txtunitinput.Text), 365.25)
+                    Case "Day"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Hour"
+                        units_solutions(CDbl(txtunitinput.Text), 0.041667)
+                    Case "Minute"
+                        units_solutions(CDbl(txtunitinput.Text), 0.00069444)
+                    Case "Second"
+                        units_solutions(CDbl(txtunitinput.Text), 0.000011574)
+                End Select
+            Case "Minute"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Degree"
+                        units_solutions(CDbl(txtunitinput.Text), 60)
+                    Case "Minute"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Second"
+                        units_solutions(CDbl(txtunitinput.Text), 0.016667)
+                    Case "Radian"
+                        units_solutions(CDbl(txtunitinput.Text), 3437.7)
+                    Case "Revolution"
+                        units_solutions(CDbl(txtunitinput.Text), 21600)
+                End Select
+            Case "Rankine"
+                Select Case MainForm.DefInstance.ComboBox_units.Text
+                    Case "Kelvin"
+                        label3.Text = CStr((9 / 5) * CDbl(txtunitinput.Text))
+                        Label4.Text = "9/5 * X"
+                    Case "Rankine"
+                        units_solutions(CDbl(txtunitinput.Text), 1)
+                    Case "Celsius"
+                        label3.Text = CStr((9 / 5) * CDbl(txtunitinput.Text) + 491.67)
+                        Label4.Text = "9/5 * X + 491.67"
+                    Case "Fahrenheit"
+                        label3.Text = CStr(CDbl(txtunitinput.Text) + 459.67)
+                        Label4.Text = "X + 459.67"
+                End Select
+            Case "(Nm^2)/(kg/m^3)"
+                units_solutions(CDbl(txtunitinput.Text), 1)
+        End Select
+        radioButton2.Checked = False
+        units_label(radioButton2.Text)
+    End Sub
+
     ''' <summary>
     ''' Runs on every CheckedChanged, both when the option is ticked and when it is cleared. Each
     ''' branch reads txtunitinput.Text with CDbl, which throws InvalidCastException on text that is
@@ -214,8 +410,8 @@ Partial Public Class MainForm
                         label3.Text = CStr((9 / 5) * (CDbl(txtunitinput.Text) - 273.15) - (-32))
                         Label4.Text = "9/5 * (X - 273.15) + 32"
                     Case "Rankine"
-                        label3.Text = CStr((5 / 9) * (CDbl(txtunitinput.Text) - 459.67) - (-32))
-                        Label4.Text = "5/9 * (X - 459.67) + 32"
+                        label3.Text = CStr(CDbl(txtunitinput.Text) - 459.67)
+                        Label4.Text = "X - 459.67"
                     Case "Celsius"
                         ' Example: 100 Celsius gives 9/5 × 100 + 32 = 212.
                         label3.Text = CStr((9 / 5) * (CDbl(txtunitinput.Text)) - (-32))

@@ -50,7 +50,7 @@ Partial Public Class MainForm
 				Call units_solutions(CDbl(txtunitinput.Text), 0.00299 * 1)
 			Case "m^3/kg"
 				Call units_solutions(CDbl(txtunitinput.Text), 1)
-			Case "kcal/lb C"
+			Case "kcal/kg C"
 				Call units_solutions(CDbl(txtunitinput.Text), 4.1863 * 1000)
 			Case "kcal/h ft C"
 				Call units_solutions(CDbl(txtunitinput.Text), 3.8156)
@@ -186,13 +186,13 @@ Partial Public Class MainForm
 			Case "btu/lb R"
 				Call units_solutions(CDbl(txtunitinput.Text), 4.1863 * 1000)
 			Case "cm^3/s"
-				Call units_solutions(CDbl(txtunitinput.Text), 0.000000001)
+				Call units_solutions(CDbl(txtunitinput.Text), 0.000001)
 			Case "lb/ft s"
 				Call units_solutions(CDbl(txtunitinput.Text), 1.4882)
 			Case "atm/(kg/m^3)"
 				Call units_solutions(CDbl(txtunitinput.Text), 101330)
 			Case "cm^3/s"
-				Call units_solutions(CDbl(txtunitinput.Text), 0.000000001)
+				Call units_solutions(CDbl(txtunitinput.Text), 0.000001)
 		End Select
 		radioButton7.Checked = False
 		Call units_label(radioButton7.Text)

@@ -244,7 +244,7 @@ Partial Public Class MainForm
     Private Sub radioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioButton19.CheckedChanged
 		units_check()
 		Select Case CStr(radioButton19.Text)
-			Case "m atm"
+			Case "matm"
 				' 101.33 is one thousandth of the 101330 Pa used for "atm".
 				units_solutions((CDbl(txtunitinput.Text)), 101.33)
 			Case "yard"

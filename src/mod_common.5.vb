@@ -387,7 +387,7 @@ Partial Module mod_common
                     .radioButton8.Visible = True
                     .radioButton1.Text = "W/m^2 C"
                     .radioButton2.Text = "J/sm^2k"
-                    .radioButton3.Text = "W/m^2k"
+                    .radioButton3.Text = "W/m^2 k"
                     .radioButton4.Text = "kcal/h m^2 C"
                     .radioButton5.Text = "Btu/h ft^2 C"
                     .radioButton6.Text = "kcal/h ft^2 C"
@@ -453,14 +453,12 @@ Partial Module mod_common
                     .radioButton4.Visible = True
                     .radioButton5.Visible = True
                     .radioButton6.Visible = True
-                    .radioButton7.Visible = True
-                    .radioButton1.Text = "l/h"
-                    .radioButton2.Text = "US gal/h"
-                    .radioButton3.Text = "Uk gal/h"
-                    .radioButton4.Text = "barrel/day (petroleum,US)"
-                    .radioButton5.Text = "ft^3/h"
-                    .radioButton6.Text = "m^3/day"
-                    .radioButton7.Text = "cm^3/s"
+                    .radioButton1.Text = "W/m C"
+                    .radioButton2.Text = "kcal/h m C"
+                    .radioButton3.Text = "btu/h ft F"
+                    .radioButton4.Text = "chu/h ft C"
+                    .radioButton5.Text = "kcal/h ft C"
+                    .radioButton6.Text = "cal/s cm C"
 
                 Case "Viscosity(ABS)"
                     .Label6.Text = "Ns/m^2"
