@@ -142,6 +142,8 @@ Partial Public Class MainForm
 				Call units_solutions(CDbl(txtunitinput.Text), 12.518)
 			Case "l/g"
 				Call units_solutions(CDbl(txtunitinput.Text), 1 * 1)
+			Case "btu/lb F"
+				Call units_solutions(CDbl(txtunitinput.Text), 4186.8)
 			Case "cal/s cm C"
 				' 4.1868 * 1000 * 1000 / 10000 = 418.68.
 				Call units_solutions(CDbl(txtunitinput.Text), 4.1868 * 1000 * 1000 / 10000)
@@ -179,6 +181,8 @@ Partial Public Class MainForm
 				Call units_solutions(CDbl(txtunitinput.Text), 0.092903)
 			Case "in water"
 				Call units_solutions(CDbl(txtunitinput.Text), 249.09)
+			Case "Uk bushel (dry)"
+				Call units_solutions(CDbl(txtunitinput.Text), 0.036369)
 			Case "Chu/h ft^2"
 				Call units_solutions(CDbl(txtunitinput.Text), 5.6784)
 			Case "Chu/ft^2 C"
@@ -223,6 +227,8 @@ Partial Public Class MainForm
 				Call units_solutions(CDbl(txtunitinput.Text), 1.5898 * 1000 / 10000)
 			Case "Cal/s cm^2 C"
 				Call units_solutions(CDbl(txtunitinput.Text), 41868)
+			Case "kg/ft h"
+				Call units_solutions(CDbl(txtunitinput.Text), 0.00091134)
 			Case "dm^2"
 				Call units_solutions(CDbl(txtunitinput.Text), 0.01)
 		End Select

@@ -38,9 +38,8 @@ Public Class UnitsTests
 
     <Fact>
     Public Sub Unit_without_a_number_warns_and_converts_one()
-        Dim shown As List(Of String) = Nothing
         Dim result As String = Nothing
-        shown = Dialogs(Sub() result = Convert("Length", "abc", Main().radioButton8))
+        Dim shown = Dialogs(Sub() result = Convert("Length", "abc", Main().radioButton8))
         Assert.Contains("You Must First enter a UNIT value", shown.Single())
         Assert.Equal("1000.0000", result)
     End Sub
@@ -69,5 +68,8 @@ Public Class UnitsTests
         Assert.True(f.radioButton6.Visible And Not f.radioButton7.Visible)
         Assert.Equal("212", Convert("Temperature", "671.67", f.radioButton4, combo:="Rankine"))
         Assert.Equal("1.0000", Convert("Vol. Flow", "1000000", f.radioButton7))
+        Assert.Equal(".0364", Convert("Volume", "1", f.radioButton7))
+        Assert.Equal("4186.8000", Convert("Spheat", "1", f.radioButton6))
+        Assert.Equal("9.1134", Convert("Viscosity(ABS)", "10000", f.radioButton8))
     End Sub
 End Class
