@@ -28,10 +28,7 @@ Partial Friend Class periodic
 		End Set
 	End Property
 
-	''' <summary>
-	''' Without a Handles clause this runs only if wired up with AddHandler.
-	''' </summary>
-	Private Sub ac_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ac_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ac.Click
 		' celec runs before the fields are written, so anything it puts in s1 to s8 is overwritten
 		' by the values below.
 		celec()
@@ -63,7 +60,7 @@ Partial Friend Class periodic
 		sname = "ALUMINUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub am_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub am_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles am.Click
 		celec()
 		' The empty 6d shell is still written as "0". This keeps 7s in s5/s6, the same positions
 		' curium uses for its 6d1 configuration.
@@ -176,7 +173,7 @@ Partial Friend Class periodic
 		sname = "BISMUTH"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub bk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub bk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bk.Click
 		celec()
 		' Same layout as barium, with the core alone in s1. The shell and count pairs start at s2:
 		' 5f 9, 6d 0, 7s 2.
@@ -231,7 +228,7 @@ Partial Friend Class periodic
 		sname = "CADMIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub ce_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ce_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ce.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "2"
@@ -244,7 +241,7 @@ Partial Friend Class periodic
 		sname = "CERIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub cf_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cf_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cf.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "10"
@@ -264,7 +261,7 @@ Partial Friend Class periodic
 		sname = "CHLORINE"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub cm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub cm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cm.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "7"
@@ -310,7 +307,7 @@ Partial Friend Class periodic
 		sname = "COPPER"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub dy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub dy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles dy.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "10"
@@ -321,7 +318,7 @@ Partial Friend Class periodic
 		sname = "DYSPROSIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub er_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub er_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles er.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "12"
@@ -332,7 +329,7 @@ Partial Friend Class periodic
 		sname = "ERBIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub es1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub es1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles es1.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "11"
@@ -344,7 +341,7 @@ Partial Friend Class periodic
 		search_chemdat("\peridat", sname)
 	End Sub
 
-	Private Sub eu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub eu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles eu.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "7"
@@ -377,7 +374,7 @@ Partial Friend Class periodic
 		sname = "IRON"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub fm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub fm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fm.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "12"
@@ -412,7 +409,7 @@ Partial Friend Class periodic
 		sname = "GALLIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub gd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub gd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles gd.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "7"
@@ -436,14 +433,14 @@ Partial Friend Class periodic
 		sname = "GERMANIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub H_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub H_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles H.Click
 		celec()
 		ppro.DefInstance.s1.Text = "1s"
 		ppro.DefInstance.s2.Text = "1"
 		sname = "HYDROGEN"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub he_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub he_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles he.Click
 		celec()
 		ppro.DefInstance.s1.Text = "1s"
 		ppro.DefInstance.s2.Text = "2"
@@ -476,7 +473,7 @@ Partial Friend Class periodic
 
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub ho_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub ho_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ho.Click
 		celec()
 		sname = "HOLMIUM"
 		ppro.DefInstance.s1.Text = "[Xe]4f"
@@ -545,7 +542,7 @@ Partial Friend Class periodic
 		sname = "IODINE"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub la_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub la_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles la.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]5d"
 		ppro.DefInstance.s2.Text = "1"
@@ -557,10 +554,8 @@ Partial Friend Class periodic
 	Private Sub label2_click()
 
 	End Sub
-	''' <summary>
-	''' This handler writes its two pairs without calling celec first.
-	''' </summary>
 	Private Sub li_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles li.Click
+		celec()
 		ppro.DefInstance.s1.Text = "1s"
 		ppro.DefInstance.s2.Text = "2"
 		ppro.DefInstance.s3.Text = "2s"
@@ -568,7 +563,7 @@ Partial Friend Class periodic
 		sname = "LITHIUM"
 		search_chemdat("\peridat", sname)
 	End Sub
-	Private Sub lr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lr.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		' A 5f count of 14 marks a filled 5f shell, so one electron goes to 6d: [Rn]5f14 6d1 7s2.

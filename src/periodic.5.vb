@@ -7,7 +7,7 @@ Partial Friend Class periodic
 	''' prefixed with a noble gas core, and the even slot after it holds that subshell's electron
 	''' count. For lutetium the six slots read [Xe]4f 14, 5d 1, 6s 2.
 	''' </summary>
-	Private Sub lu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lu.Click
 		celec()
 		' Only s1 to s6 are written here. s7 and s8 keep whatever celec left in them, and the same
 		' holds for any slot a handler does not assign.
@@ -24,7 +24,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub md_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub md_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles md.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "13"
@@ -102,7 +102,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub Nd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Nd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nd.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "4"
@@ -136,7 +136,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub no_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub no_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles no.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Kr]4d"
 		ppro.DefInstance.s2.Text = "4"
@@ -146,7 +146,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub np_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub np_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles np.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "4"
@@ -195,7 +195,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub pa_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub pa_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pa.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "2"
@@ -239,7 +239,7 @@ Partial Friend Class periodic
 	Private Sub pdata()
 	End Sub
 	
-	Private Sub pm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub pm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pm.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "5"
@@ -264,7 +264,7 @@ Partial Friend Class periodic
 	''' <summary>
 	''' Like polonium, this handler assigns no slots before the lookup.
 	''' </summary>
-	Private Sub pr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub pr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pr.Click
 		celec()
 		sname = "PRASEODYMIUM"
         mod_dataload.search_chemdat("\peridat", sname)
@@ -289,7 +289,7 @@ Partial Friend Class periodic
 		periodic.DefInstance.Close()
 	End Sub
 	
-	Private Sub pu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub pu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pu.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "6"
@@ -422,7 +422,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub sm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub sm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sm.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "6"
@@ -466,7 +466,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub tb_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub tb_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tb.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "9"
@@ -500,7 +500,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub th_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub th_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles th.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "0"
@@ -543,7 +543,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub tm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub tm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tm.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "13"
@@ -555,7 +555,7 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	Private Sub u_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub u_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles u.Click
 		celec()
 		ppro.DefInstance.s1.Text = "[Rn]5f"
 		ppro.DefInstance.s2.Text = "3"

@@ -126,7 +126,7 @@ Partial Friend Class periodic
         sname = "YTTRIUM"
         search_chemdat("\peridat", sname)
     End Sub
-    Private Sub yb_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub yb_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles yb.Click
         celec()
         ppro.DefInstance.s1.Text = "[Xe]4f"
         ppro.DefInstance.s2.Text = "14"

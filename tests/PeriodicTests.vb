@@ -1,0 +1,67 @@
+Imports System.Collections.Generic
+Imports System.Reflection
+
+Public Class PeriodicTests
+    ''' <summary>The program reads Application.StartupPath\datafiles: under the test host that is the host's folder.</summary>
+    Shared Sub New()
+        Dim dir = IO.Path.Combine(Application.StartupPath, "datafiles")
+        IO.Directory.CreateDirectory(dir)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datafiles", "peridat"), IO.Path.Combine(dir, "peridat"), True)
+    End Sub
+
+    ''' <summary>
+    ''' Chemical Data > Periodic Table; while the table is shown, clicks each element label in turn
+    ''' (closing each Element Properties window), then closes the table. Returns the windows seen.
+    ''' </summary>
+    Private Function ClickElements(ByVal pick As Func(Of periodic, Label())) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim table = periodic.DefInstance
+        Dim t As New Timer() With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not table.Visible Then Return
+                               t.Stop()
+                               For Each lab In pick(table)
+                                   seen.AddRange(Dialogs(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lab, New Object() {EventArgs.Empty})))
+                               Next
+                               table.Close()
+                           End Sub
+        ClickMenu("Chemical Data")
+        t.Start()
+        PickNode("Periodic Table")
+        t.Dispose()
+        Return seen
+    End Function
+
+    Private Function Shells() As String()
+        With ppro.DefInstance
+            Return New String() {.s1.Text, .s2.Text, .s3.Text, .s4.Text, .s5.Text, .s6.Text, .s7.Text, .s8.Text}
+        End With
+    End Function
+
+    <Fact>
+    Public Sub Chlorine_shows_its_configuration_and_properties()
+        Dim seen = ClickElements(Function(p) {p.cl})
+        Assert.Single(seen)
+        Assert.StartsWith("Element Properties", seen(0))
+        Assert.Equal(New String() {"[Ne]3s", "2", "3p", "5", " ", " ", " ", " "}, Shells())
+        With ppro.DefInstance
+            Assert.Equal(New String() {"CHLORINE", "17", "35.45", "18", "0.003214", "-101.5", "-34.04", "0.479"},
+                         New String() {.elname.Text, .znum.Text, .mlmass.Text, .ntrons.Text, .delem.Text, .mpelem.Text, .bpelem.Text, .shelem.Text})
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub Hydrogen_answers_a_click()
+        Assert.Single(ClickElements(Function(p) {p.H}))
+        Assert.Equal("HYDROGEN", ppro.DefInstance.elname.Text)
+        Assert.Equal(New String() {"1", "1.008", "0"}, New String() {ppro.DefInstance.znum.Text, ppro.DefInstance.mlmass.Text, ppro.DefInstance.ntrons.Text})
+        Assert.Equal(New String() {"1s", "1", " ", " ", " ", " ", " ", " "}, Shells())
+    End Sub
+
+    <Fact>
+    Public Sub Lithium_after_astatine_shows_no_leftover_shells()
+        Assert.Equal(2, ClickElements(Function(p) {p.at, p.li}).Count)
+        Assert.Equal("LITHIUM", ppro.DefInstance.elname.Text)
+        Assert.Equal(New String() {"1s", "2", "2s", "1", " ", " ", " ", " "}, Shells())
+    End Sub
+End Class
