@@ -2,13 +2,6 @@ Imports System.Collections.Generic
 Imports System.Reflection
 
 Public Class PeriodicTests
-    ''' <summary>The program reads Application.StartupPath\datafiles: under the test host that is the host's folder.</summary>
-    Shared Sub New()
-        Dim dir = IO.Path.Combine(Application.StartupPath, "datafiles")
-        IO.Directory.CreateDirectory(dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datafiles", "peridat"), IO.Path.Combine(dir, "peridat"), True)
-    End Sub
-
     ''' <summary>
     ''' Chemical Data > Periodic Table; while the table is shown, clicks each element label in turn
     ''' (closing each Element Properties window), then closes the table. Returns the windows seen.

@@ -6,6 +6,22 @@ Imports System.Reflection
 ''' windows closed as soon as they open, with the text they showed.
 ''' </summary>
 Friend Module TestHelp
+    ''' <summary>
+    ''' The program reads Application.StartupPath\datafiles and \image: under the test host that is
+    ''' the host's own folder, so the built files are copied there first.
+    ''' </summary>
+    Sub New()
+        For Each folder In New String() {"datafiles", "image"}
+            Dim source = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, folder)
+            If Not IO.Directory.Exists(source) Then Continue For
+            Dim target = IO.Path.Combine(Application.StartupPath, folder)
+            IO.Directory.CreateDirectory(target)
+            For Each file In IO.Directory.GetFiles(source)
+                IO.File.Copy(file, IO.Path.Combine(target, IO.Path.GetFileName(file)), True)
+            Next
+        Next
+    End Sub
+
     Function Main() As MainForm
         If Not MainForm.DefInstance.Visible Then MainForm.DefInstance.Show()
         Return MainForm.DefInstance
