@@ -1022,9 +1022,9 @@ Partial Public Class MainForm
         Me.panel_units.Controls.Add(Me.groupBox1)
         Me.panel_units.Controls.Add(Me.txtunitinput)
         Me.panel_units.Controls.Add(Me.label1)
-        Me.panel_units.Location = New System.Drawing.Point(198, 597)
+        Me.panel_units.Location = New System.Drawing.Point(192, 0)
         Me.panel_units.Name = "panel_units"
-        Me.panel_units.Size = New System.Drawing.Size(37, 36)
+        Me.panel_units.Size = New System.Drawing.Size(770, 643)
         Me.panel_units.TabIndex = 1
         Me.panel_units.Visible = False
         '

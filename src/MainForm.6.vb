@@ -112,9 +112,9 @@ Partial Public Class MainForm
 		Me.panel_equations.Controls.Add(Me.Lab_equs2)
 		Me.panel_equations.Controls.Add(Me.Lab_equs1)
 		Me.panel_equations.Controls.Add(Me.picbox_equations)
-		Me.panel_equations.Location = New System.Drawing.Point(304, 9)
+		Me.panel_equations.Location = New System.Drawing.Point(192, 0)
 		Me.panel_equations.Name = "panel_equations"
-		Me.panel_equations.Size = New System.Drawing.Size(56, 53)
+		Me.panel_equations.Size = New System.Drawing.Size(770, 643)
 		Me.panel_equations.TabIndex = 13
 		Me.panel_equations.Visible = False
 		Me.rtxt_instr.BackColor = System.Drawing.SystemColors.InactiveBorder
@@ -319,9 +319,9 @@ Partial Public Class MainForm
 		Me.GroupBox3.Controls.Add(Me.tbox_3)
 		Me.GroupBox3.Controls.Add(Me.tbox_2)
 		Me.GroupBox3.Controls.Add(Me.tbox_1)
-		Me.GroupBox3.Location = New System.Drawing.Point(920, 16)
+		Me.GroupBox3.Location = New System.Drawing.Point(192, 0)
 		Me.GroupBox3.Name = "GroupBox3"
-		Me.GroupBox3.Size = New System.Drawing.Size(36, 28)
+		Me.GroupBox3.Size = New System.Drawing.Size(640, 540)
 		Me.GroupBox3.TabIndex = 31
 		Me.GroupBox3.TabStop = False
 		Me.GroupBox3.Text = "GroupBox3"

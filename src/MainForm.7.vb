@@ -86,9 +86,9 @@ Partial Public Class MainForm
         Me.GroupBox2.Controls.Add(Me.btn_chem_3)
         Me.GroupBox2.Controls.Add(Me.btn_chem_2)
         Me.GroupBox2.Controls.Add(Me.btn_chem_1)
-        Me.GroupBox2.Location = New System.Drawing.Point(314, 593)
+        Me.GroupBox2.Location = New System.Drawing.Point(192, 0)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(43, 33)
+        Me.GroupBox2.Size = New System.Drawing.Size(700, 490)
         Me.GroupBox2.TabIndex = 42
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Group_box_2"
@@ -334,9 +334,9 @@ Partial Public Class MainForm
         Me.grpbox_chemical.Controls.Add(Me.chem_lab_name)
         Me.grpbox_chemical.Controls.Add(Me.Combox_dataload)
         Me.grpbox_chemical.Controls.Add(Me.chem_lab_16)
-        Me.grpbox_chemical.Location = New System.Drawing.Point(695, 612)
+        Me.grpbox_chemical.Location = New System.Drawing.Point(192, 0)
         Me.grpbox_chemical.Name = "grpbox_chemical"
-        Me.grpbox_chemical.Size = New System.Drawing.Size(33, 20)
+        Me.grpbox_chemical.Size = New System.Drawing.Size(730, 643)
         Me.grpbox_chemical.TabIndex = 22
         Me.grpbox_chemical.TabStop = False
         Me.grpbox_chemical.Visible = False
@@ -562,9 +562,9 @@ Partial Public Class MainForm
         Me.impan.AccessibleRole = System.Windows.Forms.AccessibleRole.ScrollBar
         Me.impan.AutoScroll = True
         Me.impan.Controls.Add(Me.pb1)
-        Me.impan.Location = New System.Drawing.Point(241, 600)
+        Me.impan.Location = New System.Drawing.Point(192, 0)
         Me.impan.Name = "impan"
-        Me.impan.Size = New System.Drawing.Size(39, 33)
+        Me.impan.Size = New System.Drawing.Size(770, 643)
         Me.impan.TabIndex = 45
         Me.impan.Visible = False
         Me.pb1.AccessibleRole = System.Windows.Forms.AccessibleRole.ScrollBar

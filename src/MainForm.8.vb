@@ -12,9 +12,9 @@ Partial Public Class MainForm
         Me.truss_pa1.BackColor = System.Drawing.SystemColors.Control
         Me.truss_pa1.Controls.Add(Me.pic_truss)
         Me.truss_pa1.Controls.Add(Me.Frame2_truss)
-        Me.truss_pa1.Location = New System.Drawing.Point(193, 61)
+        Me.truss_pa1.Location = New System.Drawing.Point(192, 0)
         Me.truss_pa1.Name = "truss_pa1"
-        Me.truss_pa1.Size = New System.Drawing.Size(79, 47)
+        Me.truss_pa1.Size = New System.Drawing.Size(770, 643)
         Me.truss_pa1.TabIndex = 46
         Me.truss_pa1.Visible = False
         '

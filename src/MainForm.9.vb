@@ -121,9 +121,10 @@ Partial Public Class MainForm
         Me.pan_heat.Controls.Add(Me.Frame3)
         Me.pan_heat.Controls.Add(Me.Frame2)
         Me.pan_heat.Controls.Add(Me.Frame1)
-        Me.pan_heat.Location = New System.Drawing.Point(191, 120)
+        Me.pan_heat.AutoScroll = True
+        Me.pan_heat.Location = New System.Drawing.Point(192, 0)
         Me.pan_heat.Name = "pan_heat"
-        Me.pan_heat.Size = New System.Drawing.Size(77, 24)
+        Me.pan_heat.Size = New System.Drawing.Size(770, 643)
         Me.pan_heat.TabIndex = 47
         Me.pan_heat.Visible = False
         '

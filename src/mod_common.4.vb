@@ -88,6 +88,8 @@ Partial Module mod_common
         Dim s1, s2, s3 As String
 
         With MainForm.DefInstance
+            ' With no node selected, Clear selects no later node, so no old node runs in the new mode.
+            .treeView1.SelectedNode = Nothing
             .treeView1.Nodes.Clear()
             .grpbox_chemical.Visible = False
             .panel_units.Visible = False
