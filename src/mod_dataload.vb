@@ -1026,10 +1026,14 @@ herror:
     ''' </summary>
     Public Sub load_image(ByVal im_type, ByVal imfile)
         With MainForm.DefInstance
+            ' The picture is stretched to pb1, so a zoom that resizes pb1 enlarges it; a loaded image
+            ' sizes pb1 to itself and a quarter turn swaps its sides.
+            .pb1.SizeMode = PictureBoxSizeMode.StretchImage
             Select Case im_type
                 Case 1
                     Try
-                        .pb1.Image = Image.FromFile(Application.StartupPath + "\image" + imfile)
+                        .pb1.Image = Image.FromFile((Application.StartupPath + "\image" + imfile).Replace("\", IO.Path.DirectorySeparatorChar))
+                        .pb1.Size = .pb1.Image.Size
                     Catch e As Exception
                         ' On a failed load only the stack trace is written to the console, and pb1
                         ' keeps its previous image.
@@ -1049,6 +1053,7 @@ herror:
                             'Get the selected file
                             file = .dlgfile.FileName
                             .pb1.Image = Image.FromFile(file)
+                            .pb1.Size = .pb1.Image.Size
                         End If
                     Catch e As Exception
                         Console.WriteLine(e.StackTrace)
@@ -1081,6 +1086,7 @@ herror:
                 Case 8
                     .pb1.Image.RotateFlip(RotateFlipType.Rotate270FlipX)
             End Select
+            If im_type > 4 Then .pb1.Size = New Size(.pb1.Height, .pb1.Width)
             .pb1.Refresh()
         End With
     End Sub
