@@ -1,12 +1,5 @@
 ''' <summary>Tools > Informational Charts: a chart node loads its picture; Options zoom and turn it.</summary>
 Public Class ChartsTests
-    ''' <summary>The program reads Application.StartupPath\image: under the test host that is the host's folder.</summary>
-    Shared Sub New()
-        Dim dir = IO.Path.Combine(Application.StartupPath, "image")
-        IO.Directory.CreateDirectory(dir)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "image", "Heat Values.gif"), IO.Path.Combine(dir, "Heat Values.gif"), True)
-    End Sub
-
     Private Shared Function PickChart() As PictureBox
         ClickMenu("Informational Charts")
         PickNode("Heat Values")

@@ -14,10 +14,10 @@ Friend Module TestHelp
         For Each folder In New String() {"datafiles", "image"}
             Dim source = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, folder)
             If Not IO.Directory.Exists(source) Then Continue For
-            Dim target = IO.Path.Combine(Application.StartupPath, folder)
-            IO.Directory.CreateDirectory(target)
-            For Each file In IO.Directory.GetFiles(source)
-                IO.File.Copy(file, IO.Path.Combine(target, IO.Path.GetFileName(file)), True)
+            For Each file In IO.Directory.GetFiles(source, "*", IO.SearchOption.AllDirectories)
+                Dim target = IO.Path.Combine(Application.StartupPath, folder, file.Substring(source.Length + 1))
+                IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(target))
+                IO.File.Copy(file, target, True)
             Next
         Next
     End Sub
