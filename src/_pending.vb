@@ -1,8 +1,4 @@
 ' TEMPORARY: replaced by the issues that write these.
-Module pending_mod
-    Public Sub setup_equations(ByVal selequ As String, ByVal parent_index As Integer, ByVal node_index As Integer, ByVal sender_type As Control)
-    End Sub
-End Module
 Friend Class diff_liq_1
     Inherits Form
     Public Shared ReadOnly Property DefInstance As diff_liq_1

@@ -7,7 +7,7 @@ Partial Module mod_common
 	''' Omitted arguments default to 1, and the default ft of 1 matches no Case, so nothing is
 	''' computed.
 	''' </summary>
-	Public Sub reactans(Optional ByVal ft As Byte = 1, Optional ByVal val0 As VB.VariantType = 1, Optional ByVal val1 As VB.VariantType = 1, Optional ByVal val2 As VB.VariantType = 1, Optional ByVal val3 As VB.VariantType = 1, Optional ByVal val4 As VB.VariantType = 1)
+	Public Sub reactans(Optional ByVal ft As Byte = 1, Optional ByVal val0 As Double = 1, Optional ByVal val1 As Double = 1, Optional ByVal val2 As Double = 1, Optional ByVal val3 As Double = 1, Optional ByVal val4 As Double = 1)
 		'ft - formula type
 		'val0 - val4 - values
 		'This function calculates the reactance for different type of elements of electric circuits
@@ -61,9 +61,9 @@ Partial Module mod_common
 				End If
 			Case 164 ' number of puffed cathodes (scheme a)
 				If ref_to_mainform.TextBox_equ1.Text = "?" Then
-					sum1 = CDbl(CStr(val1 * (1 - val2 / (val3 * (1 - (-val4 * val2))))))
+					sum1 = CDbl(CStr(val1 * (1 - val2) / (val3 * (1 - (-val4 * val2)))))
 				ElseIf ref_to_mainform.TextBox_equ2.Text = "?" Then 
-					sum1 = CDbl(CStr(val0 * (val3 * (1 - (-val4 * val2) / (1 - val2)))))
+					sum1 = CDbl(CStr(val0 * (val3 * (1 - (-val4 * val2))) / (1 - val2)))
 				ElseIf ref_to_mainform.TextBox_equ3.Text = "?" Then 
 					' Exit Sub returns at once and leaves sum1 as it was.
 					MsgBox("Xa is not solved for.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
@@ -75,9 +75,9 @@ Partial Module mod_common
 				End If
 			Case 165 ' inductive reactance parallel connection with the capacity
 				If ref_to_mainform.TextBox_equ1.Text = "?" Then
-					sum1 = CDbl(CStr(val1 * (1 - val2 / (1 - (-val3 * val2)))))
+					sum1 = CDbl(CStr(val1 * (1 - val2) / (1 - (-val3 * val2))))
 				ElseIf ref_to_mainform.TextBox_equ2.Text = "?" Then 
-					sum1 = CDbl(CStr(val0 / (1 - val2 / (1 - (-val3 * val2)))))
+					sum1 = CDbl(CStr(val0 / ((1 - val2) / (1 - (-val3 * val2)))))
 				ElseIf ref_to_mainform.TextBox_equ3.Text = "?" Then 
 					MsgBox("Xa is not solved for.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
 					Exit Sub
@@ -142,9 +142,8 @@ Partial Module mod_common
 				End If
 			Case 172 'open cotractor
 				If ref_to_mainform.TextBox_equ1.Text = "?" Then
-					' Division binds before subtraction. val1 = 2, val2 = 5, val3 = 6 and val4 = 3
-					' give 2 * (5 - 2) = 6.
-					sum1 = CDbl(CStr(val1 * (val2 - val3 / val4)))
+					' val1 = 2, val2 = 5, val3 = 2 and val4 = 3 give 2 * (5 - 2) / 3 = 2.
+					sum1 = CDbl(CStr(val1 * (val2 - val3) / val4))
 				ElseIf ref_to_mainform.TextBox_equ2.Text = "?" Then 
 					sum1 = CDbl(CStr(val0 / (val2 - val3 / val4)))
 				ElseIf ref_to_mainform.TextBox_equ3.Text = "?" Then 

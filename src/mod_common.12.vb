@@ -9,7 +9,7 @@ Partial Module mod_common
     '--all the Formulas have been updated for new approach, i.e. equations with five variables also have been included
     '--in the pre-existed options in DB
 
-    Public Sub phyans(ByVal ft As Integer, Optional ByVal val0 As VariantType = VariantType.Null, Optional ByVal val1 As VariantType = VariantType.Null, Optional ByVal val2 As VariantType = VariantType.Null, Optional ByVal val3 As VariantType = VariantType.Null, Optional ByVal val4 As VariantType = VariantType.Null, Optional ByVal val5 As VariantType = VariantType.Null)
+    Public Sub phyans(ByVal ft As Integer, Optional ByVal val0 As Double = 1, Optional ByVal val1 As Double = 1, Optional ByVal val2 As Double = 1, Optional ByVal val3 As Double = 1, Optional ByVal val4 As Double = 1, Optional ByVal val5 As Double = 1)
 
         ' There is no Exit Sub before error_handler, so every case that finishes normally falls
         ' through into error_pro() as well. The only path that leaves without calling it is the
@@ -67,7 +67,7 @@ Partial Module mod_common
                     ElseIf .TextBox_equ3.Text = "?" Then
                         ' Prefixing "+ - " stores a string showing both signs of the root. The
                         ' root is NaN unless V and x have opposite signs.
-                        sum1 = "+ - " & Math.Sqrt((-2 * Val(val0)) / Val(val1))
+                        strans1 = "+ - " & Math.Sqrt((-2 * Val(val0)) / Val(val1))
                     End If
                     '----------------------------------------------------------
 
@@ -142,7 +142,7 @@ Partial Module mod_common
                     ElseIf .TextBox_equ2.Text = "?" Then
                         ' String result again, covering both signs of the root. It is NaN when V*z
                         ' and sin(2y) have opposite signs.
-                        sum1 = "+ - " & Math.Sqrt((Val(val0) * Val(val3)) / Math.Sin(2 * Val(val2)))
+                        strans1 = "+ - " & Math.Sqrt((Val(val0) * Val(val3)) / Math.Sin(2 * Val(val2)))
                     ElseIf .TextBox_equ3.Text = "?" Then
                         ' No value is assigned after the message, so sum1 keeps its previous
                         ' value.
@@ -175,11 +175,11 @@ Partial Module mod_common
                     'V = sqrt(x^2 - 2*y*z)
                     If .TextBox_equ1.Text = "?" Then
                         ' String result covering both signs. The root needs x^2 >= 2yz.
-                        sum1 = "+ -" & Math.Sqrt(((Val(val1)) ^ 2 - 2 * Val(val2) * Val(val3)))
+                        strans1 = "+ -" & Math.Sqrt(((Val(val1)) ^ 2 - 2 * Val(val2) * Val(val3)))
                     ElseIf .TextBox_equ2.Text = "?" Then
                         ' String result covering both signs. This branch adds 2yz because it
                         ' solves for x.
-                        sum1 = "+ -" & Math.Sqrt(((Val(val0)) ^ 2 + 2 * Val(val2) * Val(val3)))
+                        strans1 = "+ -" & Math.Sqrt(((Val(val0)) ^ 2 + 2 * Val(val2) * Val(val3)))
                     ElseIf .TextBox_equ3.Text = "?" Then
                         sum1 = (((-(Val(val0)) ^ 2) + (Val(val1)) ^ 2) / (2 * Val(val3)))
                     ElseIf .TextBox_equ4.Text = "?" Then
@@ -214,9 +214,8 @@ Partial Module mod_common
 
                         d = (-(Val(val1) * Math.Sin(Val(val3))) - ss) / (2 * (Val(val4) * -1 / 2))
 
-                        ' Both roots are joined into text, so sum1 holds a string here and not a
-                        ' number.
-                        sum1 = c & " or " & d
+                        ' Both roots are joined into text, which goes to strans1, not sum1.
+                        strans1 = c & " or " & d
                     ElseIf .TextBox_equ4.Text = "?" Then
                         'through trignometery
 
@@ -319,8 +318,8 @@ Partial Module mod_common
                         endouble1 = ((-Val(val1) - Math.Sqrt(endouble)) / (1 * Val(val2)))
                         endouble2 = ((-Val(val1) - -Math.Sqrt(endouble)) / (1 * Val(val2)))
 
-                        ' Joining the two roots with " or " turns sum1 into a string.
-                        sum1 = endouble1 & " or " & endouble2
+                        ' The two roots joined with " or " are text, so they go to strans1.
+                        strans1 = endouble1 & " or " & endouble2
                     End If
                     '----------------------------------------------------------
 

@@ -8,7 +8,7 @@ Partial Module mod_common
 	''' = 3 and val2 = 4 gives 12, and val0 = 12 with val2 = 4 gives 3. The result goes to the
 	''' module field sum1 and is not returned.
 	''' </summary>
-	Public Sub sf3(Optional ByVal val0 As VariantType = VariantType.Null, Optional ByVal val1 As VariantType = VariantType.Null, Optional ByVal val2 As VariantType = VariantType.Null, Optional ByVal val3 As VariantType = VariantType.Null, Optional ByVal val4 As VariantType = VariantType.Null, Optional ByVal val5 As VariantType = VariantType.Null)
+	Public Sub sf3(Optional ByVal val0 As Double = 1, Optional ByVal val1 As Double = 1, Optional ByVal val2 As Double = 1, Optional ByVal val3 As Double = 1, Optional ByVal val4 As Double = 1, Optional ByVal val5 As Double = 1)
 		
 		' Any run-time failure in the arithmetic or the form access jumps to error_handler.
 		On Error GoTo error_handler
@@ -34,7 +34,7 @@ error_handler:
 	''' = 12 and val2 = 4 gives 3, val0 = 3 and val2 = 4 gives 12, and val1 = 12 and val0 = 3 gives
 	''' 4. The result goes to sum1 and is not returned.
 	''' </summary>
-	Public Sub sd3(Optional ByVal val0 As VariantType = VariantType.Null, Optional ByVal val1 As VariantType = VariantType.Null, Optional ByVal val2 As VariantType = VariantType.Null, Optional ByVal val3 As VariantType = VariantType.Null, Optional ByVal val4 As VariantType = VariantType.Null, Optional ByVal val5 As VariantType = VariantType.Null)
+	Public Sub sd3(Optional ByVal val0 As Double = 1, Optional ByVal val1 As Double = 1, Optional ByVal val2 As Double = 1, Optional ByVal val3 As Double = 1, Optional ByVal val4 As Double = 1, Optional ByVal val5 As Double = 1)
 		
 		On Error GoTo error_handler
 		With MainForm.DefInstance
@@ -167,7 +167,7 @@ error_handler:
 					.Lab_equs3.Text = "D ="
 					equations_text_true(3)
 				Case 28
-					.Lab_equs1.Text = "kequations_text_true(3)"
+					.Lab_equs1.Text = "kn ="
 					.Lab_equs2.Text = "y ="
 					.Lab_equs3.Text = "l ="
 					equations_text_true(3)
@@ -227,7 +227,7 @@ error_handler:
 					.Lab_equs3.Text = "c ="
 					.Lab_equs4.Text = "T1 ="
 					.Lab_equs5.Text = "T2 ="
-					equations_text_true(4)
+					equations_text_true(5)
 				Case 9
 					.Lab_equs1.Text = "Q ="
 					.Lab_equs2.Text = "m ="

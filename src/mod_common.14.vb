@@ -577,13 +577,13 @@ Partial Friend Module mod_common
 
                 Case 98
                     If .TextBox_equ1.Text = "?" Then
-                        sum1 = h_2 * h_3 / h_4
+                        sum1 = h_3 * h_4 / h_2
                     ElseIf .TextBox_equ2.Text = "?" Then
-                        sum1 = h_1 * h_4 / h_3
+                        sum1 = h_3 * h_4 / h_1
                     ElseIf .TextBox_equ3.Text = "?" Then
-                        sum1 = h_1 * h_4 / h_2
+                        sum1 = h_1 * h_2 / h_4
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = h_2 * h_3 / h_1
+                        sum1 = h_1 * h_2 / h_3
                     End If
 
                 Case 99

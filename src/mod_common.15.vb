@@ -217,7 +217,7 @@ Partial Module mod_common
                 Case 19
                     equations_text_true(4)
                     .Lab_equs1.Text = "W="
-                    .Lab_equs2.Text = "I="
+                    .Lab_equs2.Text = "V="
                     .Lab_equs3.Text = "R="
                     .Lab_equs4.Text = "t="
                 Case 18

@@ -66,93 +66,92 @@ Partial Module mod_common
                     End If
                 Case 272
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        ' Inside the With block, .Text is MainForm's own Text property, so each
-                        ' branch writes the name of the solved quantity there before computing.
+                        ' Each branch names the solved quantity in the answer row before computing.
                         ' Math.Cos takes radians. With q1 = 400, q2 = 10 and q3 = 0 the result is
                         ' 1.732 * 4000 ≈ 6928.2.
-                        .Text = "P ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "P ="
                         sum1 = CStr(Math.Sqrt(3) * q1 * q2 * System.Math.Cos(q3))
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "V ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "V ="
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q2 * System.Math.Cos(q3)))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
-                        .Text = "I ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "I ="
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q1 * System.Math.Cos(q3)))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        .Text = "cos(@) ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "cos(@) ="
                         ' When this field is unknown, the result is the cosine value itself, not
                         ' an angle; no inverse cosine is taken.
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q1 * q2))
                     End If
                 Case 271
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "P ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "P ="
                         sum1 = CStr(Math.Sqrt(3) * q1 * q2 * System.Math.Sin(q3))
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "V ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "V ="
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q2 * System.Math.Sin(q3)))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
-                        .Text = "I ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "I ="
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q1 * System.Math.Sin(q3)))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        .Text = "sin(@) ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "sin(@) ="
                         ' As in Case 272, the result here is the sine value, not an angle.
                         sum1 = CStr(q0 / (Math.Sqrt(3) * q1 * q2))
                     End If
                 Case 270
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "I ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "I ="
                         ' For example, q1 = 230 gives 230 * 1.732 ≈ 398.4. The reverse branch
                         ' divides by the same factor.
                         sum1 = CStr(q1 * Math.Sqrt(3))
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "Iph ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Iph ="
                         sum1 = CStr(q0 / Math.Sqrt(3))
                     End If
                 Case 251
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "Fm ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Fm ="
                         ' For example, q1 = 2, q2 = 3 and q3 = 6 give 0.5 * 4 * 3 / 6 = 1.
                         sum1 = CStr(0.5 * q1 ^ 2 * q2 / q3)
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "B ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "B ="
                         ' Only the positive square root is returned. A negative quotient under the
                         ' root gives NaN.
                         sum1 = CStr(System.Math.Sqrt((q0 * q3 / (0.5 * q2))))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
-                        .Text = "A ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "A ="
                         sum1 = CStr(q0 * q3 / (0.5 * q1 ^ 2))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        .Text = "Uo ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Uo ="
                         sum1 = CStr(0.5 * (q1 ^ 2) * q2 / q0)
                     End If
                 Case 267
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "V ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "V ="
                         sum1 = CStr(q1 * Math.Sqrt(3))
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "Vph ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Vph ="
                         sum1 = CStr(q0 / Math.Sqrt(3))
                     End If
                 Case 268
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "I ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "I ="
                         ' Both quantities are equal here, so each branch copies the other value
                         ' unchanged.
                         sum1 = CStr(q1)
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "Iph ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Iph ="
                         sum1 = CStr(q0)
                     End If
                 Case 269
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "V ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "V ="
                         sum1 = CStr(q1)
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "Vph ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Vph ="
                         sum1 = CStr(q0)
                     End If
-                Case 41, 264, 266
+                Case 41
                     If CStr(.TextBox_equ1.Text) = "?" Then
                         ' equ1 = equ2 * equ3^2. Solving for equ3 returns only the positive root,
                         ' and a negative quotient gives NaN.
@@ -161,6 +160,15 @@ Partial Module mod_common
                         sum1 = CStr(CDbl(.TextBox_equ1.Text) / ((CDbl(.TextBox_equ3.Text) ^ 2)))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
                         sum1 = CStr(Math.Sqrt(CDbl(.TextBox_equ1.Text) / CDbl(.TextBox_equ2.Text)))
+                    End If
+                Case 264, 266
+                    ' Here the current is the second box: equ1 = equ2^2 * equ3.
+                    If CStr(.TextBox_equ1.Text) = "?" Then
+                        sum1 = CStr((CDbl(.TextBox_equ2.Text) ^ 2) * CDbl(.TextBox_equ3.Text))
+                    ElseIf CStr(.TextBox_equ2.Text) = "?" Then
+                        sum1 = CStr(Math.Sqrt(CDbl(.TextBox_equ1.Text) / CDbl(.TextBox_equ3.Text)))
+                    ElseIf CStr(.TextBox_equ3.Text) = "?" Then
+                        sum1 = CStr(CDbl(.TextBox_equ1.Text) / (CDbl(.TextBox_equ2.Text) ^ 2))
                     End If
 
                 Case 42, 245
@@ -663,18 +671,18 @@ Partial Module mod_common
                     End If
                 Case 249
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        .Text = "Wm ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "Wm ="
                         ' For example, q1 = 2, q2 = 3 and q3 = 4 give 12. Each other branch
                         ' divides by half the product of the remaining two.
                         sum1 = CStr(0.5 * q1 * q2 * q3)
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
-                        .Text = "N ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "N ="
                         sum1 = CStr(q0 / (0.5 * q2 * q3))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
-                        .Text = "I ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "I ="
                         sum1 = CStr(q0 / (0.5 * q3 * q1))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        .Text = "@ ="
+                        frmsolutions.DefInstance.lab_ans_1.Text = "@ ="
                         sum1 = CStr(q0 / (0.5 * q2 * q1))
                     End If
                 Case 243, 244

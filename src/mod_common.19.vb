@@ -183,11 +183,11 @@ Partial Module mod_common
                     If .TextBox_equ1.Text = "?" Then
                         sum1 = CStr(((((q4 * q3) * q1) - (q1 * q2)) / q3))
                     ElseIf .TextBox_equ2.Text = "?" Then
-                        sum1 = CStr((((((1 / q4) * q0) * q2) - (q0 * q3)) / q2))
+                        sum1 = CStr(q0 / (q4 - q2 / q3))
                     ElseIf .TextBox_equ3.Text = "?" Then
                         sum1 = CStr((((q4 * q3) * q1) - (q0 * q3)) / q1)
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = CStr((((((1 / q4) * q0) * q2) - (q2 * q1)) / q0))
+                        sum1 = CStr(q2 / (q4 - q0 / q1))
                     ElseIf .TextBox_equ5.Text = "?" Then
                         ' Subtracting -q2/q3 adds it, so the answer is q0/q1 + q2/q3. For example,
                         ' 1/2 and 1/4 give 0.75.
@@ -211,11 +211,11 @@ Partial Module mod_common
                     If .TextBox_equ1.Text = "?" Then
                         sum1 = (Str(((((q4 * q3) * q1) - (-q1 * q2)) / q3)))
                     ElseIf .TextBox_equ2.Text = "?" Then
-                        sum1 = CStr((((((1 / q4) * q0) * q2) - (-q0 * q3)) / q2))
+                        sum1 = CStr(q0 / (q4 + q2 / q3))
                     ElseIf .TextBox_equ3.Text = "?" Then
-                        sum1 = CStr((((q4 * q3) * q1) - (-q0 * q3)) / q1)
+                        sum1 = CStr((q0 / q1 - q4) * q3)
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = CStr((((((1 / q4) * q0) * q2) - (-q2 * q1)) / q0))
+                        sum1 = CStr(q2 / (q0 / q1 - q4))
                     ElseIf .TextBox_equ5.Text = "?" Then
                         ' q0/q1 − q2/q3. For example, 3/4 − 1/4 gives 0.5.
                         sum1 = CStr(((q0 / q1) - (q2 / q3)))
@@ -228,7 +228,7 @@ Partial Module mod_common
                     ElseIf .TextBox_equ3.Text = "?" Then
                         sum1 = CStr(((q3 * q0)) / (q1 * q4))
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = CStr(((q1 * q2) / (q0 * q4)))
+                        sum1 = CStr((q4 * q1 * q2) / q0)
                     ElseIf .TextBox_equ5.Text = "?" Then
                         ' (q0/q1) ÷ (q2/q3). For example, 1/2 ÷ 1/4 gives 2.
                         sum1 = CStr(((q0 * q3)) / (q2 * q1))
@@ -300,7 +300,7 @@ L0:     error_pro()
                     End If
                 Case 4
                     If .TextBox_equ1.Text = "?" Then
-                        sum1 = CStr(q2 * 2 / Math.Sqrt(3))
+                        sum1 = CStr(q1 * 2 / Math.Sqrt(3))
                     ElseIf .TextBox_equ2.Text = "?" Then
                         ' For example, q0=2 gives about 1.732.
                         sum1 = CStr(q0 * Math.Sqrt(3) / 2)

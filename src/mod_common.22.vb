@@ -152,25 +152,25 @@ Partial Module mod_common
 					End If
 				Case 13
 					If .TextBox_equ1.Text = "?" Then
-						sum1 = Math.Sqrt(Math.Tan((1 + Math.Pow(Val(q1), 2) / Math.Pow(Val(q3), 2)) * Math.Pow(Val(q2), 2)))
+						sum1 = Math.Sqrt(((1 + Math.Pow(Val(q1), 2) / Math.Pow(Val(q3), 2)) * Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan((1 - Math.Pow(Val(q0), 2) / Math.Pow(Val(q2), 2)) * Math.Pow(Val(q3), 2)))
+						sum1 = Math.Sqrt(((1 - Math.Pow(Val(q0), 2) / Math.Pow(Val(q2), 2)) * Math.Pow(Val(q3), 2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan((1 + Math.Pow(Val(q3), 2) / Math.Pow(Val(q1), 2)) * Math.Pow(Val(q0), 2)))
+						sum1 = Math.Sqrt(((1 + Math.Pow(Val(q3), 2) / Math.Pow(Val(q1), 2)) * Math.Pow(Val(q0), 2)))
 					ElseIf .TextBox_equ4.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan((-1 + Math.Pow(Val(q2), 2) / Math.Pow(Val(q0), 2)) * Math.Pow(Val(q1), 2)))
+						sum1 = Math.Sqrt(((-1 + Math.Pow(Val(q2), 2) / Math.Pow(Val(q0), 2)) * Math.Pow(Val(q1), 2)))
 					End If
 				Case 14
 					If .TextBox_equ1.Text = "?" Then
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(Val(q1), 2) + Math.Pow(Val(q2), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q1), 2) + Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(Val(q0), 2) - Math.Pow(Val(q2), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q0), 2) - Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(Val(q0), 2) - Math.Pow(Val(q1), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q0), 2) - Math.Pow(Val(q1), 2)))
 					End If
 				Case 15
 					If .TextBox_equ1.Text = "?" Then
-						sum1 = "+-" & Math.Atan(Val(q1) / Val(q2))
+						strans1 = "+-" & Math.Atan(Val(q1) / Val(q2))
 					ElseIf .TextBox_equ2.Text = "?" Then 
 						sum1 = Val(q2) * Math.Tan(q0)
 					ElseIf .TextBox_equ3.Text = "?" Then 
@@ -180,7 +180,7 @@ Partial Module mod_common
 					If .TextBox_equ1.Text = "?" Then
 						sum1 = Math.Pow(Val(q1), 2) / Val(q2)
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Val(q0) * Val(q2)))
+						sum1 = Math.Sqrt((Val(q0) * Val(q2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
 						sum1 = Math.Pow(Val(q1), 2) / Val(q0)
 					End If
@@ -188,7 +188,7 @@ Partial Module mod_common
 					If .TextBox_equ1.Text = "?" Then
 						sum1 = Math.Pow(Val(q1), 2) / Val(q2)
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Val(q0) * Val(q2)))
+						sum1 = Math.Sqrt((Val(q0) * Val(q2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
 						sum1 = Math.Pow(Val(q1), 2) / Val(q0)
 					End If
@@ -196,17 +196,17 @@ Partial Module mod_common
 					If .TextBox_equ1.Text = "?" Then
 						sum1 = Math.Pow(Val(q1), 2) / Val(q2)
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Val(q0) * Val(q2)))
+						sum1 = Math.Sqrt((Val(q0) * Val(q2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
 						sum1 = Math.Pow(Val(q1), 2) / Val(q0)
 					End If
 				Case 19
 					If .TextBox_equ1.Text = "?" Then
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(Val(q1), 2) - Math.Pow(Val(q2), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q1), 2) - Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(Val(q0), 2) + Math.Pow(Val(q2), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q0), 2) + Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
-						sum1 = Math.Sqrt(Math.Tan(Math.Pow(-Val(q0), 2) + Math.Pow(Val(q1), 2)))
+						sum1 = Math.Sqrt((Math.Pow(-Val(q0), 2) + Math.Pow(Val(q1), 2)))
 					End If
 			End Select
 			

@@ -35,9 +35,9 @@ Partial Module mod_common
                         workcomp = Math.Sqrt(Math.Pow(firstpart, 2) - 4 * q3 * -2 * q0)
                         If workcomp < 0 Then
                             MsgBox("No solution can be found, due to insoluable quadratic equation")
-                            sum1 = ""
+                            strans1 = ""
                         Else
-                            sum1 = (-firstpart - workcomp) / (2 * q3) & " or  " & (-firstpart + workcomp) / (2 * q3)
+                            strans1 = (-firstpart - workcomp) / (2 * q3) & " or  " & (-firstpart + workcomp) / (2 * q3)
                         End If
                     ElseIf .TextBox_equ4.Text = "?" Then  'solves for the n
                         firstpart = q0 * 2 / q2
@@ -50,9 +50,9 @@ Partial Module mod_common
                     ElseIf .TextBox_equ2.Text = "?" Then  'solves for the l
                         sum1 = CStr(q0 / Math.Pow(q3, q2 - 1))
                     ElseIf .TextBox_equ3.Text = "?" Then  'solves for the r
-                        sum1 = CStr(Math.Log(q0 / q1) - Math.Log(q3) + 1)
+                        sum1 = CStr(Math.Log(q0 / q1) / Math.Log(q3) + 1)
                     ElseIf .TextBox_equ4.Text = "?" Then  'solves for the n
-                        sum1 = CStr(Math.Pow(q0 / q1, q2 - 1))
+                        sum1 = CStr(Math.Pow(q0 / q1, 1 / (q2 - 1)))
                     End If
                 Case 3 'finite geometric series
                     If .TextBox_equ1.Text = "?" Then 'solves for the a
@@ -158,7 +158,7 @@ error_init:
                     End If
                 Case 2
                     If .TextBox_equ1.Text = "?" Then 'solve for the terminal value when annuity is due
-                        sum1 = q1 * Math.Pow(1 + q3, q2) - q4 * (1 + q3) * ((Math.Pow(1 + q3, n) - 1) / (1 + q3 - 1))
+                        sum1 = q1 * Math.Pow(1 + q3, q2) - q4 * (1 + q3) * ((Math.Pow(1 + q3, q2) - 1) / (1 + q3 - 1))
                     ElseIf .TextBox_equ5.Text = "?" Then  'solving for the present value
                         sum1 = (q1 * Math.Pow(1 + q3, q2) - q0) * (1 + q3 - 1) / ((Math.Pow(1 + q3, q2) - 1) * (1 + q3))
                     ElseIf .TextBox_equ3.Text = "?" Then  'solving for the interest rate
@@ -173,7 +173,7 @@ error_init:
                     End If
                 Case 3
                     If .TextBox_equ1.Text = "?" Then 'solve for the terminal value when annuity is regular
-                        sum1 = q1 * Math.Pow(1 + q3, q2) + q4 * (1 + q3) * ((Math.Pow(1 + q3, n) - 1) / (1 + q3 - 1))
+                        sum1 = q1 * Math.Pow(1 + q3, q2) + q4 * (1 + q3) * ((Math.Pow(1 + q3, q2) - 1) / (1 + q3 - 1))
                     ElseIf .TextBox_equ5.Text = "?" Then  'solving for the present value
                         sum1 = (q0 - q1 * Math.Pow(1 + q3, q2)) * (1 + q3 - 1) / ((Math.Pow(1 + q3, q2) - 1) * (1 + q3))
                     ElseIf .TextBox_equ3.Text = "?" Then  'solving for the interest rate
@@ -331,9 +331,9 @@ error_init:
                             Exit Sub
                         End If
                     ElseIf .TextBox_equ3.Text = "?" Then
-                        sum1 = q0 / (1 + q3 * q2)
+                        sum1 = Math.Asin(Math.Sin(q0) * q5 / q3)
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = (q0 / q1 - 1) / q2
+                        sum1 = q4 * Math.Sin(q0) / Math.Sin(q1)
                     End If
                 Case 2
                     ' This multiplies half of the two given lengths. Sides 3 and 4 give 6.

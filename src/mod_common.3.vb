@@ -964,7 +964,7 @@ Partial Module mod_common
                         .lab_ans_2.Text = "Log Mean Temperature Difference, Degrees C"
                         .lab_ans_3.Text = "Mass flow rate fluid 2, (kg/s)"
                         .lab_ans_4.Text = "Surface Area, (m^2)"
-                        anssol_true(2)
+                        anssol_true(4)
                         .lab_ans_prs_7.Text = Format(sum1, strunit_set)
                         .lab_ans_prs_8.Text = Format(sum2, strunit_set)
                         .lab_ans_prs_9.Text = Format(sum3, strunit_set)
@@ -1016,7 +1016,7 @@ Partial Module mod_common
                         .lab_ans_4.Text = "Fuel Mass Flowrate, , (kg/s)"
                         .lab_ans_5.Text = "Outlet Mass Flowrate, , (kg/s)"
                         .lab_ans_6.Text = "Outlet Gas Velocity, (m/s)"
-                        anssol_true(2)
+                        anssol_true(6)
                         .lab_ans_prs_7.Text = Format(sum1, strunit_set)
                         .lab_ans_prs_8.Text = Format(sum5, strunit_set)
                         .lab_ans_prs_9.Text = Format(sum2, strunit_set)

@@ -112,13 +112,14 @@ Partial Module mod_common
         End With
     End Sub
     ''' <summary>
-    ''' The path is built from the module field filename, joined straight onto "\image" with no
-    ''' separator added. Both picture boxes get their own Image from the same file, and
-    ''' Image.FromFile throws if the file is missing.
+    ''' The path is built from the module field filename (its leading "\" dropped) under the image
+    ''' folder, with the platform's separator. Both picture boxes get their own Image from the same
+    ''' file, and Image.FromFile throws if the file is missing.
     ''' </summary>
     Public Sub image_load(ByVal file_name)
-        MainForm.DefInstance.picbox_equations.Image = Image.FromFile(Application.StartupPath() & "\image" & filename)
-        MainForm.DefInstance.pic_truss.Image = Image.FromFile(Application.StartupPath() & "\image" & filename)
+        Dim image_path As String = Path.Combine(Application.StartupPath(), "image", filename.TrimStart("\"c))
+        MainForm.DefInstance.picbox_equations.Image = Image.FromFile(image_path)
+        MainForm.DefInstance.pic_truss.Image = Image.FromFile(image_path)
     End Sub
     ''' <summary>
     ''' Nodes are added to whatever treeView1 already holds, because this sub does not clear it. The

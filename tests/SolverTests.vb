@@ -1,0 +1,156 @@
+Imports System.Collections.Generic
+
+''' <summary>
+''' Situation solvers and Tools > Equations: pick a node, type the boxes, Calculate, and read the
+''' answer rows frmsolutions shows ("label|value" for each visible row).
+''' </summary>
+Public Class SolverTests
+    ''' <summary>The program loads Application.StartupPath\image: under the test host that is the host's folder.</summary>
+    Shared Sub New()
+        Dim dir = IO.Path.Combine(Application.StartupPath, "image")
+        IO.Directory.CreateDirectory(dir)
+        For Each file In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "image"))
+            IO.File.Copy(file, IO.Path.Combine(dir, IO.Path.GetFileName(file)), True)
+        Next
+    End Sub
+
+    Private Shared Function Answers(ByVal calculate As Button, ByRef messages As List(Of String)) As String()
+        Dim f = frmsolutions.DefInstance
+        Dim rows As String() = {}
+        Dim record As EventHandler = Sub()
+                                         If Not f.Visible Then Exit Sub
+                                         Dim labs = {f.lab_ans_1, f.lab_ans_2, f.lab_ans_3, f.lab_ans_4, f.lab_ans_5, f.lab_ans_6, f.lab_ans_7}
+                                         Dim vals = {f.lab_ans_prs_7, f.lab_ans_prs_8, f.lab_ans_prs_9, f.lab_ans_prs_10, f.lab_ans_prs_11, f.lab_ans_prs_12, f.lab_ans_prs_13}
+                                         rows = Enumerable.Range(0, 7).Where(Function(i) vals(i).Visible).Select(Function(i) labs(i).Text & "|" & vals(i).Text).ToArray()
+                                     End Sub
+        AddHandler f.VisibleChanged, record
+        Try
+            messages = TestHelp.Dialogs(Sub() calculate.PerformClick())
+        Finally
+            RemoveHandler f.VisibleChanged, record
+        End Try
+        Return rows
+    End Function
+
+    ''' <summary>Menu, tree pick, boxes TextBox_equ1.. in order, Calculate.</summary>
+    Private Shared Function Solve(ByVal menu As String, ByVal node As String, ByVal parent As String, ByVal ParamArray boxes() As String) As String()
+        Dim messages As List(Of String) = Nothing
+        TestHelp.ClickMenu(menu)
+        Dim picked = TestHelp.Dialogs(Sub() TestHelp.PickNode(node, parent))
+        Assert.Empty(picked)
+        For i = 0 To boxes.Length - 1
+            TestHelp.Main().panel_equations.Controls("TextBox_equ" & (i + 1)).Text = boxes(i)
+        Next
+        Return Answers(TestHelp.Main().P_cal, messages)
+    End Function
+
+    Private Shared Function Equation(ByVal node As String, ByVal ParamArray boxes() As String) As String()
+        Return Solve("Equations", node, Nothing, boxes)
+    End Function
+
+    <Fact>
+    Public Sub Situation_work_at_constant_pressure_shows_its_picture_and_work()
+        Assert.Equal({"Work, (kJ)|200.0000"}, Solve("Situation solvers", "Changing Volume, at constant pressure, W", "Work", "200", "0.5", "1.5"))
+        Assert.NotNull(TestHelp.Main().picbox_equations.Image)
+    End Sub
+
+    <Fact>
+    Public Sub Equations_of_each_group_give_the_worked_examples()
+        Assert.Equal({"Variable 1 =|200.0000"}, Equation("Schedule Number, Sno", "?", "50", "250"))
+        Assert.Equal("Schedule Number, Sno", TestHelp.Main().lab_equname.Text)
+        Assert.Equal({"Variable 1 =|15.0000"}, Equation("Vn+1 = Ln + D, Material Balance", "?", "10", "5"))
+        Assert.Equal({"Reff=|2.0000"}, Equation("1 - Effective resistance, Parallel Circuit, Reff = R1R2 / (R1 +R2)", "?", "6", "3"))
+        Assert.Equal({"P =|99768.0000"}, Equation("1 - PV = nRT, ideal gas equation", "?", "300", "0.025", "8.314", "1"))
+        Assert.Equal({"Variable 1 =|14.0000"}, Equation("1 - Linear Motion, v = u + at", "?", "2", "3", "4"))
+        Assert.Equal({"Fao =|6.0000"}, Equation("1 - Molar Flowrate of a into reactor, Fao = (Vo)(Cao)", "?", "2", "3"))
+    End Sub
+
+    <Fact>
+    Public Sub Vessel_outlet_velocity_and_volume_are_solved_from_the_boxes()
+        Assert.Equal({"Variable 1 =|6.0763"}, Equation("Base opening, Outlet Velocity, u", "?", "0.97", "9.81", "2"))
+        Assert.Equal({"Variable 2 =|.9700"}, Equation("Base opening, Outlet Velocity, u", "6.0763", "?", "9.81", "2"))
+        Assert.Equal({"Variable 1 =|.0388"}, Equation("Base Opening, Outlet Volume, v", "?", "0.62", "0.01", "9.81", "2"))
+    End Sub
+
+    <Fact>
+    Public Sub Maths_groups_give_the_worked_examples()
+        Assert.Equal({"Variable 5 =|.7500"}, Equation("Maths Fractions, a/b + c/d = X", "1", "2", "1", "4", "?"))
+        Assert.Equal({"Variable 1 =|14.0000"}, Equation("AS : Nth term:Tn = a + (n-1)d", "?", "2", "5", "3"))
+        Assert.Equal({"Variable 1 =|1102.5000"}, Equation("Compound Interest : F = P(1 + i)^n", "?", "1000", "2", "0.05"))
+        Assert.Equal({"Variable 1 =|5.0000"}, Equation("Straight Lines Distance between 2 points", "?", "4", "1", "5", "1"))
+        Assert.Equal({"Area =|12.5664", "Circumference =|12.5664"}, Equation("Circle", "2").Take(2))
+    End Sub
+
+    <Fact>
+    Public Sub Beam_loading_is_solved_by_the_force_diagram_calculate()
+        Dim messages As List(Of String) = Nothing
+        TestHelp.ClickMenu("Equations")
+        TestHelp.PickNode("Beam : loading, Fixed")
+        Dim f = TestHelp.Main()
+        Assert.True(f.truss_pa1.Visible)
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "10" : f.txt_x1.Text = "4"
+        Assert.Equal({"ra =|-20.0000", "mo =|-13.3333"}, Answers(f.tcal, messages))
+    End Sub
+
+    <Fact>
+    Public Sub Chemical_equations_show_their_calculation_panel()
+        TestHelp.ClickMenu("Equations")
+        TestHelp.PickNode("Dilutions", "Chemical Equations")
+        Assert.True(TestHelp.Main().pan_heat.Visible)
+        Assert.True(TestHelp.Main().Frame3.Visible)
+        Assert.False(TestHelp.Main().Frame1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Mended_heat_electrical_and_batch_solvers()
+        Assert.Equal({"P1 =|50.0000"}, Equation("23 - P1V1 = P2V2, isothermal process", "?", "2", "100", "1"))
+        Assert.Equal({"P=|12.0000"}, Equation("45 - Single Phase AC, Active power, P = I^2R", "?", "2", "3"))
+        Assert.Equal({"Ca =|.6667"}, Equation("6 - Ca = Cao(1 - Xa)/(1 + (Ea)(Xa))", "?", "2", "0.5", "1"))
+        Assert.Equal({"V =|2.0000"}, Equation("14 - V = (Fao(Xa2 - Xa1))/(-ra)", "?", "2", "5", "2", "3"))
+        Assert.Equal({"Variable 1 =|6.5000"}, Equation("1 - Linear Motion, v = u + at", "?", "2.5", "0.4", "10"))
+        Assert.Equal({"I =|5.0000"}, Equation("49 - Three Phase AC, Star Current, I = (Iph)", "?", "5"))
+        Assert.NotEqual("I =", TestHelp.Main().Text)
+    End Sub
+
+    <Fact>
+    Public Sub Mended_labels_of_heat_and_electrical_equations()
+        Dim f = TestHelp.Main()
+        TestHelp.ClickMenu("Equations")
+        TestHelp.PickNode("28 - kn = y/l, Knudsen number")
+        Assert.Equal("kn =", f.Lab_equs1.Text)
+        TestHelp.PickNode("8 - Q = mC(T2 - T1), sensible heat equation")
+        Assert.True(f.TextBox_equ5.Visible)
+        TestHelp.PickNode("19 - Electrical Work, W = (v^2)t/R")
+        Assert.Equal("V=", f.Lab_equs2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Mended_maths_solvers()
+        Assert.Equal({"Variable 2 =|2.0000"}, Equation("Maths Fractions, a/b + c/d = X", "1", "?", "1", "4", "0.75"))
+        Assert.Equal({"Variable 3 =|1.0000"}, Equation("Maths Fractions, a/b - c/d = X", "3", "4", "?", "4", "0.5"))
+        Assert.Equal({"Variable 4 =|4.0000"}, Equation("Maths Fractions, a/b / c/d = X", "1", "2", "1", "?", "2"))
+        Assert.Equal({"Variable 1 =|2.0000"}, Equation("Equilateral height", "?", "1.7320508"))
+        Assert.Equal({"Variable 3 =|5.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "?", "2"))
+        Assert.Equal({"Variable 4 =|2.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "5", "?"))
+        Assert.Equal({"Variable 1 =|887.2500"}, Equation("Annuity interest : F = P(1 + i) - r(1 + i).((1 + i)^n - 1)/i)", "?", "1000", "2", "0.05", "100"))
+        Assert.Equal({"Variable 4 =|1.0000"}, Equation("Sine Rule a/sinA = b/sinB = c/sinC", "0.5235988", "1.5707963", "1", "?", "2"))
+        Assert.Equal({"Variable 1 =|4.2426"}, Equation("Hyperbola Basic equation", "?", "4", "3", "4"))
+        Assert.Equal({"Variable 4 =|-1 or 1"}, Equation("3 - Linear Motion, s = ut + 0.5at^2", "1", "0", "2", "?"))
+    End Sub
+
+    <Fact>
+    Public Sub Mended_situation_answers_show_every_row()
+        Assert.Equal(4, Solve("Situation solvers", "Heat Exchanger, Cross Flow", "Heat", "20", "60", "150", "100", "500", "30", "4.2", "2", "0.9").Length)
+        Assert.Equal(6, Solve("Situation solvers", "Mass Flow through a Ducted Pipe", "Mass Flow", "0.5", "0.4", "10", "1.2", "0.1", "0.8", "1").Length)
+    End Sub
+
+    <Fact>
+    Public Sub Empty_box_is_refused_with_a_message()
+        Dim messages As List(Of String) = Nothing
+        TestHelp.ClickMenu("Equations")
+        TestHelp.PickNode("1 - PV = nRT, ideal gas equation")
+        TestHelp.Main().TextBox_equ2.Text = ""
+        Assert.Empty(Answers(TestHelp.Main().P_cal, messages))
+        Assert.Contains(messages, Function(m) m.Contains("Incorrect data found"))
+    End Sub
+End Class
