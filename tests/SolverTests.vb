@@ -5,15 +5,6 @@ Imports System.Collections.Generic
 ''' answer rows frmsolutions shows ("label|value" for each visible row).
 ''' </summary>
 Public Class SolverTests
-    ''' <summary>The program loads Application.StartupPath\image: under the test host that is the host's folder.</summary>
-    Shared Sub New()
-        Dim dir = IO.Path.Combine(Application.StartupPath, "image")
-        IO.Directory.CreateDirectory(dir)
-        For Each file In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "image"))
-            IO.File.Copy(file, IO.Path.Combine(dir, IO.Path.GetFileName(file)), True)
-        Next
-    End Sub
-
     Private Shared Function Answers(ByVal calculate As Button, ByRef messages As List(Of String)) As String()
         Dim f = frmsolutions.DefInstance
         Dim rows As String() = {}
