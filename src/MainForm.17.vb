@@ -308,9 +308,7 @@ Partial Public Class MainForm
             Case "LIQUID DIFFUSIVITIES CALCULATIONS"
                 Call chem_prop_calculations("DIFF_LIQUID")
             Case "CHEMICAL ORGANIC PROPERTIES"
-                ' "gas_LIQUID" is passed as written and differs from the "GAS_LIQUID" below only
-                ' in case.
-                Call chem_prop_calculations("gas_LIQUID")
+                Call chem_prop_calculations("GAS_LIQUID")
             Case "GAS DIFFUSIVITIES CALCULATIONS"
                 Call chem_prop_calculations("GAS_LIQUID")
             Case "PRED. LIQUID HEAT CAP. CALCULATIONS"

@@ -61,7 +61,7 @@ Friend Class mis
 
         If (Val(_m_m_1.Text) > 0) Then
             chem_mol = ((Val(_m_m_1.Text)) * 0.03) + chem_mol
-            chem_gm = (0)
+            chem_gm = (0) + chem_gm
             chem_answer = (0)
         End If
 

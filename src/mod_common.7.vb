@@ -205,19 +205,22 @@ Partial Module mod_common
                     ans = ans + (Val(.tbox_18.Text) * 23.2)
                 End If
                 If Val(.tbox_19.Text) > 0.0 Then
-                    ans = ans + (Val(.tbox_19.Text) * 46.6)
+                    ans = ans + (Val(.tbox_19.Text) * 23.2)
                 End If
                 If Val(.tbox_20.Text) > 0.0 Then
-                    ans = ans + (Val(.tbox_20.Text) * 16.7)
+                    ans = ans + (Val(.tbox_20.Text) * 46.6)
                 End If
                 If Val(.tbox_21.Text) > 0.0 Then
-                    ans = ans + (Val(.tbox_21.Text) * 11.6)
+                    ans = ans + (Val(.tbox_21.Text) * 16.7)
                 End If
                 If Val(.tbox_22.Text) > 0.0 Then
-                    ans = ans + (Val(.tbox_22.Text) * 8.5)
+                    ans = ans + (Val(.tbox_22.Text) * 11.6)
                 End If
                 If Val(.tbox_23.Text) > 0.0 Then
-                    ans = ans + (Val(.tbox_23.Text) * 6.1)
+                    ans = ans + (Val(.tbox_23.Text) * 8.5)
+                End If
+                If Val(.tbox_24.Text) > 0.0 Then
+                    ans = ans + (Val(.tbox_24.Text) * 6.1)
                 End If
                 End With
                 With frmsolutions.DefInstance

@@ -122,10 +122,10 @@ Partial Module mod_common
                     .lab_chem_name_2.Visible = 1
                     .lab_chem_name_3.Visible = 1
                     .lab_chem_name_4.Visible = 1
-                    .lab_chem_name_1.Text = "Viscosity of component ="
+                    .lab_chem_name_1.Text = "Association Factor ="
                     .lab_chem_name_2.Text = "Molecular Weight ="
                     .lab_chem_name_3.Text = "Temperature, K ="
-                    .lab_chem_name_4.Text = "Association Factor ="
+                    .lab_chem_name_4.Text = "Viscosity of component ="
                     .btn_chem_1.Visible = 1
                     .btn_chem_2.Visible = 1
                     .btn_chem_1.Text = "Atomic/molecular"

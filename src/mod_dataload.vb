@@ -801,7 +801,7 @@ herror:
                         If UCase(hfound) = UCase(dataname) Then
                             ' Fields are read one at a time until one equals the chosen name. The
                             ' field right after it lands in hfound and is shown in cname, and the
-                            ' next 23 go into string1 to string23.
+                            ' next 22 go into string1 to string22.
                             Input(1, hfound)
                             Input(1, string1)
                             Input(1, string2)
@@ -825,7 +825,6 @@ herror:
                             Input(1, string20)
                             Input(1, string21)
                             Input(1, string22)
-                            Input(1, string23)
                             .cname.Text = hfound
                             .Label37.Text = string1
                             If string2 = "?" Then
