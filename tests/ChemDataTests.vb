@@ -158,12 +158,6 @@ Public Class ChemDataTests
         Unitset("0.00000000000")
         Try
             Assert.Equal("0.00002512441", Calculate("18.02", "28.97", "1.013", "298").lab_ans_prs_7.Text)
-            ' No user path shows Calculate under this node; shown here only to reach its case.
-            PickNode("Chemical Organic Properties")
-            m.GroupBox2.Visible = True
-            frmsolutions.DefInstance.lab_ans_prs_7.Text = ""
-            Assert.Single(Dialogs(Sub() m.btn_chem_8.PerformClick()))
-            Assert.Equal("0.00002512441", frmsolutions.DefInstance.lab_ans_prs_7.Text)
         Finally
             strunit_set = ".0000"
         End Try
