@@ -474,10 +474,10 @@ Partial Public Class MainForm
 		Me.Frame8.Controls.Add(Me.Label67)
 		Me.Frame8.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Frame8.ForeColor = System.Drawing.Color.Red
-		Me.Frame8.Location = New System.Drawing.Point(2, 9)
+		Me.Frame8.Location = New System.Drawing.Point(0, 0)
 		Me.Frame8.Name = "Frame8"
 		Me.Frame8.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Frame8.Size = New System.Drawing.Size(67, 30)
+		Me.Frame8.Size = New System.Drawing.Size(742, 570)
 		Me.Frame8.TabIndex = 143
 		Me.Frame8.TabStop = False
 		Me.Frame8.Text = "Smoker Calculations :"

@@ -105,10 +105,10 @@ Partial Public Class MainForm
         Me.Frame3.Controls.Add(Me.txtdil1)
         Me.Frame3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Frame3.ForeColor = System.Drawing.Color.Red
-        Me.Frame3.Location = New System.Drawing.Point(4, 231)
+        Me.Frame3.Location = New System.Drawing.Point(0, 0)
         Me.Frame3.Name = "Frame3"
         Me.Frame3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Frame3.Size = New System.Drawing.Size(57, 30)
+        Me.Frame3.Size = New System.Drawing.Size(736, 600)
         Me.Frame3.TabIndex = 118
         Me.Frame3.TabStop = False
         Me.Frame3.Text = "Stream Calculations"
@@ -558,10 +558,10 @@ Partial Public Class MainForm
         Me.Frame2.Controls.Add(Me.Label46)
         Me.Frame2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Frame2.ForeColor = System.Drawing.Color.Red
-        Me.Frame2.Location = New System.Drawing.Point(5, 158)
+        Me.Frame2.Location = New System.Drawing.Point(0, 0)
         Me.Frame2.Name = "Frame2"
         Me.Frame2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Frame2.Size = New System.Drawing.Size(73, 31)
+        Me.Frame2.Size = New System.Drawing.Size(744, 616)
         Me.Frame2.TabIndex = 105
         Me.Frame2.TabStop = False
         Me.Frame2.Text = "Mole Calculations"

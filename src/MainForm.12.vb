@@ -393,10 +393,10 @@ Partial Public Class MainForm
 		Me.Frame1.Controls.Add(Me.n_num_lab)
 		Me.Frame1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Frame1.ForeColor = System.Drawing.Color.Red
-		Me.Frame1.Location = New System.Drawing.Point(4, 202)
+		Me.Frame1.Location = New System.Drawing.Point(0, 0)
 		Me.Frame1.Name = "Frame1"
 		Me.Frame1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Frame1.Size = New System.Drawing.Size(56, 23)
+		Me.Frame1.Size = New System.Drawing.Size(743, 596)
 		Me.Frame1.TabIndex = 72
 		Me.Frame1.TabStop = False
 		Me.Frame1.Text = "Heat Balance"
@@ -425,7 +425,7 @@ Partial Public Class MainForm
 		Me.AxMSFlexGrid_heat.OcxState = CType(resources.GetObject("AxMSFlexGrid_heat.OcxState"), System.Windows.Forms.AxHost.State)
 		Me.AxMSFlexGrid_heat.Size = New System.Drawing.Size(739, 129)
 		Me.AxMSFlexGrid_heat.TabIndex = 121
-		Me.AxMSFlexGrid_heat.Visible = False
+		Me.AxMSFlexGrid_heat.Visible = True
 		Me.fstreams.AcceptsReturn = True
 		Me.fstreams.AutoSize = False
 		Me.fstreams.BackColor = System.Drawing.SystemColors.Window

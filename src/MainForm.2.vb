@@ -151,7 +151,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub treeView1_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles treeView1.AfterSelect
-        If mnuselect_previous Is Nothing Then Exit Sub
+        If mnuselect_previous Is Nothing OrElse e.Node Is Nothing Then Exit Sub
         Select Case mnuselect_previous.ToUpper()
             Case "&UNITS"
                 setup_units_options(e.Node.Text)
@@ -213,6 +213,8 @@ Partial Public Class MainForm
         Next
         pan_heat.Visible = True
         pan_heat.BringToFront()
+        If frame Is Frame1 Then Command1_Click(Command1, EventArgs.Empty)
+        If frame Is Frame3 AndAlso AxMSFlexGriddil.Rows < 15 Then AxMSFlexGriddil.Rows = 15 : AxMSFlexGriddil.Cols = 3 : setup_grid()
     End Sub
 
 #End Region

@@ -199,10 +199,10 @@ Partial Public Class MainForm
         Me.Frame9.Controls.Add(Me.txtreact1)
         Me.Frame9.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Frame9.ForeColor = System.Drawing.Color.Red
-        Me.Frame9.Location = New System.Drawing.Point(3, 269)
+        Me.Frame9.Location = New System.Drawing.Point(0, 0)
         Me.Frame9.Name = "Frame9"
         Me.Frame9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Frame9.Size = New System.Drawing.Size(89, 27)
+        Me.Frame9.Size = New System.Drawing.Size(739, 569)
         Me.Frame9.TabIndex = 156
         Me.Frame9.TabStop = False
         Me.Frame9.Text = "Chemical Reaction Balances"

@@ -88,6 +88,7 @@ Partial Module mod_common
         Dim s1, s2, s3 As String
 
         With MainForm.DefInstance
+            .treeView1.SelectedNode = Nothing
             .treeView1.Nodes.Clear()
             .grpbox_chemical.Visible = False
             .panel_units.Visible = False
