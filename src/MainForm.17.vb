@@ -511,9 +511,10 @@ Partial Public Class MainForm
             Call MsgBox("Number of components for a stream must be greater then 0. Enter a value, greater then 0, for the number of components for theis stream, both proceeding. ")
             Exit Sub
         Else
-            ' comp_count is recalculated from the ncomp box on every click rather than
-            ' decremented.
-            comp_count = Val(Me.ncomp.Text) - 1
+            ' comp_count is loaded from the ncomp box on a stream's first component and
+            ' decremented on each click.
+            If comp_count <= 0 Then comp_count = Val(Me.ncomp.Text)
+            comp_count = comp_count - 1
             Me.n_num_lab.Text = comp_count
             ghcols = ghcols + 1 'to count the number of columns used in this heat module
             prow = prow + 1

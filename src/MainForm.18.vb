@@ -58,6 +58,7 @@ Partial Public Class MainForm
         pptotal = 0
         coltotal = 1
         t_rows = 1
+        comp_count = 0
         wid_col = 0
         en_okay.Enabled = True
 ' Normal completion falls into pr with Err.Number 0. That matches no Case, so the Sub just ends.
@@ -223,12 +224,12 @@ pr:
         For i = 1 To 8
             molgrid.set_ColWidth(i, molgrid.get_ColWidth(i) + 500)
         Next
-        ' With one component, mol_okay stays enabled and next_comp keeps its caption.
+        ' With one component, mol_okay stays enabled and Command4 keeps its caption.
         If compn.Text > 1 Then
-            next_comp.Text = "Next Component"
+            Command4.Text = "Next Component"
             mol_okay.Enabled = False
         End If
-        next_comp.Enabled = True
+        Command4.Enabled = True
 
     End Sub
 
@@ -276,14 +277,14 @@ pr:
                 .Text = _data_1_3.Text
             End If
         End With
-        ' next_comp is disabled after the last component, so no further rows are written.
+        ' Command4 is disabled after the last component, so no further rows are written.
         If k = Val(compn.Text) Then
             With molgrid
-                next_comp.Text = "Calculate"
+                Command4.Text = "Calculate"
                 .Col = 0
                 .Row = Val(compn.Text) + 2
                 .Text = "Totals"
-                next_comp.Enabled = False
+                Command4.Enabled = False
             End With
         End If
         Select Case k

@@ -55,7 +55,7 @@ Partial Public Class MainForm
 e0: 
 		error_pro()
 	End Sub
-	Private Sub calch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub calch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calch.Click
 		' This routine solves the limiting reactants problem in chemical equation.
 		'-------------------------------------------------------------------------
 		Dim prod_chk As Double
@@ -121,7 +121,7 @@ e0:
 				_Label9_3.Text = CStr(CDbl(Format(Microsoft.VisualBasic.Val(cmol.Text) / (1 * Microsoft.VisualBasic.Val(bmol.Text)), strunit_set)) * Microsoft.VisualBasic.Val(_Label8_6.Text))
 				remain = CDbl(Format(Microsoft.VisualBasic.Val(_Label7_1.Text) - Microsoft.VisualBasic.Val(r1), strunit_set))
 				_Label7_3.Text = Format(Microsoft.VisualBasic.Val(remain), strunit_set)
-				_Label8_3.Text = Format(Microsoft.VisualBasic.Val(_Label8_6.Text) - Microsoft.VisualBasic.Val(r2), strunit_set)
+				_Label8_3.Text = CStr(0)
 				
 			ElseIf Microsoft.VisualBasic.Val(diff_ch1) >= 0 And Microsoft.VisualBasic.Val(diff_ch2) < 0 Then 
 				' A limits here. Product follows moles of A, the A left over is 0, and the B left
@@ -149,8 +149,8 @@ e0:
 			End If
 		ElseIf ch1m.Text = "?" Or ch2m.Text = "?" And ch3m.Text <> "?" Then 
 			_Label9_3.Text = Format(Microsoft.VisualBasic.Val(ch3m.Text) / (1 * Microsoft.VisualBasic.Val(ch3mw.Text)) * (Microsoft.VisualBasic.Val(ccon.Text) / 100), strunit_set)
-			_Label8_5.Text = Format(Microsoft.VisualBasic.Val(_Label9_3.Text) * (Microsoft.VisualBasic.Val(bmol.Text) * 1 * Microsoft.VisualBasic.Val(cmol.Text)) / (Microsoft.VisualBasic.Val(bcon.Text) / 100), strunit_set)
-			_Label7_2.Text = Format(Microsoft.VisualBasic.Val(_Label9_3.Text) * (Microsoft.VisualBasic.Val(amol.Text) * 1 * Microsoft.VisualBasic.Val(cmol.Text)) / (Microsoft.VisualBasic.Val(acon.Text) / 100), strunit_set)
+			_Label8_5.Text = Format(Microsoft.VisualBasic.Val(_Label9_3.Text) * (Microsoft.VisualBasic.Val(bmol.Text) / (1 * Microsoft.VisualBasic.Val(cmol.Text))) / (Microsoft.VisualBasic.Val(bcon.Text) / 100), strunit_set)
+			_Label7_2.Text = Format(Microsoft.VisualBasic.Val(_Label9_3.Text) * (Microsoft.VisualBasic.Val(amol.Text) / (1 * Microsoft.VisualBasic.Val(cmol.Text))) / (Microsoft.VisualBasic.Val(acon.Text) / 100), strunit_set)
 		End If
 		
 		If lm_swap Then
@@ -280,10 +280,10 @@ e0:
 		Next ctr
 		' With a single component there is no next one, so mol_okay is left as it was.
 		If CDbl(compn.Text) > 1 Then
-			next_comp.Text = "Next Component"
+			Command4.Text = "Next Component"
 			mol_okay.Enabled = False
 		End If
-		next_comp.Enabled = True
+		Command4.Enabled = True
 	End Sub
 	''' <summary>
 	''' The layout matches weights_CheckedChanged, but column 1 holds volume, column 3 mass and
@@ -353,10 +353,10 @@ e0:
 			molgrid.set_ColWidth(ctr, molgrid.get_ColWidth(ctr) + 500)
 		Next ctr
 		If CDbl(compn.Text) > 1 Then
-			next_comp.Text = "Next Component"
+			Command4.Text = "Next Component"
 			mol_okay.Enabled = False
 		End If
-		next_comp.Enabled = True
+		Command4.Enabled = True
 	End Sub
 	Private Sub volume_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volume.CheckedChanged
 		Dim ctr As Byte
@@ -429,10 +429,10 @@ e0:
 			molgrid.set_ColWidth(ctr, molgrid.get_ColWidth(ctr) + 500)
 		Next ctr
 		If CDbl(compn.Text) > 1 Then
-			next_comp.Text = "Next Component"
+			Command4.Text = "Next Component"
 			mol_okay.Enabled = False
 		End If
-		next_comp.Enabled = True
+		Command4.Enabled = True
 	End Sub
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 		' This is the same hand-off as mol_save, but it goes through d_rows_mol/d_cols_mol with

@@ -1017,8 +1017,8 @@ err_case_03:
 		End If
 	End Sub
 	''' <summary>
-	''' Stream 1 mass comes from t_mass_str1. Every percentage and all of stream 3 come from the
-	''' text boxes.
+	''' Stream 1 mass comes from t_mass_str1 and stream 2 mass from t_mass_str2. Every percentage
+	''' and all of stream 3 come from the text boxes.
 	''' </summary>
 	Public Sub case_04()
 		On Error GoTo err_case_04
@@ -1037,11 +1037,11 @@ err_case_03:
 			
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 7
-			.AxMSFlexGriddil.Text = (t_mass_str1 * Val(._stream_info_3.Text)) / 100
+			.AxMSFlexGriddil.Text = (t_mass_str2 * Val(._stream_info_3.Text)) / 100
 			sub_1_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 8
-			.AxMSFlexGriddil.Text = t_mass_str1 * ((100 - Val(._stream_info_3.Text)) / 100)
+			.AxMSFlexGriddil.Text = t_mass_str2 * ((100 - Val(._stream_info_3.Text)) / 100)
 			sub_2_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 9
@@ -1359,8 +1359,8 @@ err_case_14:
 		End If
 	End Sub
 	''' <summary>
-	''' Stream 1 comes wholly from the text boxes. Stream 3 mass comes from t_mass_str3, and every
-	''' percentage comes from the text boxes.
+	''' Stream 1 comes wholly from the text boxes. Stream 2 mass comes from t_mass_str2, stream 3
+	''' mass from t_mass_str3, and every percentage comes from the text boxes.
 	''' </summary>
 	Public Sub case_15()
 		On Error GoTo err_case_15
@@ -1379,11 +1379,11 @@ err_case_14:
 			
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 7
-			.AxMSFlexGriddil.Text = (t_mass_str3 * Val(._stream_info_3.Text)) / 100
+			.AxMSFlexGriddil.Text = (t_mass_str2 * Val(._stream_info_3.Text)) / 100
 			sub_1_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 8
-			.AxMSFlexGriddil.Text = t_mass_str3 * ((100 - Val(._stream_info_3.Text)) / 100)
+			.AxMSFlexGriddil.Text = t_mass_str2 * ((100 - Val(._stream_info_3.Text)) / 100)
 			sub_2_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 9

@@ -460,10 +460,8 @@ error_handler:
         End With
 	End Sub
 	Public Sub hsolution()
-		' These totals are Integer. Each sum is rounded to a whole number, with halves going to
-		' the even value, and a total past 2,147,483,647 raises an overflow.
-		Dim TOTALf As Integer
-		Dim totapro As Integer
+		Dim TOTALf As Double
+		Dim totapro As Double
 		Dim j As Integer
 		Dim Succeed As Boolean
 		

@@ -570,8 +570,6 @@ err_handle:
             kcomp = 1
             ' Inputs go back to 1 so the later CDbl calls and divisions by _data_1_0 have a
             ' non-zero number to read.
-            .compn.Text = 1
-
             .comp_name.Text = ""
 
             ._data_1_0.Text = 1
