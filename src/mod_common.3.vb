@@ -293,9 +293,10 @@ Partial Module mod_common
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
                     ' h is entered in mm, so dividing by 1000 turns d * g * h into Pa with h in
                     ' metres. Example: d = 1000, g = 9.81, h = 100 gives -981 Pa. The sign is
-                    ' always the negative of d * g * h.
+                    ' always the negative of d * g * h. The second row adds the barometric
+                    ' pressure, mm of mercury (13600 kg/m^3) turned into Pa.
                     sum1 = (-(q2 * q3 * q0)) / 1000
-                    sum2 = sum1 + ((q1 / 1000) * q3 * 13.6)
+                    sum2 = sum1 + ((q1 / 1000) * q3 * 13600)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Gauge Pressure, Pa "
@@ -512,11 +513,11 @@ Partial Module mod_common
                         anssol_true(7)
                         .lab_ans_prs_7.Text = Format(sum1, strunit_set)
                         .lab_ans_prs_8.Text = Format(sum2, strunit_set)
-                        .lab_ans_prs_9.Text = Format(sum3, strunit_set)
-                        .lab_ans_prs_10.Text = Format(sum4, strunit_set)
-                        .lab_ans_prs_11.Text = Format(sum1, strunit_set)
-                        .lab_ans_prs_12.Text = Format(sum3, strunit_set)
-                        .lab_ans_prs_13.Text = Format(sum4, strunit_set)
+                        .lab_ans_prs_9.Text = Format(sum1 + sum2, strunit_set)
+                        .lab_ans_prs_10.Text = Format(sum3, strunit_set)
+                        .lab_ans_prs_11.Text = Format(sum4, strunit_set)
+                        .lab_ans_prs_12.Text = Format(sum5, strunit_set)
+                        .lab_ans_prs_13.Text = Format(sum1 + sum2 + sum3 + sum4 + sum5, strunit_set)
                         .lab_solution.Text = selheat
                         .ShowDialog()
                     End With
@@ -904,10 +905,11 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    ' Same expressions and pairing as the parallel flow case.
-                    sum1 = (Math.Abs(q2 - q0) + Math.Abs(q3 - q1)) / 2
-                    sum2 = (Math.Abs(q2 - q0) - Math.Abs(q3 - q1)) / _
-                    (Math.Log(Math.Abs(q2 - q0) / Math.Abs(q3 - q1)))
+                    ' Counter flow pairs fluid 1's inlet with fluid 2's outlet (q0 - q3) and
+                    ' fluid 1's outlet with fluid 2's inlet (q1 - q2).
+                    sum1 = (Math.Abs(q0 - q3) + Math.Abs(q1 - q2)) / 2
+                    sum2 = (Math.Abs(q0 - q3) - Math.Abs(q1 - q2)) / _
+                    (Math.Log(Math.Abs(q0 - q3) / Math.Abs(q1 - q2)))
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Arithmetric Mean Temperature Difference, Degrees C"
@@ -1097,10 +1099,11 @@ Partial Module mod_common
                     ' Example: with A = 1, T1 = 20 and T2 = 320 it is 3.33 * 300 = 1000.
                     sum5 = sum4 * q8 * (q7 - q6)
                     ' Interface temperatures step inwards from each face: from T2 across layer a,
-                    ' and from T1 across layer c. With A = 1 in the example, 320 - 1000 * 0.1 =
-                    ' 220 and 20 + 1000 * 0.1 = 120, and layer b's drop of 100 closes the gap.
-                    sum6 = q7 - sum5 * sum1 * q8
-                    sum7 = q6 + sum5 * sum3 * q8
+                    ' and from T1 across layer c, with the heat rate per unit area. In the
+                    ' example, 320 - 1000 * 0.1 = 220 and 20 + 1000 * 0.1 = 120, and layer b's
+                    ' drop of 100 closes the gap.
+                    sum6 = q7 - sum5 * sum1 / q8
+                    sum7 = q6 + sum5 * sum3 / q8
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Material a, 1/Ua"
@@ -1128,12 +1131,12 @@ Partial Module mod_common
 
                 If TypeOf sender_type Is TreeView Then
                     filename = "\tpipe.wmf"
-                    heat_options_true(6)
+                    heat_options_true(5)
                     mainform.DefInstance.Lab_equs1.Text = "Pipe inside Radius,r (mm)"
                     mainform.DefInstance.Lab_equs2.Text = "Pipe Wall Thickness,t (mm)"
                     mainform.DefInstance.Lab_equs3.Text = "Surface temperature of inner wall,(Degrees C)"
-                    mainform.DefInstance.Lab_equs5.Text = "Surface temperature of outer wall,(Degrees C)"
-                    mainform.DefInstance.Lab_equs6.Text = "Thermal Conductivity, k, (W/mK)"
+                    mainform.DefInstance.Lab_equs4.Text = "Surface temperature of outer wall,(Degrees C)"
+                    mainform.DefInstance.Lab_equs5.Text = "Thermal Conductivity, k, (W/mK)"
 
                     strinst = "Situation : Calculations of the heat flow through a pipe. " & _
                     "Problem solved :  heat flow per metre of pipe (w/m).(Enter the required" & _
@@ -1203,7 +1206,7 @@ Partial Module mod_common
 
                 If TypeOf sender_type Is TreeView Then
                     filename = "\cfins.wmf"
-                    heat_options_true(7)
+                    heat_options_true(8)
                     mainform.DefInstance.Lab_equs1.Text = "Fin Outside Diameter,(m)"
                     mainform.DefInstance.Lab_equs2.Text = "Fin Inside Diameter,(m)"
                     mainform.DefInstance.Lab_equs3.Text = "Fin Average Temperature, (Degrees C)"
@@ -1211,6 +1214,7 @@ Partial Module mod_common
                     mainform.DefInstance.Lab_equs5.Text = "Moving, h, (W/m^2 K)"
                     mainform.DefInstance.Lab_equs6.Text = "Moving Speed,(Km/Hr)"
                     mainform.DefInstance.Lab_equs7.Text = "External Temperature, (Degrees C)"
+                    mainform.DefInstance.Lab_equs8.Text = "Number of Fins"
 
                     strinst = "Situation : Calculations of the heat flow through Fins. " & _
                     "Problem solved :  Surface Area for Heat Transfer, Stationary," & _
@@ -1256,9 +1260,9 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    sum1 = q0 / q1
+                    sum1 = q1 / q0
                     sum2 = q2 / sum1
-                    sum3 = 0.5 * sum2 * sum1 ^ 2
+                    sum3 = 0.5 * sum1 * sum2 ^ 2
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration of trailer, m/s^2"
@@ -1287,7 +1291,7 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    sum1 = -q1 / (2 * q2)
+                    sum1 = -(q1 ^ 2) / (2 * q2)
                     sum2 = q0 * sum1
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Decceleration of object, m/s^2"
@@ -1318,7 +1322,7 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
-                    sum1 = (-q2 - (q1 / q3))
+                    sum1 = (q2 - q1) / q3
                     sum2 = sum1 * q0
 
                     With frmsolutions.DefInstance
@@ -1378,10 +1382,10 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    ' a = m1 * g / (m1 + m2), and the tension is m1 times that. Example: m1 = 2,
-                    ' m2 = 3, g = 9.81 gives 3.924 and 7.848. Two zero masses give NaN.
+                    ' a = m1 * g / (m1 + m2), and the tension is m2 times that. Example: m1 = 2,
+                    ' m2 = 3, g = 9.81 gives 3.924 and 11.772. Two zero masses give NaN.
                     sum1 = (q0 * q2) / (q0 + q1)
-                    sum2 = (q0 * sum1)
+                    sum2 = (q1 * sum1)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration of blocks,(m/s^2)"
@@ -1414,8 +1418,8 @@ Partial Module mod_common
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
                     sum3 = q0 * q3
-                    sum2 = sum3 / ((Math.Cos(q2) / Math.Cos(q1)) * (Math.Sin(q1) + Math.Sin(q2)))
-                    sum1 = (Math.Cos(q2) / Math.Cos(q1)) * sum2
+                    sum2 = sum3 / ((Math.Cos(q2 * pi / 180) / Math.Cos(q1 * pi / 180)) * Math.Sin(q1 * pi / 180) + Math.Sin(q2 * pi / 180))
+                    sum1 = (Math.Cos(q2 * pi / 180) / Math.Cos(q1 * pi / 180)) * sum2
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Tension 1 in rope,(N)"
@@ -1448,8 +1452,8 @@ Partial Module mod_common
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
-                    sum1 = q4 * Math.Sin(q2)
-                    sum2 = Math.Sqrt(2 * q3 / sum1)
+                    sum1 = q3 * Math.Sin(q1 * pi / 180)
+                    sum2 = Math.Sqrt(2 * q2 / sum1)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration of object,(m/s^2)"
@@ -1480,7 +1484,7 @@ Partial Module mod_common
 
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
-                    sum1 = q0 * q2 * Math.Sin(q1)
+                    sum1 = q0 * q2 * Math.Sin(q1 * pi / 180)
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Tension in rope,(N)"
                         anssol_true(1)
@@ -1538,8 +1542,8 @@ Partial Module mod_common
                     " gravity(kg/ms^2), Angle of the plane @ (degrees))"
                     mainform.DefInstance.RichText_instruct.Text = strinst
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    sum1 = ((q1 * q3 * q0 * q3 * Math.Sin(q2)) / (q0 + q1))
-                    sum2 = q0 * q3 * Math.Sin(q2) + (q0 * sum1)
+                    sum1 = ((q1 * q3 - q0 * q3 * Math.Sin(q2 * pi / 180)) / (q0 + q1))
+                    sum2 = q0 * q3 * Math.Sin(q2 * pi / 180) + (q0 * sum1)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration of blocks,(m/s^2)"
@@ -1569,8 +1573,8 @@ Partial Module mod_common
                     " the objects masses(kg), gravity(kg/ms^2), Angle of the plane @1,@2 (degrees))"
                     mainform.DefInstance.RichText_instruct.Text = strinst
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
-                    sum1 = ((q1 * Math.Sin(q3) - q0 * Math.Sin(q2)) * q4) / (q0 + q1)
-                    sum2 = q0 * q4 * Math.Sin(q2) + (q0 * sum1)
+                    sum1 = ((q1 * Math.Sin(q3 * pi / 180) - q0 * Math.Sin(q2 * pi / 180)) * q4) / (q0 + q1)
+                    sum2 = q0 * q4 * Math.Sin(q2 * pi / 180) + (q0 * sum1)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration of blocks,(m/s^2)"

@@ -244,6 +244,7 @@ Partial Module mod_common
             root5.Nodes.Add(New TreeNode("Cable towing"))
             root5.Nodes.Add(New TreeNode("Stopping Force"))
             root5.Nodes.Add(New TreeNode("Sliding Object"))
+            root5.Nodes.Add(New TreeNode("Weight Comparison"))
             root5.Nodes.Add(New TreeNode("Two objects, pulley"))
             root5.Nodes.Add(New TreeNode("Object hanging from a rope"))
             root5.Nodes.Add(New TreeNode("Object sliding down plane"))
