@@ -135,6 +135,40 @@ Public Class SolverTests
         Assert.Equal(6, Solve("Situation solvers", "Mass Flow through a Ducted Pipe", "Mass Flow", "0.5", "0.4", "10", "1.2", "0.1", "0.8", "1").Length)
     End Sub
 
+    ''' <summary>The values of the answer rows a Situation solvers node shows.</summary>
+    Private Shared Function Situation(ByVal node As String, ByVal ParamArray boxes() As String) As String()
+        Return Solve("Situation solvers", node, Nothing, boxes).Select(Function(r) r.Split("|"c)(1)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Mended_heat_situations_give_what_their_labels_name()
+        Dim rows = Solve("Situation solvers", "Heat Temperature Rise, Q", Nothing, "500", "20", "50", "0.9", "1000", "4.18", "10", "100", "2257")
+        Assert.Equal({"Sensible Heat of vessel, J|13500.0000", "Sensible Heat of Fluid, J|125400.0000", "Total Heat, J|138900.0000"}, rows.Take(3))
+        Assert.Equal("Latent Heat Required for Fliud, J|225700.0000", rows(5))
+        Assert.Equal({"197.5000", "196.6426"}, Situation("Heat Exchanger, Counter Flow", "300", "200", "25", "80"))
+        Assert.Equal({"-981.0000", "100415.1600"}, Situation("Manometer", "100", "760", "1000", "9.81"))
+        Assert.Equal({"1.2500", "252.6316", "178.4211", "20.5263"}, Situation("Conduction through composite flat plates", "0.8", "0.04", "1.2", "0.2", "0.05", "0.1", "10", "210", "2").Where(Function(v, i) i = 1 OrElse i >= 4))
+        Assert.Equal({"-77539.7446"}, Situation("Conduction through a Pipe", "50", "10", "200", "150", "45"))
+        Assert.Equal("Surface temperature of outer wall,(Degrees C)", TestHelp.Main().Lab_equs4.Text)
+        Assert.False(TestHelp.Main().TextBox_equ6.Visible)
+        Assert.Equal({".0118", "7.0686", "35.3429"}, Situation("Conduction through Fins", "0.1", "0.05", "80", "10", "50", "30", "20", "1"))
+        Assert.True(TestHelp.Main().TextBox_equ8.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Mended_mechanics_situations_and_weight_comparison()
+        Assert.Equal({"1.5000", "4.0000", "12.0000"}, Situation("Cable towing", "500", "750", "6"))
+        Assert.Equal({"-4.0000", "-4800.0000"}, Situation("Stopping Force", "1200", "20", "50"))
+        Assert.Equal({"-2.0000", "-10.0000"}, Situation("Sliding Object", "5", "10", "4", "3"))
+        Assert.Equal("11.7720", Situation("Two objects, pulley", "2", "3", "9.81")(1))
+        Assert.Equal({"49.0500", "84.9571", "98.1000"}, Situation("Object hanging from a rope", "10", "30", "60", "9.81"))
+        Assert.Equal({"4.9050", "1.4278"}, Situation("Object sliding down plane", "2", "30", "5", "9.81"))
+        Assert.Equal({"49.0500"}, Situation("Object stopped from sliding down plane", "10", "30", "9.81"))
+        Assert.Equal({"2.4961", "22.2032"}, Situation("Objects on a pulley, on a inclined plane", "3", "5", "30", "45", "9.81"))
+        Assert.Equal({"1.0332", "17.5536"}, Situation("Objects on a pulley, on a plane", "4", "2", "20", "9.81"))
+        Assert.Equal({"98.1000", "16.2000"}, Situation("Weight Comparison", "10", "9.81", "1.62"))
+    End Sub
+
     <Fact>
     Public Sub Empty_box_is_refused_with_a_message()
         Dim messages As List(Of String) = Nothing
