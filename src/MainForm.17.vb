@@ -523,7 +523,6 @@ Partial Public Class MainForm
             ' after the last feed stream, switches to product streams.
             If comp_count = 0 And Val(Me.fstreams.Text) <> Val(Me.nstream.Text) Then
                 Me.nstream.Text = Val(Me.nstream.Text) + 1
-                comp_count = Val(Me.ncomp.Text)
                 Call MsgBox("Enter new data for stream No. = " & Val(Me.nstream.Text))
                 coltotal = coltotal + 1
                 Me._Text5_5.Text = 0
@@ -532,10 +531,6 @@ Partial Public Class MainForm
                 ' The stream number restarts at 1 because product streams are numbered separately
                 ' from feed streams.
                 Me.nstream.Text = 1
-                ' comp_count is reloaded from ncomp here so that prod_comp_Click can count it
-                ' down.
-                comp_count = Val(Me.ncomp.Text)
-                Me.n_num_lab.Text = comp_count
                 Call MsgBox("Enter product data for stream " & Val(Me.nstream.Text))
                 Me.Label4.Text = "PRODUCT STREAM"
                 Me.prod_comp.Enabled = True
@@ -559,8 +554,9 @@ error_pro:
 
         On Error GoTo error_pro
 
-        ' Product entry decrements comp_count, which was loaded from ncomp when product entry
-        ' began.
+        ' As in next_comp_Click, comp_count is loaded from the ncomp box on a stream's first
+        ' component and decremented on each click.
+        If comp_count <= 0 Then comp_count = Val(Me.ncomp.Text)
         comp_count = comp_count - 1
         Me.n_num_lab.Text = comp_count
         t_rows = t_rows + 1
@@ -569,11 +565,14 @@ error_pro:
         prow = prow + 1
         gridprod()
 
-        ' Only a product stream that is not the last advances the stream number, so the check
-        ' below can match only after the last stream.
+        ' This runs before the stream number advances, so it disables product entry only when the
+        ' final stream's last component is in.
+        If comp_count = 0 And Val(Me.pstreams.Text) = Val(Me.nstream.Text) Then
+            Me.prod_comp.Enabled = False
+        End If
+        ' Only a product stream that is not the last advances the stream number.
         If comp_count = 0 And Val(Me.pstreams.Text) <> Val(Me.nstream.Text) Then
             Me.nstream.Text = Val(Me.nstream.Text) + 1
-            comp_count = Val(Me.ncomp.Text)
             Call MsgBox("Enter new data for stream No. = " & Val(Me.nstream.Text))
             Me._Text5_6.Text = 0
         End If
@@ -581,11 +580,6 @@ error_pro:
         Me.com_name.Text = ""
         Me._Text5_1.Text = 1
         Me._Text5_2.Text = 1
-        ' This runs after the increment above, so it disables product entry only when the final
-        ' stream's last component is in.
-        If comp_count = 0 And Val(Me.pstreams.Text) = Val(Me.nstream.Text) Then
-            Me.prod_comp.Enabled = False
-        End If
 
         ' With both entry buttons disabled, all feed and product streams are complete. Heat
         ' changes are then requested, or the balance is solved at once when there are none.

@@ -356,10 +356,9 @@ pr:
                 Call case_5()
             Case "01"
                 t_mass_sub_1_st1 = Math.Abs(Val(_stream_info_4.Text) * Val(_stream_info_5.Text) / 100 - Val(_stream_info_2.Text) * Val(_stream_info_3.Text) / 100)
-                ' mass1 is taken as the solute plus per_sub_2_str1 percent of it, not from the
-                ' total mass balance. Example: solute 18 with 20 gives mass1 21.6 and %1 =
-                ' 18*100/21.6 = 83.3.
-                t_mass_str1 = t_mass_sub_1_st1 * (1 + (Val(per_sub_2_str1.Text) / 100))
+                ' mass1 = mass3 - mass2. Example: 100 at 30% less 60 at 20% gives mass1 40 and %1 =
+                ' 18*100/40 = 45.
+                t_mass_str1 = Val(_stream_info_4.Text) - Val(_stream_info_2.Text)
                 Dim ct, df, gt As Double
                 ct = (Val(_stream_info_4.Text) * Val(_stream_info_5.Text) / 100)
                 df = (Val(_stream_info_2.Text) * Val(_stream_info_3.Text) / 100)
@@ -382,7 +381,7 @@ pr:
                 mass_str_int2 = (Val(_stream_info_3.Text) / 100) - (Val(_stream_info_1.Text) / 100)
                 If mass_str_int = mass_str_int1 Then
                     t_mass_str2 = mass_str_int
-                Else : t_mass_str2 = Math.Abs(mass_str_int - mass_str_int1) / mass_str_int2
+                Else : t_mass_str2 = (mass_str_int - mass_str_int1) / mass_str_int2
                 End If
                 t_mass_str1 = Math.Abs(Val(_stream_info_4.Text) - t_mass_str2)
                 Call case_04()

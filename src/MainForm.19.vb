@@ -118,7 +118,7 @@ e0:
 			If Microsoft.VisualBasic.Val(diff_ch1) < 0 And Microsoft.VisualBasic.Val(diff_ch2) >= 0 Then
 				' B limits here. Product = C/B × moles of B = 0.5 × 2 = 1.0 in the example, and
 				' 1.6 − 1.0 = 0.6 mol of A remains.
-				_Label9_3.Text = CStr(CDbl(Format(Microsoft.VisualBasic.Val(cmol.Text) / (1 * Microsoft.VisualBasic.Val(bmol.Text)), strunit_set)) * Microsoft.VisualBasic.Val(_Label8_6.Text))
+				_Label9_3.Text = Format(Microsoft.VisualBasic.Val(cmol.Text) / (1 * Microsoft.VisualBasic.Val(bmol.Text)) * Microsoft.VisualBasic.Val(_Label8_6.Text), strunit_set)
 				remain = CDbl(Format(Microsoft.VisualBasic.Val(_Label7_1.Text) - Microsoft.VisualBasic.Val(r1), strunit_set))
 				_Label7_3.Text = Format(Microsoft.VisualBasic.Val(remain), strunit_set)
 				_Label8_3.Text = CStr(0)

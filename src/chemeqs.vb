@@ -672,8 +672,8 @@ err_case_4:
 		
 	End Sub
 	''' <summary>
-	''' Stream 2 and stream 3 percentages come from per_mass_str2 and per_mass_str3. All masses and
-	''' the stream 1 percentage come from the text boxes.
+	''' The stream 3 percentage comes from per_mass_str3. All masses and the stream 1 and 2
+	''' percentages come from the text boxes.
 	''' </summary>
 	Public Sub case_5()
 		On Error GoTo err_case_5
@@ -692,11 +692,11 @@ err_case_4:
 			
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 7
-			.AxMSFlexGriddil.Text = (Val(._stream_info_2.Text) * per_mass_str2) / 100
+			.AxMSFlexGriddil.Text = (Val(._stream_info_2.Text) * Val(._stream_info_3.Text)) / 100
 			sub_1_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 8
-			.AxMSFlexGriddil.Text = Val(._stream_info_2.Text) * ((100 - per_mass_str2) / 100)
+			.AxMSFlexGriddil.Text = Val(._stream_info_2.Text) * ((100 - Val(._stream_info_3.Text)) / 100)
 			sub_2_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 1
 			.AxMSFlexGriddil.Row = 9
@@ -728,11 +728,11 @@ err_case_4:
 			
 			.AxMSFlexGriddil.Col = 2
 			.AxMSFlexGriddil.Row = 7
-			.AxMSFlexGriddil.Text = per_mass_str2 / 100
+			.AxMSFlexGriddil.Text = Val(._stream_info_3.Text) / 100
 			sub_1_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 2
 			.AxMSFlexGriddil.Row = 8
-			.AxMSFlexGriddil.Text = (100 - per_mass_str2) / 100
+			.AxMSFlexGriddil.Text = (100 - Val(._stream_info_3.Text)) / 100
 			sub_2_total = .AxMSFlexGriddil.Text
 			.AxMSFlexGriddil.Col = 2
 			.AxMSFlexGriddil.Row = 9
