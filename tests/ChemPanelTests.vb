@@ -122,7 +122,7 @@ Public Class ChemPanelTests
     ' The mended slips.
 
     <Fact>
-    Public Sub Heat_feed_stream_counts_its_components_and_totals_keep_fractions()
+    Public Sub Heat_streams_count_their_own_components_and_totals_keep_fractions()
         Dim f = Open("Heat calculations")
         f.pchange.Text = "0"
         f.en_okay.PerformClick()
@@ -138,6 +138,19 @@ Public Class ChemPanelTests
         Assert.Equal("1", left)
         Assert.Equal("Total Feed|5.5000|", Cells(f.AxMSFlexGrid_heat, 9, 3))
         Assert.Equal("Total Heat|1.5000|", Cells(f.AxMSFlexGrid_heat, 13, 3))
+
+        f = Open("Heat calculations")
+        f.pchange.Text = "0"
+        f.en_okay.PerformClick()
+        f.ncomp.Text = "2"
+        TestHelp.Dialogs(Sub()
+                             Component(f, f.next_comp, "A", "2", "3", "10")
+                             Component(f, f.next_comp, "B", "1.5", "4", "5")
+                             f.ncomp.Text = "1"
+                             Component(f, f.prod_comp, "C", "3", "2.5", "20")
+                         End Sub)
+        Assert.Equal({"Total Feed|90.0000|", "TotalProd.|150.0000|", "Total Heat|60.0000|"},
+                     {8, 10, 12}.Select(Function(r) Cells(f.AxMSFlexGrid_heat, r, 3)))
     End Sub
 
     <Fact>
@@ -152,21 +165,29 @@ Public Class ChemPanelTests
     End Sub
 
     <Fact>
-    Public Sub Dilution_stream_2_masses_when_solved_for()
+    Public Sub Dilution_masses_and_percentages_when_solved_for()
         Dim g = TestHelp.Main().AxMSFlexGriddil
         Dilute("?", "20", "?", "40", "100", "25")
         Assert.Equal("10|15|25", String.Join("|", {7, 8, 9}.Select(Function(r) Cell(g, r, 1))))
         Dilute("50", "20", "?", "40", "?", "30")
         Assert.Equal("20|30|50", String.Join("|", {7, 8, 9}.Select(Function(r) Cell(g, r, 1))))
+        Dilute("40", "45", "60", "20", "100", "?")
+        Assert.Equal({"Substance 1|12|0.2", "Substance 2|48|0.8", "Substance 1|30|0.3"}, {7, 8, 12}.Select(Function(r) Cells(g, r, 3)))
+        Dilute("?", "?", "60", "20", "100", "30")
+        Assert.Equal({"Substance 1|18|0.45", "Totals|40|1"}, {2, 4}.Select(Function(r) Cells(g, r, 3)))
+        Dilute("?", "45", "?", "20", "100", "30")
+        Assert.Equal({"Totals|40|1", "Totals|60|1"}, {4, 9}.Select(Function(r) Cells(g, r, 3)))
     End Sub
 
     <Fact>
-    Public Sub Stoichiometry_remaining_and_required_amounts()
+    Public Sub Stoichiometry_remaining_required_and_produced_amounts()
         Dim f = Stoic("1", "2", "1", "50", "25", "80", "40", "20", "100", "?", "60", "100")
         Assert.Equal("0", f._Label8_3.Text)
         Assert.Equal(".6000", f._Label7_3.Text)
         f = Stoic("1", "2", "2", "?", "25", "80", "100", "20", "100", "60", "60", "100")
         Assert.Equal("1.0000", f._Label8_5.Text)
+        f = Stoic("1", "3", "2", "56", "28", "100", "9", "2", "80", "?", "17", "100")
+        Assert.Equal("2.4000", f._Label9_3.Text)
     End Sub
 
     <Fact>
