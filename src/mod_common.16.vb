@@ -550,7 +550,7 @@ Partial Module mod_common
                     End If
                 Case 20
                     If CStr(.TextBox_equ1.Text) = "?" Then
-                        sum1 = CStr(CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) / 3.599 * 10 ^ 6)
+                        sum1 = CStr(CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) / (3.599 * 10 ^ 6))
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
                         sum1 = CStr(CDbl(.TextBox_equ1.Text) * 3.599 * 10 ^ 6 / CDbl(.TextBox_equ3.Text))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then

@@ -59,7 +59,7 @@ Partial Module mod_common
                     '' For equation
                     ''T=qv/(20*qn + q) , solved for t
                     If (.TextBox_equ1.Text = "?") Then
-                        sum1 = CDbl(q1 / (20 * q2 + q3))
+                        sum1 = CDbl(q1 * q2 / (20 * q3 + q1))
                     Else
                         MsgBox("Only t is solved for in this equation ")
                         sum1 = 0
@@ -109,9 +109,7 @@ Partial Module mod_common
                     '' For equation
                     ''1/hc = 1/h + RCg/Z  , solved for hco
                     If (.TextBox_equ1.Text = "?") Then
-                        ' The value returned is the sum 1/q1 + q2/(q3*q4) itself. No reciprocal is
-                        ' taken afterwards.
-                        sum1 = CDbl(1 / q1 + q2 / (q3 * q4))
+                        sum1 = CDbl(1 / (1 / q1 + q2 / (q3 * q4)))
                     Else
                         MsgBox("Only hcg is solved for in this equation")
                         sum1 = 0
@@ -264,22 +262,20 @@ Partial Module mod_common
                     'ηn =  sqr(1+Pow(θ-e)^2)*ln((1-ε)/(1-η*ε))/(θ-1)*ln(2-ε*(θ+1-sqr(1+Pow(θ-1)^2)))/(2-ε*(θ+1+sqr(1+Pow(θ-1)^2)))
                     'solved for Ft
                     'Ft= (sqr(1+Pow(θ-e)^2)*ln((1-ε)/(1-η*ε)))/((θ-1)*ln(2-ε*(θ+1-sqr(1+Pow(θ-1)^2)))/(2-ε*(θ+1+sqr(1+Pow(θ-1)^2))))
-                    'Ft = a/(b/c)
+                    'Ft = a/(b-c)
                     'a=sqr(1+Pow(θ-e)^2)*ln((1-ε)/(1-η*ε))
                     'b=(θ-1)*ln(2-ε*(θ+1-sqr(1+Pow(θ-1)^2)))
-                    'c= ln(2-ε*(θ+1+sqr(1+Pow(θ-1)^2)))
+                    'c=(θ-1)*ln(2-ε*(θ+1+sqr(1+Pow(θ-1)^2)))
 
 
                     If (.TextBox_equ1.Text = "?") Then
-                        ' a/(c/d) equals a*d/c. c and d both carry the factor (q1 - 1), which
-                        ' cancels for any q1 other than 1. At q1 = 1 both are 0 and the result is
-                        ' NaN. Each Log argument must be positive, or NaN results.
-                        a = ((q1 ^ 2 + 1) * Log((1 - q2) / (1 - q1 * q2)))
+                        ' c - d is (q1 - 1) times the log of the quotient of the two arguments. At
+                        ' q1 = 1 both a and c - d are 0 and the result is NaN. Each Log argument
+                        ' must be positive, or NaN results.
+                        a = (Sqrt(q1 ^ 2 + 1) * Log((1 - q2) / (1 - q1 * q2)))
                         c = (q1 - 1) * Log(2 - q2 * (q1 + 1 - Sqrt(Pow(q1, 2) + 1)))
-                        ' If this log argument equals 1, d is 0 and c/d is infinite, so sum1
-                        ' becomes 0.
                         d = (q1 - 1) * Log(2 - q2 * (q1 + 1 + Sqrt(Pow(q1, 2) + 1)))
-                        sum1 = CDbl(a / (c / d))
+                        sum1 = CDbl(a / (c - d))
 
                     Else
                         MsgBox("Only Ft is solved for in this equation")
@@ -387,10 +383,10 @@ Partial Module mod_common
                 Case 354 '*******************************************************************************
 
                     '' For equation
-                    'S2 = 1/2 (s1+s0-p(b(p^2+4*e^2)))
+                    'S2 = 1/2 (s1+s0-sqr((s1-s0)^2+4*e^2))
                     If (.TextBox_equ1.Text = "?") Then
                         ' For the same inputs, the results of cases 354 and 355 add up to q1 + q2.
-                        sum1 = CDbl(0.5 * (q1 + q2 - q3 * (Pow((q1 - q2), 2) + 4 * q4 ^ 2)))
+                        sum1 = CDbl(0.5 * (q1 + q2 - Sqrt(Pow((q1 - q2), 2) + 4 * q3 ^ 2)))
                     Else
                         MsgBox("Only S2 is solved for in this equation")
                         sum1 = 0
@@ -398,9 +394,9 @@ Partial Module mod_common
                 Case 355 '*******************************************************************************
 
                     '' For equation
-                    'S1 = 1/2 (s1+s0+p(b(p^2+4*e^2)))
+                    'S1 = 1/2 (s1+s0+sqr((s1-s0)^2+4*e^2))
                     If (.TextBox_equ1.Text = "?") Then
-                        sum1 = CDbl(1 / 2 * (q1 + q2 + q3 * (Pow((q1 - q2), 2) + 4 * q4 ^ 2)))
+                        sum1 = CDbl(1 / 2 * (q1 + q2 + Sqrt(Pow((q1 - q2), 2) + 4 * q3 ^ 2)))
                     Else
                         MsgBox("Only S1 is solved for in this equation")
                         sum1 = 0
@@ -408,12 +404,12 @@ Partial Module mod_common
                 Case 356 '*******************************************************************************
 
                     '' For equation
-                    '' Sb= B/((e*(p/2+r)))
+                    '' Sb= B/e*(p/2+r)
 
 
                     If (.TextBox_equ1.Text = "?") Then
-                        ' With q1 = 100, q2 = 2, q3 = 4 and q4 = 3: 100/(2*5) = 10.
-                        sum1 = CDbl(q1 / (q2 * (q3 / 2 + q4)))
+                        ' With q1 = 100, q2 = 2, q3 = 4 and q4 = 3: 100/2*5 = 250.
+                        sum1 = CDbl(q1 / q2 * (q3 / 2 + q4))
                     Else
                         MsgBox("Only Sb is solved for in this equation")
                         sum1 = 0
@@ -435,11 +431,9 @@ Partial Module mod_common
                 Case 358 '*******************************************************************************
 
                     '' For equation
-                    'r/C = b/Π(r+e)*e  , solved for e
+                    'r/C = b/(Π(r+e)*e)  , solved for e
                     If (.TextBox_equ1.Text = "?") Then
-                        ' VB evaluates / and * left to right, so q3 multiplies the quotient
-                        ' q1/(pi*(q2 + q3)).
-                        sum1 = CDbl(q1 / (pi * (q2 + q3)) * q3)
+                        sum1 = CDbl(q1 / (pi * (q2 + q3) * q3))
                     Else
                         MsgBox("Only e is solved for in this equation")
                         sum1 = 0

@@ -325,7 +325,7 @@ Partial Module mod_common
                             strans1 = "fav ="
                             strans2 = "fbh ="
                         Case "04"
-                            temp = (-val_4 * x_2 * sx4 - x_1 * val_3 * sx3) / x_3
+                            temp = -(-val_4 * x_2 * sx4 - x_1 * val_3 * sx3) / x_3
                             sum1 = temp
                             sum2 = -temp + val_3 * sx3 + val_4 * sx4
                             strans1 = "fbv ="

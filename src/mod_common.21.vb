@@ -165,9 +165,12 @@ Partial Module mod_common
 					.txt_f3.Visible = True
 					
 					.txt_x1.Visible = True
+					.txt_x2.Visible = True
 					
 					._dis_x_0.Visible = True
-					._dis_x_0.Text = "L = "
+					._dis_x_1.Visible = True
+					._dis_x_0.Text = "a = "
+					._dis_x_1.Text = "b = "
 					
 					._L7_0.Visible = True
 					._L7_1.Visible = True

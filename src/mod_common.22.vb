@@ -154,11 +154,11 @@ Partial Module mod_common
 					If .TextBox_equ1.Text = "?" Then
 						sum1 = Math.Sqrt(((1 + Math.Pow(Val(q1), 2) / Math.Pow(Val(q3), 2)) * Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ2.Text = "?" Then 
-						sum1 = Math.Sqrt(((1 - Math.Pow(Val(q0), 2) / Math.Pow(Val(q2), 2)) * Math.Pow(Val(q3), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q0), 2) / (1 + Math.Pow(Val(q3), 2) / Math.Pow(Val(q2), 2))))
 					ElseIf .TextBox_equ3.Text = "?" Then 
-						sum1 = Math.Sqrt(((1 + Math.Pow(Val(q3), 2) / Math.Pow(Val(q1), 2)) * Math.Pow(Val(q0), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q3), 2) / (-1 + Math.Pow(Val(q0), 2) / Math.Pow(Val(q1), 2))))
 					ElseIf .TextBox_equ4.Text = "?" Then 
-						sum1 = Math.Sqrt(((-1 + Math.Pow(Val(q2), 2) / Math.Pow(Val(q0), 2)) * Math.Pow(Val(q1), 2)))
+						sum1 = Math.Sqrt(((-1 + Math.Pow(Val(q0), 2) / Math.Pow(Val(q1), 2)) * Math.Pow(Val(q2), 2)))
 					End If
 				Case 14
 					If .TextBox_equ1.Text = "?" Then
@@ -206,7 +206,7 @@ Partial Module mod_common
 					ElseIf .TextBox_equ2.Text = "?" Then 
 						sum1 = Math.Sqrt((Math.Pow(Val(q0), 2) + Math.Pow(Val(q2), 2)))
 					ElseIf .TextBox_equ3.Text = "?" Then 
-						sum1 = Math.Sqrt((Math.Pow(-Val(q0), 2) + Math.Pow(Val(q1), 2)))
+						sum1 = Math.Sqrt((Math.Pow(Val(q1), 2) - Math.Pow(Val(q0), 2)))
 					End If
 			End Select
 			

@@ -62,7 +62,7 @@ Partial Module mod_common
                     ElseIf .TextBox_equ2.Text = "?" Then  'solves for the l
                         sum1 = CStr(q0 * (1 - q3) / (1 - Math.Pow(q3, q2)))
                     ElseIf .TextBox_equ3.Text = "?" Then  'solves for the r
-                        sum1 = CStr(-(Math.Log((q0 * (1 - q3) / q1) - 1) - Math.Log(q3)))
+                        sum1 = CStr(Math.Log(1 - q0 * (1 - q3) / q1) / Math.Log(q3))
                     End If
                 Case 4 'converging geometric series (inifinite)
                     If .TextBox_equ1.Text = "?" Then 'solves for the a

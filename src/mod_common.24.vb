@@ -213,8 +213,8 @@ error_handler:
 					strans2 = "R, Circum. Circle ="
 					strans3 = "r, inscribed Circle ="
 					strsum1 = 11.1962 * Val(q0) ^ 2
-					strsum2 = 1.866 * Val(q0)
-					strsum3 = 1.9318 * Val(q0)
+					strsum2 = 1.93185 * Val(q0)
+					strsum3 = 1.86603 * Val(q0)
                     'end of Dodecagon()(item(13))
 				Case 14
 					strans1 = "Area, Ellipse ="
@@ -322,7 +322,7 @@ error_handler:
 				Case 32
 					strans1 = "Volume ="
 					strans2 = "Curved Surface ="
-					strsum1 = pi / 6 * q2 * (3 * q0 ^ 2 - -3 * q1 - -q2 ^ 2)
+					strsum1 = pi / 6 * q2 * (3 * q0 ^ 2 - -3 * q1 ^ 2 - -q2 ^ 2)
 					strsum2 = pi * (2 * q3 * q2 - -q0 ^ 2 - -q1 ^ 2)
                     'end of Spharoconical Segment of frustrum of sphere()(item(32))
 				Case 33
