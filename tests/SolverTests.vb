@@ -144,4 +144,48 @@ Public Class SolverTests
         Assert.Empty(Answers(TestHelp.Main().P_cal, messages))
         Assert.Contains(messages, Function(m) m.Contains("Incorrect data found"))
     End Sub
+
+    ''' <summary>The value part of each answer row (the text after "|").</summary>
+    Private Shared Function Values(ByVal rows As String()) As String()
+        Return rows.Select(Function(r) r.Substring(r.IndexOf("|"c) + 1)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Mended_design_and_pump_equations()
+        Assert.Equal({".7918"}, Values(Equation("Direct Stress, Weight", "?", "50000", "2000", "10")))
+        Assert.Equal({"114.0512"}, Values(Equation("Principal Stress 1", "?", "100", "50", "30")))
+        Assert.Equal({"35.9488"}, Values(Equation("Principal Stress 2", "?", "100", "50", "30")))
+        Assert.Equal({"2.5500"}, Values(Equation("Bending Stress", "?", "2e6", "4e8", "1000", "10")))
+        Assert.Equal({".8829"}, Values(Equation("Ft Value", "?", "2", "0.3")))
+        Assert.Equal({"909.0909"}, Values(Equation("Partial Condensers, hcg", "?", "1000", "2", "4", "5000")))
+        Assert.Equal({".4975"}, Values(Equation("Pipe Thickness, t", "?", "10", "100", "100")))
+        Assert.Equal({"1.0003"}, Values(Equation("Pumps, Power Output", "?", "1800000", "2")))
+    End Sub
+
+    <Fact>
+    Public Sub Mended_series_area_and_geometry_solvers()
+        Assert.Equal({"5.0000"}, Values(Equation("GS : Sum n terms: Sn=a(1-r^n)/(1-r)", "31", "1", "?", "2")))
+        Assert.Equal({"Area, Dodecagon =|44.7848", "R, Circum. Circle =|3.8637", "r, inscribed Circle =|3.7321"}, Equation("Dodecagon", "2"))
+        Assert.Equal("Volume =|20.9440", Equation("Sphere section", "3", "2", "1")(0))
+        Assert.Equal({"3.0000"}, Values(Equation("Ellipse Eccentricity", "4", "5", "?")))
+        Assert.Equal({"5.3333"}, Values(Equation("Hyperbola Basic equation", "5", "3", "4", "?")))
+        Assert.Equal({"3.0000"}, Values(Equation("Hyperbola Basic equation", "5", "?", "4", "5.333333333")))
+        Assert.Equal({"4.0000"}, Values(Equation("Hyperbola Basic equation", "5", "3", "?", "5.333333333")))
+    End Sub
+
+    <Fact>
+    Public Sub Mended_force_diagrams()
+        Dim messages As List(Of String) = Nothing
+        Dim f = TestHelp.Main()
+        TestHelp.ClickMenu("Equations")
+        TestHelp.PickNode("Beam : Fixed Supports")
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "10" : f.txt_f4.Text = "15" : f.txt_f5.Text = "?" : f.txt_f6.Text = "0"
+        f.txt_a3.Text = "90" : f.txt_a4.Text = "90" : f.txt_x1.Text = "3" : f.txt_x2.Text = "1" : f.txt_x3.Text = "4"
+        Assert.Equal({"fbv =|11.2500", "fav =|13.7500"}, Answers(f.tcal, messages))
+        TestHelp.PickNode("Beam : Force, Fixed")
+        Assert.True(f.txt_x2.Visible)
+        Assert.Equal({"a = ", "b = "}, {f._dis_x_0.Text, f._dis_x_1.Text})
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "12" : f.txt_x1.Text = "3" : f.txt_x2.Text = "3"
+        Assert.Equal({"ra =|-6.0000", "moa =|-9.0000", "mob =|9.0000"}, Answers(f.tcal, messages))
+    End Sub
 End Class
