@@ -62,7 +62,7 @@ Partial Module mod_common
                     .lab_ans_1.Visible = True
                     .lab_ans_prs_7.Visible = True
                     .lab_ans_1.Text = "Liquid diffusivity,m^2/s = "
-                    .lab_ans_prs_7.Text = Format(ans / ans_2, strunit_set)
+                    .lab_ans_prs_7.Text = Format(ans / ans_2, "0.000E+00")
                     .lab_solution.Text = "Liquid diffusivity"
                 End With
                 'gas Diffusivities
@@ -80,7 +80,7 @@ Partial Module mod_common
                     ans_2 = Val(MainForm.DefInstance.txt_chem_3.Text) * _
                             (Val(MainForm.DefInstance.lab_chem_ans_1.Text) ^ (1 / 3) + _
                             Val(MainForm.DefInstance.lab_chem_ans_2.Text) ^ (1 / 3)) ^ 2
-                    .lab_ans_prs_7.Text = Format(ans / ans_2, strunit_set)
+                    .lab_ans_prs_7.Text = Format(ans / ans_2, "0.000E+00")
                 End With
                 'predicting or correlating liquid heat capacities
             Case "PRED_HEAT"

@@ -55,12 +55,15 @@ Partial Module mod_common
             .lbpedcap.Visible = 0
             .lbpedcap.Text = " "
 
-            ' All four inputs are reset to "0", including those the chosen option keeps hidden, so
-            ' values typed for one calculation are not carried into the next.
+            ' All four inputs and the 21 group counts are reset to "0", including those the chosen
+            ' option keeps hidden, so values typed for one calculation are not carried into the next.
             .txt_chem_1.Text = "0"
             .txt_chem_2.Text = "0"
             .txt_chem_3.Text = "0"
             .txt_chem_4.Text = "0"
+            For i As Integer = 1 To 21
+                .GroupBox2.Controls("lab_chem_ans_" & i).Text = "0"
+            Next
 
             ' A chem_opt outside 1 to 7 matches no case, so GroupBox2 is shown with all its inner
             ' controls hidden, a blank instruction label and the caption left over from the

@@ -914,10 +914,10 @@ herror:
                                 ' here because 273 is a number.
                                 .Label23.Text = string21 + 273
                                 .Label7.Text = string22 + 273
-                                ' This first value uses the lower limit (already in kelvin) with
-                                ' no string20 term. It is what stays shown when vptemp is later
+                                ' This first value uses the lower limit (already in kelvin) plus
+                                ' the string20 term. It is what stays shown when vptemp is later
                                 ' found out of range.
-                                .Label24.Text = Math.Exp(string18 - (string19 / .Label23.Text))
+                                .Label24.Text = Math.Exp(string18 - (string19 / (CDbl(.Label23.Text) + string20)))
                             End If
                             FileClose(1)
                             If IsNothing(.ptemp.Text) = True Then

@@ -138,10 +138,12 @@ Partial Friend Class periodic
 	
 	Private Sub no_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles no.Click
 		celec()
-		ppro.DefInstance.s1.Text = "[Kr]4d"
-		ppro.DefInstance.s2.Text = "4"
-		ppro.DefInstance.s3.Text = "5s"
-		ppro.DefInstance.s4.Text = "1"
+		ppro.DefInstance.s1.Text = "[Rn]5f"
+		ppro.DefInstance.s2.Text = "14"
+		ppro.DefInstance.s3.Text = "6d"
+		ppro.DefInstance.s4.Text = "0"
+		ppro.DefInstance.s5.Text = "7s"
+		ppro.DefInstance.s6.Text = "2"
 		sname = "NOBELIUM"
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
@@ -251,21 +253,28 @@ Partial Friend Class periodic
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	''' <summary>
-	''' No configuration slots are assigned here. Only celec, the name and the lookup run, so the
-	''' slots show whatever celec leaves.
-	''' </summary>
 	Private Sub po_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles po.Click
 		celec()
+		ppro.DefInstance.s1.Text = "[Xe]4f"
+		ppro.DefInstance.s2.Text = "14"
+		ppro.DefInstance.s3.Text = "5d"
+		ppro.DefInstance.s4.Text = "10"
+		ppro.DefInstance.s5.Text = "6s"
+		ppro.DefInstance.s6.Text = "2"
+		ppro.DefInstance.s7.Text = "6p"
+		ppro.DefInstance.s8.Text = "4"
 		sname = "POLONIUM"
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
 	
-	''' <summary>
-	''' Like polonium, this handler assigns no slots before the lookup.
-	''' </summary>
 	Private Sub pr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pr.Click
 		celec()
+		ppro.DefInstance.s1.Text = "[Xe]4f"
+		ppro.DefInstance.s2.Text = "3"
+		ppro.DefInstance.s3.Text = "5d"
+		ppro.DefInstance.s4.Text = "0"
+		ppro.DefInstance.s5.Text = "6s"
+		ppro.DefInstance.s6.Text = "2"
 		sname = "PRASEODYMIUM"
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub
@@ -275,9 +284,9 @@ Partial Friend Class periodic
 		ppro.DefInstance.s1.Text = "[Xe]4f"
 		ppro.DefInstance.s2.Text = "14"
 		ppro.DefInstance.s3.Text = "5d"
-		ppro.DefInstance.s4.Text = "10"
+		ppro.DefInstance.s4.Text = "9"
 		ppro.DefInstance.s5.Text = "6s"
-		' The 6s count is "1" here, giving [Xe]4f 14, 5d 10, 6s 1.
+		' The 6s count is "1" here, giving [Xe]4f 14, 5d 9, 6s 1.
 		ppro.DefInstance.s6.Text = "1"
 		sname = "PLATINUM"
         mod_dataload.search_chemdat("\peridat", sname)
@@ -347,9 +356,9 @@ Partial Friend Class periodic
 		ppro.DefInstance.s4.Text = "10"
 		ppro.DefInstance.s5.Text = "6s"
 		ppro.DefInstance.s6.Text = "2"
-		' s7 and s8 carry a fourth pair. Radon's 6p count of 8 is what this line stores.
+		' s7 and s8 carry a fourth pair, radon's full 6p6.
 		ppro.DefInstance.s7.Text = "6p"
-		ppro.DefInstance.s8.Text = "8"
+		ppro.DefInstance.s8.Text = "6"
 		sname = "RADON"
         mod_dataload.search_chemdat("\peridat", sname)
 	End Sub

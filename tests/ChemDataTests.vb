@@ -57,13 +57,6 @@ Public Class ChemDataTests
         Return frmsolutions.DefInstance
     End Function
 
-    Private Sub Unitset(ByVal format As String)
-        InDialog(Sub() ClickMenu("&Unitset"), Sub(f)
-                                                   CType(f, frmunitset).cmbunitset.Text = format
-                                                   CType(f, frmunitset).btnok.PerformClick()
-                                               End Sub)
-    End Sub
-
     <Theory>
     <InlineData("Chemical Inorganic Properties", "Potassium nitrate", "Label37=KNO3|Label36=101.10|Label31=400 d")>
     <InlineData("Chemical Organic Properties", "Benzene", "Label37=Benzol|Label36=C6H6|Label31=80.1")>
@@ -92,6 +85,11 @@ Public Class ChemDataTests
         Assert.Equal(0.3598, Val(m.Label28.Text), 4)
         Assert.Equal(34.0516, Val(m.Label25.Text), 4)
         Assert.Equal(755.884, Val(m.Label24.Text), 3)
+        ' Below the record's minimum, vptemp is reset to it and the pressure there is shown.
+        m.vptemp.Text = "500"
+        Assert.Empty(Dialogs(Sub() m.btn_apply.PerformClick()))
+        Assert.Equal("284", m.vptemp.Text)
+        Assert.Equal(9.5771, Val(m.Label24.Text), 4)
     End Sub
 
     <Fact>
@@ -138,29 +136,23 @@ Public Class ChemDataTests
         Group(m.btn_chem_2, "_diff_lq_42=1")
         Assert.Equal("Association Factor =", m.lab_chem_name_1.Text)
         Assert.Equal("Viscosity of component =", m.lab_chem_name_4.Text)
-        Unitset("0.00000000000")
-        Try
-            Assert.Equal(0.00000000147, Val(Calculate("2.6", "18.02", "298", "0.89").lab_ans_prs_7.Text), 11)
-        Finally
-            strunit_set = ".0000"
-        End Try
+        Assert.Equal("1.466E-09", Calculate("2.6", "18.02", "298", "0.89").lab_ans_prs_7.Text)
     End Sub
 
     <Fact>
-    Public Sub Gas_diffusivity_of_water_in_air()
+    Public Sub Gas_diffusivity_of_CO2_in_N2_then_heat_capacity_without_its_counts()
         ClickMenu("Chemical Data")
         PickNode("Gas Diffusivities Calculations")
         Dim m = Main()
-        Group(m.btn_chem_1, "_gas_v_22=1")
-        Group(m.btn_chem_2, "_gas_v_13=1")
-        Assert.Equal("12.7", m.lab_chem_ans_1.Text)
-        Assert.Equal("20.1", m.lab_chem_ans_2.Text)
-        Unitset("0.00000000000")
-        Try
-            Assert.Equal("0.00002512441", Calculate("18.02", "28.97", "1.013", "298").lab_ans_prs_7.Text)
-        Finally
-            strunit_set = ".0000"
-        End Try
+        Group(m.btn_chem_1, "_gas_v_19=1")
+        Group(m.btn_chem_2, "_gas_v_11=1")
+        Assert.Equal("26.9", m.lab_chem_ans_1.Text)
+        Assert.Equal("17.9", m.lab_chem_ans_2.Text)
+        Assert.Equal("1.640E-05", Calculate("44.01", "28.01", "1.013", "298").lab_ans_prs_7.Text)
+        ' Hexane: only the alkane counts are entered; the gas sum must not stay in "In a Ring".
+        PickNode("Pred. Liquid heat cap. calculations")
+        Group(m.btn_chem_1, "_comp_con_0=2", "_comp_con_1=4")
+        Assert.Equal("2.2660", Calculate("86.18").lab_ans_prs_7.Text)
     End Sub
 
     <Fact>

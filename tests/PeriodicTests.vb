@@ -57,4 +57,13 @@ Public Class PeriodicTests
         Assert.Equal("LITHIUM", ppro.DefInstance.elname.Text)
         Assert.Equal(New String() {"1s", "2", "2s", "1", " ", " ", " ", " "}, Shells())
     End Sub
+
+    <Fact>
+    Public Sub Praseodymium_polonium_nobelium_platinum_radon_show_their_configurations()
+        For Each c In {"pr [Xe]4f 3 5d 0 6s 2", "po [Xe]4f 14 5d 10 6s 2 6p 4", "no [Rn]5f 14 6d 0 7s 2", "pt [Xe]4f 14 5d 9 6s 1", "rn [Xe]4f 14 5d 10 6s 2 6p 6"}
+            Dim f = c.Split(" "c)
+            Assert.Single(ClickElements(Function(p) {CType(p.Controls(f(0)), Label)}))
+            Assert.Equal(f.Skip(1).Concat(Enumerable.Repeat(" ", 9 - f.Length)).ToArray(), Shells())
+        Next
+    End Sub
 End Class
