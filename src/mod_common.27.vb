@@ -13,6 +13,7 @@ Partial Module mod_common
     Public Sub setup_equations(ByVal selequ As String, ByVal parent_index As Integer, ByVal node_index As Integer, ByVal sender_type As Control)
         Dim n_equ As Integer = node_index + 1
         Dim code, i As Integer
+        Dim names() As String
         ' Solver codes of the design groups 0 to 10 and of the vessels group 18, by node index,
         ' matched by formula and by the solvers' "Only X is solved" messages; 0 has no solver.
         Dim design_codes()() As Integer = {New Integer() {378, 378, 378, 378}, _
@@ -47,11 +48,19 @@ Partial Module mod_common
                         setup_forces(node_index)
                     Case 30
                         .show_chem_frame(New GroupBox() {.Frame1, .Frame2, .Frame3, .Frame8, .Frame9}(node_index))
-                    Case Else
-                        ' No label routine: the ten boxes take the formula's variables in the order
-                        ' they are written, which is the order the solver reads q0, q1, ...
+                    Case 20, 22
+                        ' Derivatives and Laplace have no solver and keep the ten plain boxes.
                         For i = 1 To 10
                             .panel_equations.Controls("Lab_equs" & i).Text = "Variable " & i & " ="
+                        Next
+                    Case Else
+                        ' No label routine: the boxes take the names of the variables the solver
+                        ' reads, in the order it reads q0, q1, ... (equ_box_names).
+                        names = equ_box_names(parent_index, node_index).Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
+                        heat_options_false()
+                        equations_text_true(names.Length)
+                        For i = 1 To names.Length
+                            .panel_equations.Controls("Lab_equs" & i).Text = names(i - 1) & "="
                         Next
                 End Select
                 image_load(filename)

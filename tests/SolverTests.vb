@@ -47,28 +47,32 @@ Public Class SolverTests
 
     <Fact>
     Public Sub Equations_of_each_group_give_the_worked_examples()
-        Assert.Equal({"Variable 1 =|200.0000"}, Equation("Schedule Number, Sno", "?", "50", "250"))
+        Assert.Equal({"Sno=|200.0000"}, Equation("Schedule Number, Sno", "?", "50", "250"))
         Assert.Equal("Schedule Number, Sno", TestHelp.Main().lab_equname.Text)
-        Assert.Equal({"Variable 1 =|15.0000"}, Equation("Vn+1 = Ln + D, Material Balance", "?", "10", "5"))
+        Assert.Equal({"Vn+1=|15.0000"}, Equation("Vn+1 = Ln + D, Material Balance", "?", "10", "5"))
         Assert.Equal({"Reff=|2.0000"}, Equation("1 - Effective resistance, Parallel Circuit, Reff = R1R2 / (R1 +R2)", "?", "6", "3"))
         Assert.Equal({"P =|99768.0000"}, Equation("1 - PV = nRT, ideal gas equation", "?", "300", "0.025", "8.314", "1"))
-        Assert.Equal({"Variable 1 =|14.0000"}, Equation("1 - Linear Motion, v = u + at", "?", "2", "3", "4"))
+        Assert.Equal({"v=|14.0000"}, Equation("1 - Linear Motion, v = u + at", "?", "2", "3", "4"))
         Assert.Equal({"Fao =|6.0000"}, Equation("1 - Molar Flowrate of a into reactor, Fao = (Vo)(Cao)", "?", "2", "3"))
+        Assert.False(TestHelp.Main().TextBox_equ4.Visible)
+        TestHelp.PickNode("1/s^2")
+        Assert.Equal("Variable 10 =", TestHelp.Main().Lab_equs10.Text)
+        Assert.True(TestHelp.Main().TextBox_equ10.Visible)
     End Sub
 
     <Fact>
     Public Sub Vessel_outlet_velocity_and_volume_are_solved_from_the_boxes()
-        Assert.Equal({"Variable 1 =|6.0763"}, Equation("Base opening, Outlet Velocity, u", "?", "0.97", "9.81", "2"))
-        Assert.Equal({"Variable 2 =|.9700"}, Equation("Base opening, Outlet Velocity, u", "6.0763", "?", "9.81", "2"))
-        Assert.Equal({"Variable 1 =|.0388"}, Equation("Base Opening, Outlet Volume, v", "?", "0.62", "0.01", "9.81", "2"))
+        Assert.Equal({"u=|6.0763"}, Equation("Base opening, Outlet Velocity, u", "?", "0.97", "9.81", "2"))
+        Assert.Equal({"φ=|.9700"}, Equation("Base opening, Outlet Velocity, u", "6.0763", "?", "9.81", "2"))
+        Assert.Equal({"V=|.0388"}, Equation("Base Opening, Outlet Volume, v", "?", "0.62", "0.01", "9.81", "2"))
     End Sub
 
     <Fact>
     Public Sub Maths_groups_give_the_worked_examples()
-        Assert.Equal({"Variable 5 =|.7500"}, Equation("Maths Fractions, a/b + c/d = X", "1", "2", "1", "4", "?"))
-        Assert.Equal({"Variable 1 =|14.0000"}, Equation("AS : Nth term:Tn = a + (n-1)d", "?", "2", "5", "3"))
-        Assert.Equal({"Variable 1 =|1102.5000"}, Equation("Compound Interest : F = P(1 + i)^n", "?", "1000", "2", "0.05"))
-        Assert.Equal({"Variable 1 =|5.0000"}, Equation("Straight Lines Distance between 2 points", "?", "4", "1", "5", "1"))
+        Assert.Equal({"X=|.7500"}, Equation("Maths Fractions, a/b + c/d = X", "1", "2", "1", "4", "?"))
+        Assert.Equal({"Tn=|14.0000"}, Equation("AS : Nth term:Tn = a + (n-1)d", "?", "2", "5", "3"))
+        Assert.Equal({"F=|1102.5000"}, Equation("Compound Interest : F = P(1 + i)^n", "?", "1000", "2", "0.05"))
+        Assert.Equal({"d=|5.0000"}, Equation("Straight Lines Distance between 2 points", "?", "4", "1", "5", "1"))
         Assert.Equal({"Area =|12.5664", "Circumference =|12.5664"}, Equation("Circle", "2").Take(2))
     End Sub
 
@@ -98,7 +102,7 @@ Public Class SolverTests
         Assert.Equal({"P=|12.0000"}, Equation("45 - Single Phase AC, Active power, P = I^2R", "?", "2", "3"))
         Assert.Equal({"Ca =|.6667"}, Equation("6 - Ca = Cao(1 - Xa)/(1 + (Ea)(Xa))", "?", "2", "0.5", "1"))
         Assert.Equal({"V =|2.0000"}, Equation("14 - V = (Fao(Xa2 - Xa1))/(-ra)", "?", "2", "5", "2", "3"))
-        Assert.Equal({"Variable 1 =|6.5000"}, Equation("1 - Linear Motion, v = u + at", "?", "2.5", "0.4", "10"))
+        Assert.Equal({"v=|6.5000"}, Equation("1 - Linear Motion, v = u + at", "?", "2.5", "0.4", "10"))
         Assert.Equal({"I =|5.0000"}, Equation("49 - Three Phase AC, Star Current, I = (Iph)", "?", "5"))
         Assert.NotEqual("I =", TestHelp.Main().Text)
     End Sub
@@ -117,16 +121,16 @@ Public Class SolverTests
 
     <Fact>
     Public Sub Mended_maths_solvers()
-        Assert.Equal({"Variable 2 =|2.0000"}, Equation("Maths Fractions, a/b + c/d = X", "1", "?", "1", "4", "0.75"))
-        Assert.Equal({"Variable 3 =|1.0000"}, Equation("Maths Fractions, a/b - c/d = X", "3", "4", "?", "4", "0.5"))
-        Assert.Equal({"Variable 4 =|4.0000"}, Equation("Maths Fractions, a/b / c/d = X", "1", "2", "1", "?", "2"))
-        Assert.Equal({"Variable 1 =|2.0000"}, Equation("Equilateral height", "?", "1.7320508"))
-        Assert.Equal({"Variable 3 =|5.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "?", "2"))
-        Assert.Equal({"Variable 4 =|2.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "5", "?"))
-        Assert.Equal({"Variable 1 =|887.2500"}, Equation("Annuity interest : F = P(1 + i) - r(1 + i).((1 + i)^n - 1)/i)", "?", "1000", "2", "0.05", "100"))
-        Assert.Equal({"Variable 4 =|1.0000"}, Equation("Sine Rule a/sinA = b/sinB = c/sinC", "0.5235988", "1.5707963", "1", "?", "2"))
-        Assert.Equal({"Variable 1 =|4.2426"}, Equation("Hyperbola Basic equation", "?", "4", "3", "4"))
-        Assert.Equal({"Variable 4 =|-1 or 1"}, Equation("3 - Linear Motion, s = ut + 0.5at^2", "1", "0", "2", "?"))
+        Assert.Equal({"b=|2.0000"}, Equation("Maths Fractions, a/b + c/d = X", "1", "?", "1", "4", "0.75"))
+        Assert.Equal({"c=|1.0000"}, Equation("Maths Fractions, a/b - c/d = X", "3", "4", "?", "4", "0.5"))
+        Assert.Equal({"d=|4.0000"}, Equation("Maths Fractions, a/b / c/d = X", "1", "2", "1", "?", "2"))
+        Assert.Equal({"a=|2.0000"}, Equation("Equilateral height", "?", "1.7320508"))
+        Assert.Equal({"n=|5.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "?", "2"))
+        Assert.Equal({"r=|2.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "5", "?"))
+        Assert.Equal({"F=|887.2500"}, Equation("Annuity interest : F = P(1 + i) - r(1 + i).((1 + i)^n - 1)/i)", "?", "1000", "2", "0.05", "100"))
+        Assert.Equal({"a=|1.0000"}, Equation("Sine Rule a/sinA = b/sinB = c/sinC", "0.5235988", "1.5707963", "1", "?", "2", "1.7320508"))
+        Assert.Equal({"x=|4.2426"}, Equation("Hyperbola Basic equation", "?", "4", "3", "4"))
+        Assert.Equal({"t=|-1 or 1"}, Equation("3 - Linear Motion, s = ut + 0.5at^2", "1", "0", "2", "?"))
     End Sub
 
     <Fact>
