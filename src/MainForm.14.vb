@@ -208,7 +208,7 @@ Partial Public Class MainForm
         ' exactly. A Text or ComboBox_units value with no matching label makes no conversion here.
         Select Case radioButton3.Text
             Case "grain/ft^3"
-                units_solutions(CDbl(txtunitinput.Text), 0.001)
+                units_solutions(CDbl(txtunitinput.Text), 0.0022884)
             Case "fl bf"
                 units_solutions(CDbl(txtunitinput.Text), 1.3558)
             Case "mile^2"
@@ -252,7 +252,7 @@ Partial Public Class MainForm
             Case "m^2/h"
                 units_solutions(CDbl(txtunitinput.Text), 0.00027778)
             Case "g/s cm^2"
-                units_solutions(CDbl(txtunitinput.Text), 0.01)
+                units_solutions(CDbl(txtunitinput.Text), 10)
             Case "kg/h ft^2"
                 units_solutions(CDbl(txtunitinput.Text), 0.00299)
             Case "g/s cm^2 atm"

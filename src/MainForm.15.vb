@@ -152,7 +152,7 @@ Partial Public Class MainForm
 			Case "kg/m s"
 				Call units_solutions(CDbl(txtunitinput.Text), 1)
 			Case "bar/(kg/m^3)"
-				Call units_solutions(CDbl(txtunitinput.Text), 101330)
+				Call units_solutions(CDbl(txtunitinput.Text), 100000)
 			Case "m^3/day"
 				Call units_solutions(CDbl(txtunitinput.Text), 0.000011574)
 		End Select

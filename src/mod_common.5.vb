@@ -92,7 +92,7 @@ Partial Module mod_common
                     .radioButton10.Text = "lb/US gal"
 
                 Case "Energy"
-                    .Label6.Text = "W"
+                    .Label6.Text = "J"
                     .radioButton1.Visible = True
                     .radioButton2.Visible = True
                     .radioButton3.Visible = True

@@ -71,5 +71,10 @@ Public Class UnitsTests
         Assert.Equal(".0364", Convert("Volume", "1", f.radioButton7))
         Assert.Equal("4186.8000", Convert("Spheat", "1", f.radioButton6))
         Assert.Equal("9.1134", Convert("Viscosity(ABS)", "10000", f.radioButton8))
+        Assert.Equal(".0229", Convert("Density", "10", f.radioButton3))
+        Assert.Equal("200000.0000", Convert("Henry's law", "2", f.radioButton6))
+        Assert.Equal("30.0000", Convert("Mass Trans1", "3", f.radioButton3))
+        Convert("Energy", "1", f.radioButton6)
+        Assert.Equal("J SI unit", f.Label6.Text)
     End Sub
 End Class
