@@ -56,8 +56,10 @@ Partial Friend Class Calculator
         richtxt_readout.Text = ""
         op1 = 0
         op2 = 0
-        ' Rerunning the load handler resets every counter and flag along with the two operands.
+        ' Rerunning the load handler resets every counter and flag along with the two operands;
+        ' the trig mode then follows the HYP label, which C leaves as it is.
         Calculator_Load(Me, New System.EventArgs())
+        If hyp.Visible Then trig = "hype"
     End Sub
 
     Private Sub cancelentry_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelEntry.Click

@@ -171,6 +171,14 @@ Partial Public Class MainForm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' A click on the chart option node already selected changes no selection and raises no
+    ''' AfterSelect, so the option acts here; NodeMouseClick comes before the selection changes.
+    ''' </summary>
+    Private Sub treeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles treeView1.NodeMouseClick
+        If e.Button = MouseButtons.Left AndAlso e.Node Is treeView1.SelectedNode AndAlso Not IsNothing(e.Node.Parent) AndAlso e.Node.Parent.Text = "Options" Then load_image(e.Node.Index + 2, "")
+    End Sub
+
     Private Sub chemical_node_select(ByVal node_text As String)
         Select Case node_text.ToUpper()
             Case "CHEMICAL INORGANIC PROPERTIES" : pro_fill_dat("\chemdata.dat")

@@ -57,7 +57,7 @@ Partial Friend Class frmunitset
         '
         Me.AcceptButton = Me.btnok
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(232, 134)
+        Me.ClientSize = New System.Drawing.Size(232, 160)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmbunitset)
         Me.Controls.Add(Me.lblunitset)

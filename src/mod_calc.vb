@@ -394,9 +394,9 @@ Loops:
                                 If Not Calculator.DefInstance.inv.Visible Then
                                     cur_val = Math.Cos(Ops(j + 1))
                                 Else
-                                    ' Arccosine is the arcsine form shifted by 1.5708, which is
-                                    ' close to pi/2, so x = 0 gives 1.5708.
-                                    cur_val = (Math.Atan(-1 * Ops(j + 1) / (Math.Pow(-1 * Ops(j + 1) * Ops(j + 1) + 1, 0.5)))) + 1.5708
+                                    ' Arccosine is the arcsine form shifted by pi/2, so x = 0
+                                    ' gives pi/2.
+                                    cur_val = (Math.Atan(-1 * Ops(j + 1) / (Math.Pow(-1 * Ops(j + 1) * Ops(j + 1) + 1, 0.5)))) + pi / 2
                                 End If
                             ElseIf Calculator.DefInstance.ldeg.Visible And Calculator.DefInstance.cccos.Text = "cosx" Then
                                 If Not Calculator.DefInstance.inv.Visible Then
@@ -404,7 +404,7 @@ Loops:
                                     cur_val = Math.Cos(cur_rad)
                                 Else
                                     cur_rad = Ops(j + 1) * 180 / pi
-                                    cur_rad = Math.Atan(-1 * Ops(j + 1) / (Math.Pow(-1 * Ops(j + 1) * Ops(j + 1) + 1, 0.5))) + 1.5708
+                                    cur_rad = Math.Atan(-1 * Ops(j + 1) / (Math.Pow(-1 * Ops(j + 1) * Ops(j + 1) + 1, 0.5))) + pi / 2
                                     cur_val = cur_rad * 180 / pi
                                 End If
                             End If

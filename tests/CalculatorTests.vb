@@ -54,4 +54,10 @@ Public Class CalculatorTests
         Assert.Equal("10973731.534", Keys(c.Cancel, c.rybergcon, c._Operator_4))
         Assert.Equal("1.6749286*10^-27", Keys(c.Cancel, c.mve, c._Operator_4))
     End Sub
+
+    <Fact>
+    Public Sub Hype_kept_after_C_and_inverse_cosine_in_degrees()
+        Assert.Equal("1.54308063481524", Keys(c.hy, c.Cancel, c.cccos, c._Number_1, c._Operator_6, c._Operator_4))
+        Assert.Equal(60, CDbl(Keys(c.Cancel, c.hy, c.cmd_inv_trig, c.cccos, c._Number_0, c.Decimal_Renamed, c._Number_5, c._Operator_6, c._Operator_4)), 10)
+    End Sub
 End Class
