@@ -16,11 +16,11 @@ Partial Module mod_common
         ' Solver codes of the design groups 0 to 10 and of the vessels group 18, by node index,
         ' matched by formula and by the solvers' "Only X is solved" messages; 0 has no solver.
         Dim design_codes()() As Integer = {New Integer() {378, 378, 378, 378}, _
-            New Integer() {0, 377, 368, 377, 375, 374, 373, 368, 372, 0, 0, 0, 0, 368, 0}, _
-            New Integer() {367, 366, 365, 364}, New Integer() {361, 0, 362, 0}, _
+            New Integer() {0, 377, 368, 377, 375, 374, 373, 368, 372, 0, 371, 369, 370, 368, 0}, _
+            New Integer() {367, 366, 365, 364}, New Integer() {0, 0, 362, 361}, _
             New Integer() {377, 368, 358, 356, 0, 0, 355, 354, 353, 352, 351, 0, 350, 0, 0}, _
             New Integer() {399, 398, 397, 0, 396, 0, 395}, New Integer() {394, 0, 0, 0, 0, 393, 400}, _
-            New Integer() {392, 391}, New Integer() {0, 389, 388, 0, 387, 386, 385, 384}, _
+            New Integer() {392, 391}, New Integer() {390, 389, 388, 0, 387, 386, 385, 384}, _
             New Integer() {383, 382, 381}, New Integer() {380, 379}}
         Dim vessel_codes() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 14, 30, 13, 15, 31, _
             16, 17, 18, 19, 21, 22, 20, 25, 26, 27, 0, 0, 0, 0, 0, 0}
