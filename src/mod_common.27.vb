@@ -106,6 +106,8 @@ Partial Module mod_common
                         phyans(IIf(node_index <= 44, 114 + node_index, 158 - node_index), q0, q1, q2, q3, q4, q5)
                     Case 15
                         reactans(160 + node_index, q0, q1, q2, q3, q4)
+                    Case 16 : dimensionless_equ(node_index)
+                    Case 17 : manufacturing_equ(node_index)
                     Case 18
                         If vessel_codes(node_index) = 0 Then Exit Sub
                         elect_equs_solutions(vessel_codes(node_index), q0, q1, q2, q3, q4, q5)
@@ -119,7 +121,7 @@ Partial Module mod_common
                     Case 28 : maths_areavol(node_index)
                     Case 29 : maths_forces(node_index)
                     Case Else
-                        ' Dimensionless, Manufacturing, Derivatives and Laplace have no solver.
+                        ' Derivatives and Laplace are reference tables with no solver.
                         Exit Sub
                 End Select
 

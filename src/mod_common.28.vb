@@ -1,0 +1,153 @@
+Option Strict Off
+Option Explicit On
+Partial Module mod_common
+
+    ''' <summary>
+    ''' Dimensionless Number Equations (group 16), by node index. Box 1 (q0) holds the number on the
+    ''' left-hand side and is the only one solved; the boxes that follow take the variables in the
+    ''' order they first appear on the right-hand side of the node's text. The answer goes to sum1.
+    ''' </summary>
+    Sub dimensionless_equ(ByVal node_index As Integer)
+
+        On Error GoTo L0
+
+        If MainForm.DefInstance.TextBox_equ1.Text <> "?" Then
+            MsgBox("Only " & New String() {"Ar", "Bm", "Reb", "B", "Bm", "Ca", "C", "@", "De", "DE", "Cd", "EI", "Eu", _
+                "f", "Fr", "Fr'", "He", "H", "M", "Z", "Pe", "Pn", "Po", "v+", "st", "We"}(node_index) & " is solved for in this equation")
+            sum1 = 0
+            Exit Sub
+        End If
+
+        Select Case node_index
+            Case 0 ' Ar = gL^3(dp - d)d/u^2: Ar, g, L, dp, d, u
+                sum1 = q1 * q2 ^ 3 * (q3 - q4) * q4 / q5 ^ 2
+            Case 1 ' Bm = TyL/(uiV): Bm, Ty, L, ui, V
+                sum1 = q1 * q2 / (q3 * q4)
+            Case 2 ' Reb = LVd/ui: Reb, L, V, d, ui
+                sum1 = q1 * q2 * q3 / q4
+            Case 3 ' B = Vd/(u(1 - e)s): B, V, d, u, e, s
+                sum1 = q1 * q2 / (q3 * (1 - q4) * q5)
+            Case 4 ' Bm = (dl - dg)L^2g/@: Bm, dl, dg, L, g, @
+                sum1 = (q1 - q2) * q3 ^ 2 * q4 / q5
+            Case 5 ' Ca = uV/@: Ca, u, V, @
+                sum1 = q1 * q2 / q3
+            Case 6 ' C = dV^2/b: C, d, V, b
+                sum1 = q1 * q2 ^ 2 / q3
+            Case 7 ' @ = (p - pv)/(dV^2/2): @, p, pv, d, V
+                sum1 = (q1 - q2) / (q3 * q4 ^ 2 / 2)
+            Case 8 ' De = Re/(Dc/D)^0.5: De, Re, Dc, D
+                sum1 = q1 / (q2 / q3) ^ 0.5
+            Case 9 ' DE = YW: DE, Y, W
+                sum1 = q1 * q2
+            Case 10 ' Cd = Fd/(AdV^2/2): Cd, Fd, A, d, V
+                sum1 = q1 / (q2 * q3 * q4 ^ 2 / 2)
+            Case 11 ' EI = Yu/(dL^2): EI, Y, u, d, L
+                sum1 = q1 * q2 / (q3 * q4 ^ 2)
+            Case 12 ' Eu = pf/dV^2: Eu, pf, d, V
+                sum1 = q1 / (q2 * q3 ^ 2)
+            Case 13 ' f = 2Tw/(dV^2): f, Tw, d, V
+                sum1 = 2 * q1 / (q2 * q3 ^ 2)
+            Case 14 ' Fr = V^2/(gL): Fr, V, g, L
+                sum1 = q1 ^ 2 / (q2 * q3)
+            Case 15 ' Fr' = dV^2/((dd - d)dL), as the text writes it: Fr', d, V, dd, L
+                sum1 = q1 * q2 ^ 2 / ((q3 - q1) * q1 * q4)
+            Case 16 ' He = L^2Tyd/ui^2: He, L, Ty, d, ui
+                sum1 = q1 ^ 2 * q2 * q3 / q4 ^ 2
+            Case 17 ' H = V'Wdp/(q'p'): H, V', W, dp, q', p'
+                sum1 = q1 * q2 * q3 / (q4 * q5)
+            Case 18 ' M = V/c: M, V, c
+                sum1 = q1 / q2
+            Case 19 ' Z = u/(dL@)^1/2, a square root: Z, u, d, L, @
+                sum1 = q1 / (q2 * q3 * q4) ^ 0.5
+            Case 20 ' Pe = LV/D: Pe, L, V, D
+                sum1 = q1 * q2 / q3
+            Case 21 ' Pn = aVo/(2gH): Pn, a, Vo, g, H
+                sum1 = q1 * q2 / (2 * q3 * q4)
+            Case 22 ' Po = P/(dN^3L^5): Po, P, d, N, L
+                sum1 = q1 / (q2 * q3 ^ 3 * q4 ^ 5)
+            Case 23 ' v+ = v/(Tw/d)^0.5: v+, v, Tw, d
+                sum1 = q1 / (q2 / q3) ^ 0.5
+            Case 24 ' st = f'L/V: st, f', L, V
+                sum1 = q1 * q2 / q3
+            Case 25 ' We = dV^2L/@: We, d, V, L, @
+                sum1 = q1 * q2 ^ 2 * q3 / q4
+        End Select
+
+L0:
+        Call error_pro()
+    End Sub
+
+    ''' <summary>
+    ''' Manufacturing Equations (group 17), by node index, read as dimensionless_equ reads its
+    ''' boxes: box 1 the left-hand side, the only one solved, then the right-hand side's variables
+    ''' in the order the node's text first writes them.
+    ''' </summary>
+    Sub manufacturing_equ(ByVal node_index As Integer)
+
+        On Error GoTo L0
+
+        If MainForm.DefInstance.TextBox_equ1.Text <> "?" Then
+            MsgBox("Only " & New String() {"MLT", "Tp", "Rp", "Tp", "To", "PC", "Av", "Wip", "N", "Cpc", "SPCAF", "SPPWF", _
+                "CRF", "USPWF", "SFF", "USCAF", "Tp", "D", "Cpc", "d", "S", "fr", "MRR", "Tm", "IP"}(node_index) & " is solved for in this equation")
+            sum1 = 0
+            Exit Sub
+        End If
+
+        Select Case node_index
+            Case 0 ' MLT = Nm(Tsu + To + Tno): MLT, Nm, Tsu, To, Tno
+                sum1 = q1 * (q2 + q3 + q4)
+            Case 1 ' Tp = BT/Q: Tp, BT, Q
+                sum1 = q1 / q2
+            Case 2 ' Rp = 1/Tp: Rp, Tp
+                sum1 = 1 / q1
+            Case 3 ' Tp = Tsu + To: Tp, Tsu, To
+                sum1 = q1 + q2
+            Case 4 ' To = Tm + Th + Tth: To, Tm, Th, Tth
+                sum1 = q1 + q2 + q3
+            Case 5 ' PC = WSwHRp/Nm: PC, W, Sw, H, Rp, Nm
+                sum1 = q1 * q2 * q3 * q4 / q5
+            Case 6 ' Av = (mtbf - mttr)/(mtbf): Av, mtbf, mttr
+                sum1 = (q1 - q2) / q1
+            Case 7 ' Wip = (PCV(MLT)/(SwH): Wip, PC, V, MLT, Sw, H
+                sum1 = q1 * q2 * q3 / (q4 * q5)
+            Case 8 ' N = IC/(NACF): N, IC, NA, CF
+                sum1 = q1 / (q2 * q3)
+            Case 9 ' Cpc = Cm + Nm(CoTp + Cno): Cpc, Cm, Nm, Co, Tp, Cno
+                sum1 = q1 + q2 * (q3 * q4 + q5)
+            Case 10 ' SPCAF = (1 + i)^n: SPCAF, i, n
+                sum1 = (1 + q1) ^ q2
+            Case 11 ' SPPWF = 1/(1 + i)^n: SPPWF, i, n
+                sum1 = 1 / (1 + q1) ^ q2
+            Case 12 ' CRF = i(1 + i)^n/(((1 + i)^n) -1): CRF, i, n
+                sum1 = q1 * (1 + q1) ^ q2 / ((1 + q1) ^ q2 - 1)
+            Case 13 ' USPWF = (((1 + i)^n) - 1)/(I(1 + i)^n), I being i: USPWF, i, n
+                sum1 = ((1 + q1) ^ q2 - 1) / (q1 * (1 + q1) ^ q2)
+            Case 14 ' SFF = i/((1 + i)^n) - 1): SFF, i, n
+                sum1 = q1 / ((1 + q1) ^ q2 - 1)
+            Case 15 ' USCAF = ((1 + i)^n) - 1)/i: USCAF, i, n
+                sum1 = ((1 + q1) ^ q2 - 1) / q1
+            Case 16 ' Tp = Tc + FTd: Tp, Tc, F, Td
+                sum1 = q1 + q2 * q3
+            Case 17 ' D = FTd/Tp: D, F, Td, Tp
+                sum1 = q1 * q2 / q3
+            Case 18 ' Cpc = Cm + ClTp + Ct: Cpc, Cm, Cl, Tp, Ct
+                sum1 = q1 + q2 * q3 + q4
+            Case 19 ' d = (nTc - Twc) /(nTc): d, n, Tc, Twc
+                sum1 = (q1 * q2 - q3) / (q1 * q2)
+            Case 20 ' S = (12V)/(PiD), Pi being pi: S, V, D
+                sum1 = 12 * q1 / (pi * q2)
+            Case 21 ' fr = Sf: fr, S, f
+                sum1 = q1 * q2
+            Case 22 ' MRR = 12Vfd: MRR, V, f, d
+                sum1 = 12 * q1 * q2 * q3
+            Case 23 ' Tm = L/fr: Tm, L, fr
+                sum1 = q1 / q2
+            Case 24 ' IP = MRR/Twr: IP, MRR, Twr
+                sum1 = q1 / q2
+        End Select
+
+L0:
+        Call error_pro()
+    End Sub
+
+End Module
