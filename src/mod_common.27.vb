@@ -102,8 +102,11 @@ Partial Module mod_common
                     Case 13
                         heat_equs_solutions(IIf(n_equ <= 25, n_equ + 75, 101 - n_equ), q0, q1, q2, q3, q4)
                     Case 14
-                        If node_index > 54 Then Exit Sub
-                        phyans(IIf(node_index <= 44, 114 + node_index, 158 - node_index), q0, q1, q2, q3, q4, q5)
+                        If node_index > 54 Then
+                            phyans_light(node_index)
+                        Else
+                            phyans(IIf(node_index <= 44, 114 + node_index, 158 - node_index), q0, q1, q2, q3, q4, q5)
+                        End If
                     Case 15
                         reactans(160 + node_index, q0, q1, q2, q3, q4)
                     Case 16 : dimensionless_equ(node_index)

@@ -150,4 +150,55 @@ L0:
         Call error_pro()
     End Sub
 
+    ''' <summary>
+    ''' Physics nodes "65 - Luminous flux" to "79 - Decay" (group 14, node index 55 to 67), solved for
+    ''' the box holding "?" as phyans solves its other nodes. Box 1 (q0) is the left-hand side, then
+    ''' the right-hand side's variables in the order the node's text first writes them.
+    ''' </summary>
+    Sub phyans_light(ByVal node_index As Integer)
+
+        On Error GoTo error_handler
+
+        With MainForm.DefInstance
+            Select Case node_index
+                Case 55, 56, 59, 60, 61, 64, 66
+                    ' Yv = OmIv, Qv = Yvt, Hv = Evt, Ye = OmIe, Qe = Yet, He = Eet, A = YN: x = y*z
+                    Call sf3(q0, q1, q2)
+                Case 58, 63
+                    ' Ev = Yv/A2, Ee = Ye/A2: x = y/z
+                    Call sd3(q0, q1, q2)
+                Case 57, 62
+                    ' Lv = Iv/(A1Cos(E1)), Le = Ie/(A1Cos(E1)): L, I, A1, E1 (E1 in degrees)
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = q1 / (q2 * Math.Cos(q3 * pi / 180))
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q0 * q2 * Math.Cos(q3 * pi / 180)
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = q1 / (q0 * Math.Cos(q3 * pi / 180))
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = Math.Acos(q1 / (q0 * q2)) * 180 / pi
+                    End If
+                Case 65
+                    ' A = -dn/dt: A, dn, dt
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = -q1 / q2
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = -q0 * q2
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = -q1 / q0
+                    End If
+                Case 67
+                    ' Y = ln2/(T)^0.5, the decay constant from the half-life T0.5: Y, T0.5
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = Math.Log(2) / q1
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = Math.Log(2) / q0
+                    End If
+            End Select
+        End With
+
+error_handler:
+        error_pro()
+    End Sub
+
 End Module
