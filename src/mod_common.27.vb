@@ -14,7 +14,8 @@ Partial Module mod_common
         Dim n_equ As Integer = node_index + 1
         Dim code, i As Integer
         ' Solver codes of the design groups 0 to 10 and of the vessels group 18, by node index,
-        ' matched by formula and by the solvers' "Only X is solved" messages; 0 has no solver.
+        ' matched by formula and by the solvers' "Only X is solved" messages. Codes above 400 are
+        ' design_more's; the vessels' 0 are the Hydrostatics nodes (hydrostatics_equ).
         Dim design_codes()() As Integer = {New Integer() {378, 378, 378, 378}, _
             New Integer() {0, 377, 368, 377, 375, 374, 373, 368, 372, 0, 371, 369, 370, 368, 0}, _
             New Integer() {367, 366, 365, 364}, New Integer() {0, 0, 362, 361}, _
@@ -112,8 +113,11 @@ Partial Module mod_common
                     Case 16 : dimensionless_equ(node_index)
                     Case 17 : manufacturing_equ(node_index)
                     Case 18
-                        If vessel_codes(node_index) = 0 Then Exit Sub
-                        elect_equs_solutions(vessel_codes(node_index), q0, q1, q2, q3, q4, q5)
+                        If vessel_codes(node_index) = 0 Then
+                            hydrostatics_equ(node_index)
+                        Else
+                            elect_equs_solutions(vessel_codes(node_index), q0, q1, q2, q3, q4, q5)
+                        End If
                     Case 19 : maths_fractions(node_index)
                     Case 21 : maths_series(node_index)
                     Case 23 : maths_interest(node_index)

@@ -201,4 +201,86 @@ error_handler:
         error_pro()
     End Sub
 
+    ''' <summary>
+    ''' The six Hydrostatics nodes of Vessels/Tanks/Pumps/Compressor (group 18, node index 27 to 32),
+    ''' solved for the box holding "?" as the group's other solvers are. Each case names its relation
+    ''' and the boxes in the order it reads them (box 1 is q0).
+    ''' </summary>
+    Sub hydrostatics_equ(ByVal node_index As Integer)
+
+        On Error GoTo L0
+
+        With MainForm.DefInstance
+            Select Case node_index
+                Case 27
+                    ' P1 = P2 - dgh, point 1 standing h above point 2 in a liquid of density d: P1, P2, d, g, h
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = q1 - q2 * q3 * q4
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q0 + q2 * q3 * q4
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = (q1 - q0) / (q3 * q4)
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = (q1 - q0) / (q2 * q4)
+                    ElseIf .TextBox_equ5.Text = "?" Then
+                        sum1 = (q1 - q0) / (q2 * q3)
+                    End If
+                Case 28
+                    ' P2 = P1 + dgh, point 2 lying h below point 1 in a liquid of density d: P2, P1, d, g, h
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = q1 + q2 * q3 * q4
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q0 - q2 * q3 * q4
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = (q0 - q1) / (q3 * q4)
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = (q0 - q1) / (q2 * q4)
+                    ElseIf .TextBox_equ5.Text = "?" Then
+                        sum1 = (q0 - q1) / (q2 * q3)
+                    End If
+                Case 29
+                    ' Buoyancy in a liquid, Fb = dgV (the weight of liquid displaced): Fb, d, g, V
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = q1 * q2 * q3
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q0 / (q2 * q3)
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = q0 / (q1 * q3)
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = q0 / (q1 * q2)
+                    End If
+                Case 30, 31
+                    ' 30: lift of a gas in air, Fb = (da - dg)gV: Fb, da, dg, g, V
+                    ' 31: a solid body denser than the fluid sinks with the net weight W = (ds - df)gV:
+                    ' W, ds, df, g, V
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = (q1 - q2) * q3 * q4
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q2 + q0 / (q3 * q4)
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = q1 - q0 / (q3 * q4)
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = q0 / ((q1 - q2) * q4)
+                    ElseIf .TextBox_equ5.Text = "?" Then
+                        sum1 = q0 / ((q1 - q2) * q3)
+                    End If
+                Case 32
+                    ' A solid body less dense than the fluid floats with the immersed volume
+                    ' Vi = Vds/df: Vi, V, ds, df
+                    If .TextBox_equ1.Text = "?" Then
+                        sum1 = q1 * q2 / q3
+                    ElseIf .TextBox_equ2.Text = "?" Then
+                        sum1 = q0 * q3 / q2
+                    ElseIf .TextBox_equ3.Text = "?" Then
+                        sum1 = q0 * q3 / q1
+                    ElseIf .TextBox_equ4.Text = "?" Then
+                        sum1 = q1 * q2 / q0
+                    End If
+            End Select
+        End With
+
+L0:
+        Call error_pro()
+    End Sub
+
 End Module
