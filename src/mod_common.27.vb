@@ -17,11 +17,11 @@ Partial Module mod_common
         ' matched by formula and by the solvers' "Only X is solved" messages. Codes above 400 are
         ' design_more's; the vessels' 0 are the Hydrostatics nodes (hydrostatics_equ).
         Dim design_codes()() As Integer = {New Integer() {378, 378, 378, 378}, _
-            New Integer() {0, 377, 368, 377, 375, 374, 373, 368, 372, 0, 371, 369, 370, 368, 0}, _
-            New Integer() {367, 366, 365, 364}, New Integer() {0, 0, 362, 361}, _
-            New Integer() {377, 368, 358, 356, 0, 0, 355, 354, 353, 352, 351, 0, 350, 0, 0}, _
-            New Integer() {399, 398, 397, 0, 396, 0, 395}, New Integer() {394, 0, 0, 0, 0, 393, 400}, _
-            New Integer() {392, 391}, New Integer() {390, 389, 388, 0, 387, 386, 385, 384}, _
+            New Integer() {368, 377, 368, 377, 375, 374, 373, 368, 372, 368, 371, 369, 370, 368, 368}, _
+            New Integer() {367, 366, 365, 364}, New Integer() {401, 402, 362, 361}, _
+            New Integer() {377, 368, 358, 356, 403, 404, 355, 354, 353, 352, 351, 405, 350, 406, 407}, _
+            New Integer() {399, 398, 397, 408, 396, 409, 395}, New Integer() {394, 410, 411, 412, 413, 393, 400}, _
+            New Integer() {392, 391}, New Integer() {390, 389, 388, 414, 387, 386, 385, 384}, _
             New Integer() {383, 382, 381}, New Integer() {380, 379}}
         Dim vessel_codes() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 14, 30, 13, 15, 31, _
             16, 17, 18, 19, 21, 22, 20, 25, 26, 27, 0, 0, 0, 0, 0, 0}
@@ -87,8 +87,7 @@ Partial Module mod_common
                 Select Case parent_index
                     Case 0 To 10
                         code = design_codes(parent_index)(node_index)
-                        If code = 0 Then Exit Sub
-                        design_equ(code)
+                        If code > 400 Then design_more(code) Else design_equ(code)
                     Case 11
                         distans(New Integer() {180, 181, 179, 177, 178, 176, 175}(node_index), q0, q1, q2, q3, q4, q5, q6)
                     Case 12

@@ -283,4 +283,76 @@ L0:
         Call error_pro()
     End Sub
 
+    ''' <summary>
+    ''' Design nodes of groups 0 to 10 that design_equ has no case for, by code (setup_equations'
+    ''' design_codes). Each case names the standard vessel or heat-exchanger design relation it
+    ''' solves and its boxes in read order; box 1 (q0) is the quantity the node names and, as in
+    ''' design_equ, the only one solved.
+    ''' </summary>
+    Sub design_more(ByVal designft As Integer)
+
+        On Error GoTo L0
+
+        If MainForm.DefInstance.TextBox_equ1.Text <> "?" Then
+            MsgBox("Only " & New String() {"Pc", "F", "Mx", "tau", "Fw", "Fe", "Me", "dTm", "S", "Re", "Pr", "Nu", "St", _
+                "Prc"}(designft - 401) & " is solved for in this equation")
+            sum1 = 0
+            Exit Sub
+        End If
+
+        Select Case designft
+            Case 401
+                ' Buckling of a long open-ended cylinder (two lobes), Pc = 2E/(1 - v^2)*(t/Do)^3:
+                ' Pc, E, t, Do, v
+                sum1 = 2 * q1 / (1 - q4 ^ 2) * (q2 / q3) ^ 3
+            Case 402
+                ' Load per unit length on a stiffening ring, F = Pe*Ls (external pressure times
+                ' ring spacing): F, Pe, Ls
+                sum1 = q1 * q2
+            Case 403
+                ' Bending moment at a distance x from the top of a tall vessel under a uniform
+                ' load w per unit length, Mx = w*x^2/2: Mx, w, x
+                sum1 = q1 * q2 ^ 2 / 2
+            Case 404
+                ' Torsional shear stress, tau = T/Ip*(Di/2 + t), with the polar second moment
+                ' Ip = pi/32*(Do^4 - Di^4) and Do = Di + 2t: tau, T, Di, t
+                sum1 = q1 / (pi / 32 * ((q2 + 2 * q3) ^ 4 - q2 ^ 4)) * (q2 / 2 + q3)
+            Case 405
+                ' Wind load per unit length of a tall vessel, Fw = Pw*Deff (dynamic wind pressure
+                ' times effective diameter): Fw, Pw, Deff
+                sum1 = q1 * q2
+            Case 406
+                ' Earthquake load, Fe = ae*W (seismic constant times vessel weight): Fe, ae, W
+                sum1 = q1 * q2
+            Case 407
+                ' Bending moment of an eccentric load, Me = W*L (load times its offset from the
+                ' vessel axis): Me, W, L
+                sum1 = q1 * q2
+            Case 408
+                ' True temperature difference, dTm = Ft*dTlm: dTm, Ft, dTlm
+                sum1 = q1 * q2
+            Case 409
+                ' Temperature efficiency, S = (t2 - t1)/(T1 - t1), t the cold stream, T the hot:
+                ' S, t2, t1, T1
+                sum1 = (q1 - q2) / (q3 - q2)
+            Case 410
+                ' Reynolds number, Re = rho*u*de/mu: Re, rho, u, de, mu
+                sum1 = q1 * q2 * q3 / q4
+            Case 411, 414
+                ' Prandtl number (of the condensate film for 414), Pr = Cp*mu/kf: Pr, Cp, mu, kf
+                sum1 = q1 * q2 / q3
+            Case 412
+                ' Heat-transfer factor correlation, Nu = jh*Re*Pr^0.33*(mu/muw)^0.14:
+                ' Nu, jh, Re, Pr, mu, muw
+                sum1 = q1 * q2 * q3 ^ 0.33 * (q4 / q5) ^ 0.14
+            Case 413
+                ' Heat-transfer factor correlation, St = jh*Pr^-0.67*(mu/muw)^0.14:
+                ' St, jh, Pr, mu, muw
+                sum1 = q1 * q2 ^ (-0.67) * (q3 / q4) ^ 0.14
+        End Select
+
+L0:
+        Call error_pro()
+    End Sub
+
 End Module
