@@ -144,4 +144,22 @@ Public Class SolverTests
         Assert.Empty(Answers(TestHelp.Main().P_cal, messages))
         Assert.Contains(messages, Function(m) m.Contains("Incorrect data found"))
     End Sub
+
+    <Fact>
+    Public Sub Nodes_without_a_solver_now_answer()
+        Dim value = Function(rows As String()) rows.Single().Split("|"c)(1)
+        Assert.Equal("24.2091", value(Equation("Vessel Heads, Sphere", "?", "200000", "10", "1000", "0.3")))
+        Assert.Equal(".4000", value(Equation("S Value", "?", "60", "20", "120")))
+        Assert.Equal("2.0000", value(Equation("Mach Number, M = V/c", "?", "680", "340")))
+        Assert.Equal("2.0000", value(Equation("Manufacturing , Rp = 1/Tp", "?", "0.5")))
+        Assert.Equal("6.0000", value(Equation("65 - Luminous flux, Yv = OmIv", "?", "2", "3")))
+        Assert.Equal("2.0000", value(Equation("65 - Luminous flux, Yv = OmIv", "6", "?", "3")))
+        Assert.Equal("199425.0000", value(Equation("Hydrostatics, Fluid Pressure Distribution, P2", "?", "101325", "1000", "9.81", "10")))
+        Dim messages As List(Of String) = Nothing
+        TestHelp.PickNode("Mach Number, M = V/c")
+        TestHelp.Main().TextBox_equ1.Text = "2"
+        TestHelp.Main().TextBox_equ2.Text = "?"
+        Answers(TestHelp.Main().P_cal, messages)
+        Assert.Contains(messages, Function(m) m.Contains("Only M is solved for in this equation"))
+    End Sub
 End Class
