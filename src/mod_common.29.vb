@@ -20,6 +20,7 @@ Partial Module mod_common
                 End Select
             Case 1 ' Membrane Stresses
                 Select Case node_index
+                    Case 0 : equ_box_names = "σ1,P,r2,t"
                     Case 1 : equ_box_names = "σ1,P,D,t"
                     Case 2 : equ_box_names = "σ2,P,D,t"
                     Case 3 : equ_box_names = "σ,P,D,t"
@@ -28,7 +29,11 @@ Partial Module mod_common
                     Case 6 : equ_box_names = "σ,P,a,b,t"
                     Case 7 : equ_box_names = "σ1,P,a,t"
                     Case 8 : equ_box_names = "σ2,P,a,t,b"
+                    Case 9 : equ_box_names = "σ1,P,r,t"
+                    Case 10 : equ_box_names = "σ2,P,r,t,sin θ,R"
+                    Case 11, 12 : equ_box_names = "σ2,P,r,t,R,r"
                     Case 13 : equ_box_names = "σ,P,Rc,t"
+                    Case 14 : equ_box_names = "σ1,P,rk,t"
                 End Select
             Case 2 ' Thin-walled vessels under internal pressure
                 Select Case node_index
@@ -39,6 +44,8 @@ Partial Module mod_common
                 End Select
             Case 3 ' Vessels under external pressure
                 Select Case node_index
+                    Case 0 : equ_box_names = "Pc,E,t,Do,ν"
+                    Case 1 : equ_box_names = "F,Pe,Ls"
                     Case 2 : equ_box_names = "Pc,E,Ir,Dr"
                     Case 3 : equ_box_names = "Pc,E,t,Rs,ν"
                 End Select
@@ -48,24 +55,35 @@ Partial Module mod_common
                     Case 1 : equ_box_names = "σh,P,Di,t"
                     Case 2 : equ_box_names = "σw,W,Di,t"
                     Case 3 : equ_box_names = "σb,M,Iv,Di,t"
+                    Case 4 : equ_box_names = "Mx,w,x"
+                    Case 5 : equ_box_names = "τ,T,Di,t"
                     Case 6 : equ_box_names = "S1,s1,s0,e"
                     Case 7 : equ_box_names = "S2,s1,s0,e"
                     Case 8 : equ_box_names = "σ3,P"
                     Case 9 : equ_box_names = "Wv,Cv,Dm,ρm,g,Hv,t"
                     Case 10 : equ_box_names = "Wv,Cv,Dm,Hv,t"
+                    Case 11 : equ_box_names = "Fw,Pw,Deff"
                     Case 12 : equ_box_names = "Pw,Cd,ρa,uw"
+                    Case 13 : equ_box_names = "Fe,ae,W"
+                    Case 14 : equ_box_names = "Me,W,L"
                 End Select
             Case 5 ' Heat Transfer, Exchangers
                 Select Case node_index
                     Case 0 : equ_box_names = "Nt,K1,Db,do,n1"
                     Case 1 : equ_box_names = "Db,do,Nt,K1,n1"
                     Case 2 : equ_box_names = "dTlm,t2,t1,T2,T1"
+                    Case 3 : equ_box_names = "dTm,Ft,dTlm"
                     Case 4 : equ_box_names = "R,T1,T2,t2,t1"
+                    Case 5 : equ_box_names = "S,t2,t1,T1"
                     Case 6 : equ_box_names = "Ft,R,S"
                 End Select
             Case 6 ' Heat Transfer Data, Turbulent Flow
                 Select Case node_index
                     Case 0 : equ_box_names = "Nu,C,Re,Pr,μ,μw"
+                    Case 1 : equ_box_names = "Re,ρ,u,de,μ"
+                    Case 2 : equ_box_names = "Pr,Cp,μ,kf"
+                    Case 3 : equ_box_names = "Nu,jh,Re,Pr,μ,μw"
+                    Case 4 : equ_box_names = "St,jh,Pr,μ,μw"
                     Case 5 : equ_box_names = "St,C,Re,Pr"
                     Case 6 : equ_box_names = "E,Krv"
                 End Select
@@ -76,8 +94,10 @@ Partial Module mod_common
                 End Select
             Case 8 ' Condensers
                 Select Case node_index
+                    Case 0 : equ_box_names = "(hc)v,kL,ρL,ρv,g,μL,Γ"
                     Case 1 : equ_box_names = "Zv,Wc,Nt,d"
                     Case 2 : equ_box_names = "Rec,Γ,μ"
+                    Case 3 : equ_box_names = "Prc,Cp,μL,kL"
                     Case 4 : equ_box_names = "(hc)l,kL,ρL,ρv,g,μL,Γ"
                     Case 5 : equ_box_names = "(hc)s,kL,ρL,ρv,g,μL,Γ"
                     Case 6 : equ_box_names = "dTlm,t2,t1,t3"
@@ -173,7 +193,7 @@ Partial Module mod_common
                     Case 64 : equ_box_names = "He,Ee,t"
                     Case 65 : equ_box_names = "A,dn,dt"
                     Case 66 : equ_box_names = "A,Y,N"
-                    Case 67 : equ_box_names = "Y,T"
+                    Case 67 : equ_box_names = "Y,T0.5"
                 End Select
             Case 16 ' Dimensionless Numbers: left-hand side, then the right-hand side as written
                 Select Case node_index
@@ -207,14 +227,14 @@ Partial Module mod_common
             Case 17 ' Manufacturing: left-hand side, then the right-hand side as written
                 Select Case node_index
                     Case 0 : equ_box_names = "MLT,Nm,Tsu,To,Tno"
-                    Case 1 : equ_box_names = "Tp,B,T,Q"
+                    Case 1 : equ_box_names = "Tp,BT,Q"
                     Case 2 : equ_box_names = "Rp,Tp"
                     Case 3 : equ_box_names = "Tp,Tsu,To"
                     Case 4 : equ_box_names = "To,Tm,Th,Tth"
                     Case 5 : equ_box_names = "PC,W,Sw,H,Rp,Nm"
                     Case 6 : equ_box_names = "Av,mtbf,mttr"
                     Case 7 : equ_box_names = "Wip,PC,V,MLT,Sw,H"
-                    Case 8 : equ_box_names = "N,IC,NACF"
+                    Case 8 : equ_box_names = "N,IC,NA,CF"
                     Case 9 : equ_box_names = "Cpc,Cm,Nm,Co,Tp,Cno"
                     Case 10 : equ_box_names = "SPCAF,i,n"
                     Case 11 : equ_box_names = "SPPWF,i,n"
@@ -243,8 +263,8 @@ Partial Module mod_common
                     Case 6 : equ_box_names = "V,μ,b,g,h1,h2"
                     Case 7 : equ_box_names = "u,φ,g,h,p,ρ"
                     Case 8 : equ_box_names = "V,μ,A,g,h,p,ρ"
-                    Case 9 : equ_box_names = "u,φ,p,ρ"
-                    Case 10 : equ_box_names = "V,μ,A,p,ρ"
+                    Case 9 : equ_box_names = "V,μ,A,p,ρ"
+                    Case 10 : equ_box_names = "u,φ,p,ρ"
                     Case 11 : equ_box_names = "VB,Cv,d2,d1,p1,p2,ρ"
                     Case 12 : equ_box_names = "Q,d,u"
                     Case 13 : equ_box_names = "Qm,A1,A2,p1,p2,ρ,C"
@@ -261,6 +281,12 @@ Partial Module mod_common
                     Case 24 : equ_box_names = "Nre,D,u,ρ,μ"
                     Case 25 : equ_box_names = "Ns,N,Q,H"
                     Case 26 : equ_box_names = "Ds,D,H,Q"
+                    Case 27 : equ_box_names = "P1,P2,d,g,h"
+                    Case 28 : equ_box_names = "P2,P1,d,g,h"
+                    Case 29 : equ_box_names = "Fb,d,g,V"
+                    Case 30 : equ_box_names = "Fb,da,dg,g,V"
+                    Case 31 : equ_box_names = "W,ds,df,g,V"
+                    Case 32 : equ_box_names = "Vi,V,ds,df"
                 End Select
             Case 19 ' Maths Fractions
                 equ_box_names = "a,b,c,d,X"
@@ -304,7 +330,7 @@ Partial Module mod_common
                     Case 10 : equ_box_names = "r,g,f,c"
                     Case 11 : equ_box_names = "x,a"
                     Case 12 : equ_box_names = "y,b"
-                    Case 13 : equ_box_names = "x,y,a,b"
+                    Case 13 : equ_box_names = "x,a,b,y"
                     Case 14 : equ_box_names = "e,a,b"
                     Case 15 : equ_box_names = "θ,b,a"
                     Case 16 : equ_box_names = "r,b,a"

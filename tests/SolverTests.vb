@@ -129,7 +129,7 @@ Public Class SolverTests
         Assert.Equal({"r=|2.0000"}, Equation("GS : Nth term: Tn = ar^(n-1)", "48", "3", "5", "?"))
         Assert.Equal({"F=|887.2500"}, Equation("Annuity interest : F = P(1 + i) - r(1 + i).((1 + i)^n - 1)/i)", "?", "1000", "2", "0.05", "100"))
         Assert.Equal({"a=|1.0000"}, Equation("Sine Rule a/sinA = b/sinB = c/sinC", "0.5235988", "1.5707963", "1", "?", "2", "1.7320508"))
-        Assert.Equal({"x=|4.2426"}, Equation("Hyperbola Basic equation", "?", "4", "3", "4"))
+        Assert.Equal({"x=|6.6667"}, Equation("Hyperbola Basic equation", "?", "4", "3", "4"))
         Assert.Equal({"t=|-1 or 1"}, Equation("3 - Linear Motion, s = ut + 0.5at^2", "1", "0", "2", "?"))
     End Sub
 
@@ -225,5 +225,22 @@ Public Class SolverTests
         Assert.Equal({"a = ", "b = "}, {f._dis_x_0.Text, f._dis_x_1.Text})
         f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "12" : f.txt_x1.Text = "3" : f.txt_x2.Text = "3"
         Assert.Equal({"ra =|-6.0000", "moa =|-9.0000", "mob =|9.0000"}, Answers(f.tcal, messages))
+    End Sub
+
+    <Fact>
+    Public Sub Nodes_without_a_solver_now_answer()
+        Assert.Equal({"24.2091"}, Values(Equation("Vessel Heads, Sphere", "?", "200000", "10", "1000", "0.3")))
+        Assert.Equal({".4000"}, Values(Equation("S Value", "?", "60", "20", "120")))
+        Assert.Equal({"2.0000"}, Values(Equation("Mach Number, M = V/c", "?", "680", "340")))
+        Assert.Equal({"2.0000"}, Values(Equation("Manufacturing , Rp = 1/Tp", "?", "0.5")))
+        Assert.Equal({"6.0000"}, Values(Equation("65 - Luminous flux, Yv = OmIv", "?", "2", "3")))
+        Assert.Equal({"2.0000"}, Values(Equation("65 - Luminous flux, Yv = OmIv", "6", "?", "3")))
+        Assert.Equal({"199425.0000"}, Values(Equation("Hydrostatics, Fluid Pressure Distribution, P2", "?", "101325", "1000", "9.81", "10")))
+        Dim messages As List(Of String) = Nothing
+        TestHelp.PickNode("Mach Number, M = V/c")
+        TestHelp.Main().TextBox_equ1.Text = "2"
+        TestHelp.Main().TextBox_equ2.Text = "?"
+        Answers(TestHelp.Main().P_cal, messages)
+        Assert.Contains(messages, Function(m) m.Contains("Only M is solved for in this equation"))
     End Sub
 End Class
