@@ -137,7 +137,7 @@ Partial Module mod_common
                         ' 1/3 is floating division in VB, so the exponent is 0.333 and not 0. q2 <
                         ' q3 makes the base negative, and Pow then returns NaN. Cases 387 and 390
                         ' differ from this one only in the leading coefficient.
-                        sum1 = CDbl(0.76 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 / q6), 1 / 3))
+                        sum1 = CDbl(0.76 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 * q6), 1 / 3))
                     Else
                         MsgBox("Only (hc)s is solved for in this equation")
                         sum1 = 0
@@ -149,7 +149,7 @@ Partial Module mod_common
 
                     'hcn =0.95*λTn*(v*P)^1/3  , solved for hcn
                     If (.TextBox_equ1.Text = "?") Then
-                        sum1 = CDbl(0.95 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 / q6), 1 / 3))
+                        sum1 = CDbl(0.95 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 * q6), 1 / 3))
                     Else
                         MsgBox("Only (hc)l is solved for in this equation")
                         sum1 = 0
@@ -178,11 +178,11 @@ Partial Module mod_common
                 Case 390 '*******************************************************************************
 
                     '' For equation
-                    'hclo =0.0926*λTn*(v*P)^1/3  , solved for (hc)_2
+                    'hclo =0.926*λTn*(v*P)^1/3  , solved for (hc)_2
                     If (.TextBox_equ1.Text = "?") Then
-                        sum1 = CDbl(0.0926 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 / q6), 1 / 3))
+                        sum1 = CDbl(0.926 * q1 * Pow(q2 * (q2 - q3) * q4 / (q5 * q6), 1 / 3))
                     Else
-                        MsgBox("Only (hc)s is solved for in this equation")
+                        MsgBox("Only (hc)v is solved for in this equation")
                         sum1 = 0
                     End If
 

@@ -379,7 +379,7 @@ Partial Module mod_common
                         .lab_ans_2.Text = "Work Overcoming Friction, (J)"
                         .lab_ans_3.Text = "Work overcoming air resistance, (J)"
                         .lab_ans_4.Text = "Net Work,(J)"
-                        .lab_ans_5.Text = "Area of Cylinder,(mm^2)"
+                        .lab_ans_5.Text = "Area of Cylinder,(m^2)"
                         anssol_true(5)
                         .lab_ans_prs_7.Text = Format(sum2, strunit_set)
                         .lab_ans_prs_8.Text = Format(sum3, strunit_set)

@@ -157,6 +157,7 @@ Public Class SolverTests
         Assert.False(TestHelp.Main().TextBox_equ6.Visible)
         Assert.Equal({".0118", "7.0686", "35.3429"}, Situation("Conduction through Fins", "0.1", "0.05", "80", "10", "50", "30", "20", "1"))
         Assert.True(TestHelp.Main().TextBox_equ8.Visible)
+        Assert.Equal("Area of Cylinder,(m^2)|.0079", Solve("Situation solvers", "Piston, changing Volume, at constant pressure", Nothing, "500", "100", "200", "100", "101.3")(4))
     End Sub
 
     <Fact>
@@ -196,6 +197,10 @@ Public Class SolverTests
         Assert.Equal({"2.5500"}, Values(Equation("Bending Stress", "?", "2e6", "4e8", "1000", "10")))
         Assert.Equal({".8829"}, Values(Equation("Ft Value", "?", "2", "0.3")))
         Assert.Equal({"909.0909"}, Values(Equation("Partial Condensers, hcg", "?", "1000", "2", "4", "5000")))
+        Dim film = {"?", "0.6", "1000", "1", "9.81", "0.001", "0.1"}
+        Assert.Equal({"2561.5750"}, Values(Equation("Condensation inside and outside vertical tubes, (hc)v", film)))
+        Assert.Equal({"2627.9657"}, Values(Equation("Condensation outside horizontal tubes, (hc)l", film)))
+        Assert.Equal({"2102.3725"}, Values(Equation("Condensation inside horizontal tubes, (hc)s", film)))
         Assert.Equal({".4975"}, Values(Equation("Pipe Thickness, t", "?", "10", "100", "100")))
         Assert.Equal({"1.0003"}, Values(Equation("Pumps, Power Output", "?", "1800000", "2")))
     End Sub
