@@ -222,7 +222,7 @@ eh:
 			' that no handler in this sub catches.
 			lword = VB.Left(Readout.Text, spcpos - 1)
 			sword = VB.Right(Readout.Text, Len(Readout.Text) - spcpos)
-			Readout.Text = ((((lword & "'") & (rword * 60)) & "'") & (sword * 3600)) 'convert decimal to minutes and seconds
+			Readout.Text = ((((lword & "'") & Fix((Val(Readout.Text) - Val(lword)) * 60)) & "'") & (((Val(Readout.Text) - Val(lword)) * 60 - Fix((Val(Readout.Text) - Val(lword)) * 60)) * 60)) 'convert decimal to minutes and seconds
 		Else
 			' With no decimal part recorded, zero minutes are appended.
 			Readout.Text = Readout.Text & "'00"
@@ -372,9 +372,10 @@ eh:
 	End Sub
 	
 	Private Sub itan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles itan.Click
-		' ok holds 1 - x squared; only inputs with x squared above 2 are turned away here.
+		On Error GoTo eh
+		' ok holds 1 - x squared; only inputs with x squared above 1 are turned away here.
 		ok = -1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1
-		If ok < -1 Then 'check if value is within range
+		If ok < 0 Then 'check if value is within range
 			MsgBox("Error : cannot solve ! incorrect value range", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Calculator")
 			Exit Sub
 		End If
@@ -386,9 +387,12 @@ eh:
 			iss = System.Math.Atan(CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5))
 			Readout.Text = CStr(ic / iss)
 		Else
-			y = 1 / ((System.Math.Atan(-1 * CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)) + 1.5708) / System.Math.Atan(CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)))
-			Readout.Text = CStr(y * 180 / 3.415927)
+			y = ((System.Math.Atan(-1 * CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)) + 1.5708) / System.Math.Atan(CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)))
+			Readout.Text = CStr(y * 180 / System.Math.PI)
 		End If
+		Exit Sub
+eh: 
+		cal_error()
 	End Sub
 	
 	Private Sub kn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kn.Click
