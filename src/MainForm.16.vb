@@ -289,6 +289,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         ' Setting Handled stops the TextBox from inserting the character.
         If KeyAscii = 0 Then
