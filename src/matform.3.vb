@@ -70,7 +70,7 @@ Partial Friend Class matform
         Me._m1_194.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._m1_194.ForeColor = System.Drawing.SystemColors.WindowText
         Me.m1.SetIndex(_m1_194, CType(194, Short))
-        Me._m1_194.Location = New System.Drawing.Point(356, 128)
+        Me._m1_194.Location = New System.Drawing.Point(356, 105)
         Me._m1_194.MaxLength = 0
         Me._m1_194.Name = "_m1_194"
         Me._m1_194.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -86,7 +86,7 @@ Partial Friend Class matform
         Me._m1_195.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._m1_195.ForeColor = System.Drawing.SystemColors.WindowText
         Me.m1.SetIndex(_m1_195, CType(195, Short))
-        Me._m1_195.Location = New System.Drawing.Point(356, 105)
+        Me._m1_195.Location = New System.Drawing.Point(356, 128)
         Me._m1_195.MaxLength = 0
         Me._m1_195.Name = "_m1_195"
         Me._m1_195.RightToLeft = System.Windows.Forms.RightToLeft.No
