@@ -126,9 +126,13 @@ L0:
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Select Case KeyAscii
             Case 47 'FORWARD SLASH
+                KeyAscii = 0
             Case 32 To 44 'SPECIAL CHARACTERS
+                KeyAscii = 0
             Case 58 To 62 '(MISC symbols).
+                KeyAscii = 0
             Case 64 To 126 'LETTERS AND SPECIAL CHARACTERS
+                KeyAscii = 0
             Case Else
         End Select
         If KeyAscii = 0 Then
@@ -301,7 +305,7 @@ L0:
             x11(x).Text = ""
             x11(x).Visible = False
         Next x
-        For x = 1 To 99
+        For x = 0 To 99
             smat(x).Text = ""
         Next x
 
