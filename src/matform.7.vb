@@ -260,9 +260,13 @@ matset_Click_Error:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Select Case KeyAscii
 			Case Asc("/")
+				KeyAscii = 0
 			Case Asc(" ") To Asc(",")
+				KeyAscii = 0
 			Case Asc(":") To (Asc(">"))
+				KeyAscii = 0
 			Case Asc("@") To Asc("~")
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -307,9 +311,13 @@ matsub_Click_Error:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Select Case KeyAscii
 			Case Asc("/")
+				KeyAscii = 0
 			Case Asc(" ") To Asc(",")
+				KeyAscii = 0
 			Case Asc(":") To (Asc(">"))
+				KeyAscii = 0
 			Case Asc("@") To Asc("~")
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
