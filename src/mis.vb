@@ -89,6 +89,7 @@ Err_er:
 			' 57 goes to ascii_check.
 			Case 47, System.Windows.Forms.Keys.Delete, 32 To 45, 58 To 126
 				ascii_check()
+				keyAscii = 0
 		End Select
 		If keyAscii = 0 Then
 			eventArgs.Handled = True
