@@ -37,7 +37,7 @@ Partial Module mod_common
 				ElseIf ref_to_mainform.TextBox_equ2.Text = "?" Then 
 					sum1 = CDbl(CStr(val0 / (1 - val2)))
 				ElseIf ref_to_mainform.TextBox_equ3.Text = "?" Then 
-					sum1 = CDbl(CStr(-(val0 / val1 - - 1)))
+					sum1 = CDbl(CStr(-(val0 / val1 - 1)))
 				End If
 			Case 162 ' double loop
 				If ref_to_mainform.TextBox_equ1.Text = "?" Then
@@ -47,9 +47,9 @@ Partial Module mod_common
 				ElseIf ref_to_mainform.TextBox_equ2.Text = "?" Then 
 					sum1 = CDbl(CStr(val0 / (1 - (-val2 * val3))))
 				ElseIf ref_to_mainform.TextBox_equ3.Text = "?" Then 
-					sum1 = CDbl(CStr(val0 / (val1 - 1) / val3))
+					sum1 = CDbl(CStr((val0 / val1 - 1) / val3))
 				ElseIf ref_to_mainform.TextBox_equ4.Text = "?" Then 
-					sum1 = CDbl(CStr(val0 / (val1 - 1) / val2))
+					sum1 = CDbl(CStr((val0 / val1 - 1) / val2))
 				End If
 			Case 163 ' number of puffed cathodes (scheme b)
 				If ref_to_mainform.TextBox_equ1.Text = "?" Then
