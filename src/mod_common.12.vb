@@ -646,9 +646,15 @@ Partial Module mod_common
                     ElseIf .TextBox_equ2.Text = "?" Then
                         sum1 = Val(val0) * (Math.Sin(Val(val3)) / Math.Sin(Val(val2)))
                     ElseIf .TextBox_equ3.Text = "?" Then
-                        sum1 = (Val(val0) / Val(val1)) * Math.Sin(Val(val3))
+                        Dim k As Double
+                        k = (Val(val0) / Val(val1)) * Math.Sin(Val(val3))
+                        'arcsin(k) through atan
+                        sum1 = Math.Atan(k / Math.Sqrt(-k * k + 1))
                     ElseIf .TextBox_equ4.Text = "?" Then
-                        sum1 = (Val(val1) * Math.Sin(Val(val2))) / Val(val0)
+                        Dim k As Double
+                        k = (Val(val1) * Math.Sin(Val(val2))) / Val(val0)
+                        'arcsin(k) through atan
+                        sum1 = Math.Atan(k / Math.Sqrt(-k * k + 1))
                     End If
                     '------------------------------------------------------------------------------
 
@@ -671,9 +677,9 @@ Partial Module mod_common
                     '--------------------------------------------------------------------------------=
                 Case 144
                     'Find lamba
-                    'v = x*y^2 / z
+                    'tan(v) = x*y^2 / z
                     If .TextBox_equ1.Text = "?" Then
-                        sum1 = (Val(val1) * Val(val2) ^ 2) / Val(val3)
+                        sum1 = Math.Atan((Val(val1) * Val(val2) ^ 2) / Val(val3))
                     ElseIf .TextBox_equ2.Text = "?" Then
                         ' When another field is unknown, the first field is read as an angle in
                         ' radians and its tangent is used.
@@ -689,9 +695,9 @@ Partial Module mod_common
                     '--------------------------------------------------------------------------------=
                 Case 145
                     'Find lamba
-                    'v = x / y
+                    'tan(v) = x / y
                     If .TextBox_equ1.Text = "?" Then
-                        sum1 = Val(val1) / Val(val2)
+                        sum1 = Math.Atan(Val(val1) / Val(val2))
                     ElseIf .TextBox_equ2.Text = "?" Then
                         ' The first field is read as an angle in radians and its tangent is used.
                         sum1 = Math.Tan(Val(val0)) * Val(val2)
