@@ -596,13 +596,13 @@ Partial Friend Module mod_common
                         sum1 = h_3 * h_4 ^ h_5 / h_2 ^ h_5
                     ElseIf .TextBox_equ2.Text = "?" Then
 
-                        sum1 = h_3 * h_4 ^ h_5 / h_1 ^ h_5
+                        sum1 = h_4 * (h_3 / h_1) ^ (1 / h_5)
                     ElseIf .TextBox_equ3.Text = "?" Then
 
                         sum1 = h_1 * h_2 ^ h_5 / h_4 ^ h_5
                     ElseIf .TextBox_equ4.Text = "?" Then
 
-                        sum1 = h_1 * h_2 ^ h_5 / h_3 ^ h_5
+                        sum1 = h_2 * (h_1 / h_3) ^ (1 / h_5)
                     End If
                 Case 90
                     If .TextBox_equ1.Text = "?" Then
