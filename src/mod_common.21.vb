@@ -100,6 +100,10 @@ Partial Module mod_common
 					
 					._Lab_an_2.Text = "Angle 3 ="
 					._Lab_an_3.Text = "Angle 4 ="
+					
+					._dis_x_0.Text = "x1 ="
+					._dis_x_1.Text = "x2 ="
+					._dis_x_2.Text = "x3 ="
 				Case 1 '''--------SIMPLE SUPPORT--------
 					._Lab_an_2.Visible = True
 					._Lab_an_3.Visible = True
