@@ -20,7 +20,7 @@ Partial Module mod_common
             ' jumps to err_trap.
             filenum = FreeFile()
             .SaveFileDialog1.Filter = "Data File (*.dat)|*.dat"
-            .SaveFileDialog1.ShowDialog()
+            If .SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             Select Case general_print
                 Case 1
 
@@ -116,6 +116,7 @@ err_trap:
             Case 32755
             Case Else
         End Select
+        FileClose(filenum)
     End Sub
 
     

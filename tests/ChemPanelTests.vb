@@ -57,10 +57,13 @@ Public Class ChemPanelTests
         Assert.Equal({"Feed Totals|60.0000|", "Total Feed|60.0000|", "Prod. Totals||120.0000", "TotalProd.|120.0000|", "Phase Change|.0000|", "Total Heat|60.0000|"},
                      Enumerable.Range(6, 6).Select(Function(r) Cells(g, r, 3)))
 
-        Dim path = IO.Path.GetTempFileName()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         f.SaveFileDialog1.FileName = path
-        TestHelp.Dialogs(Sub() f.Command2.PerformClick())
+        TestHelp.Dialogs(Sub() f.Command2.PerformClick(), accept:=True)
         Assert.Equal("""" & "Total Heat".PadRight(20) & " | " & "60.0000".PadRight(20) & " | " & "".PadRight(20) & " | """, IO.File.ReadAllLines(path)(11))
+        IO.File.Delete(path)
+        TestHelp.Dialogs(Sub() f.Command2.PerformClick())
+        Assert.False(IO.File.Exists(path))
     End Sub
 
     Private Shared Function Frame_alone(ByVal f As MainForm, ByVal frame As GroupBox) As Boolean

@@ -57,10 +57,11 @@ Friend Module TestHelp
     End Function
 
     ''' <summary>
-    ''' Runs act; every window that opens modally meanwhile is closed at once. Returns the text each
-    ''' showed (caption, control texts and, for a message box, its message).
+    ''' Runs act; every window that opens modally meanwhile is closed at once, or accepted
+    ''' through its accept button if accept is set. Returns the text each showed (caption, control
+    ''' texts and, for a message box, its message).
     ''' </summary>
-    Function Dialogs(ByVal act As Action) As List(Of String)
+    Function Dialogs(ByVal act As Action, Optional ByVal accept As Boolean = False) As List(Of String)
         Dim seen As New List(Of String)
         Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible))
         Dim timer As New Timer() With {.Interval = 50}
@@ -68,7 +69,7 @@ Friend Module TestHelp
                                    For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If f.Visible AndAlso f.Modal AndAlso Not before.Contains(f) Then
                                            seen.Add(ShownText(f))
-                                           f.Close()
+                                           If accept Then f.AcceptButton.PerformClick() Else f.Close()
                                        End If
                                    Next
                                End Sub
