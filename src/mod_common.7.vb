@@ -118,16 +118,16 @@ Partial Module mod_common
                 'thermal conductivities  for liquids (wilson and lewis)
                 Dim ans_M, ans_Cp, ans_Dens As Double
                 ans_M = Val(MainForm.DefInstance.txt_chem_1.Text)
-                ans_Cp = Val(MainForm.DefInstance.txt_chem_2.Text)
-                ans_Dens = Val(MainForm.DefInstance.txt_chem_3.Text)
+                ans_Dens = Val(MainForm.DefInstance.txt_chem_2.Text)
+                ans_Cp = Val(MainForm.DefInstance.txt_chem_3.Text)
                 With frmsolutions.DefInstance
                     .lab_ans_1.Visible = True
                     .lab_ans_prs_7.Visible = True
                     .lab_ans_1.Text = "Thermal Conductivity, k ,(w/mC) ="
                     .lab_solution.Text = "Thermal Conductivity Liquids"
-                    ' Example: Cp = 2 and M = 16 give (16 / 16)^(1/3) = 1, so k = 3.56e-5 *
-                    ' density.
-                    .lab_ans_prs_7.Text = Format(3.56 * 10 ^ -5 * ans_Dens * ((ans_Cp ^ 4 / ans_M) ^ (1 / 3)), strunit_set)
+                    ' Example: density = 2 and M = 16 give (16 / 16)^(1/3) = 1, so k = 3.56e-5 *
+                    ' Cp.
+                    .lab_ans_prs_7.Text = Format(3.56 * 10 ^ -5 * ans_Cp * ((ans_Dens ^ 4 / ans_M) ^ (1 / 3)), strunit_set)
                 End With
                 'thermal conductivities  for gases
             Case "THERM_GASES"
