@@ -104,6 +104,7 @@ error_handler:
         Select Case KeyAscii
             Case 47, 46, 32 To 45, 58 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
