@@ -309,12 +309,12 @@ Partial Class oxy
 		_Line4_0.BackColor = System.Drawing.SystemColors.WindowText
 		_Line4_0.Location = New System.Drawing.Point(22, 178)
 		_Line4_0.Name = "_Line4_0"
-		_Line4_0.Size = New System.Drawing.Size(0, 8)
+		_Line4_0.Size = New System.Drawing.Size(1, 8)
 		_Line4_0.TabIndex = 32
 		_Line3_0.BackColor = System.Drawing.SystemColors.WindowText
 		_Line3_0.Location = New System.Drawing.Point(34, 198)
 		_Line3_0.Name = "_Line3_0"
-		_Line3_0.Size = New System.Drawing.Size(15, 0)
+		_Line3_0.Size = New System.Drawing.Size(15, 1)
 		_Line3_0.TabIndex = 33
 		_Line2_0.BackColor = System.Drawing.SystemColors.WindowText
 		_Line2_0.Location = New System.Drawing.Point(34, 193)
