@@ -128,6 +128,7 @@ sendnumberout:
 			' Digits 48-57 and control keys such as Backspace skip ascii_check.
 			Case 47, 46, 32 To 45, 58 To 126
 				ascii_check()
+				KeyAscii = 0
 				
 		End Select
 		If KeyAscii = 0 Then
