@@ -99,6 +99,7 @@ loop_error:
             ' Printable characters except digits 48 to 57; digits and control keys skip the check.
             Case 47, 46, 32 To 45, 58 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
