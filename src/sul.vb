@@ -89,6 +89,7 @@ L0:     error_pro()
             ' to 57.
             Case 47, 46, 32 To 45, 58 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
