@@ -305,6 +305,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -315,6 +316,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -325,6 +327,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -335,6 +338,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -348,6 +352,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -358,6 +363,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -368,6 +374,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -378,6 +385,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -388,6 +396,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -398,6 +407,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -408,6 +418,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -418,6 +429,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -428,6 +440,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -438,6 +451,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -451,6 +465,7 @@ Partial Public Class MainForm
         Select Case KeyAscii
             Case 32 To 44, 47, 58 To 62, 64 To 126
                 ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True

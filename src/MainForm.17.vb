@@ -21,8 +21,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -35,8 +37,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -49,8 +53,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -63,8 +69,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -77,8 +85,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -91,8 +101,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -105,8 +117,10 @@ Partial Public Class MainForm
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True

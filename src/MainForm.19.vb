@@ -451,6 +451,7 @@ e0:
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126 ' Excludes others Except Numbers
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		
 		If KeyAscii = 0 Then
@@ -464,6 +465,7 @@ e0:
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126 ' Excludes others Except Numbers
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		
 		If KeyAscii = 0 Then
@@ -477,6 +479,7 @@ e0:
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126 ' Excludes others Except Numbers
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		
 		If KeyAscii = 0 Then

@@ -23,6 +23,7 @@ Partial Public Class MainForm
 				' ascii_check takes no arguments, so it is given neither the key nor the box.
 				' Which keys reach it is decided only by the ranges above.
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		' Setting Handled to True keeps the character out of the box. When this test is false, the
 		' key is inserted as typed.
@@ -35,6 +36,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -45,6 +47,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -62,6 +65,7 @@ Partial Public Class MainForm
 			' symbol above '9' goes to the check.
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -72,6 +76,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -82,6 +87,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -92,6 +98,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -102,6 +109,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -112,6 +120,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -122,6 +131,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -132,6 +142,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -142,6 +153,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -152,6 +164,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -162,6 +175,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -172,6 +186,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -182,6 +197,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -192,6 +208,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -206,6 +223,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -216,6 +234,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -226,6 +245,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -236,6 +256,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -246,6 +267,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -256,6 +278,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -266,6 +289,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -280,6 +304,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -290,6 +315,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -300,6 +326,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -314,6 +341,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -324,6 +352,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -334,6 +363,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -344,6 +374,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -354,6 +385,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -364,6 +396,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 45, 58 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -378,6 +411,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -388,6 +422,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -398,6 +433,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -408,6 +444,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -418,6 +455,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -428,6 +466,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -438,6 +477,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -448,6 +488,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -458,6 +499,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -468,6 +510,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -478,6 +521,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -488,6 +532,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -498,6 +543,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -508,6 +554,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -518,6 +565,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -528,6 +576,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -538,6 +587,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -548,6 +598,7 @@ Partial Public Class MainForm
 		Select Case KeyAscii
 			Case 47, 32 To 44, 58 To 62, 64 To 126
 				Call ascii_check()
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True

@@ -114,8 +114,10 @@ L0:
 
             Case 47
                 Call ascii_check()
+                KeyAscii = 0
             Case 32 To 44, 58 To 62, 64 To 126
                 Call ascii_check()
+                KeyAscii = 0
         End Select
         If KeyAscii = 0 Then
             eventArgs.Handled = True

@@ -95,11 +95,20 @@ Public Class MatrixTests
     End Sub
 
     <Fact>
-    Public Sub Angle_box_refuses_letters()
+    Public Sub Angle_and_unit_boxes_keep_letters_out()
         Dim f = Open(2)
-        Dim press = Sub(c As Char) GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.amat, {New KeyPressEventArgs(c)})
-        Assert.Empty(Dialogs(Sub() press("5"c)))
-        Assert.Contains("Incorrect key", Assert.Single(Dialogs(Sub() press("a"c))))
+        Dim handled As Boolean
+        Dim press = Sub(box As Control, c As Char)
+                        Dim e As New KeyPressEventArgs(c)
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+                        handled = e.Handled
+                    End Sub
+        Assert.Empty(Dialogs(Sub() press(f.amat, "5"c)))
+        Assert.False(handled)
+        Assert.Contains("Incorrect key", Assert.Single(Dialogs(Sub() press(f.amat, "a"c))))
+        Assert.True(handled)
         f.Close()
+        Dialogs(Sub() press(Main().txtunitinput, "a"c))
+        Assert.True(handled)
     End Sub
 End Class
