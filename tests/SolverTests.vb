@@ -105,6 +105,12 @@ Public Class SolverTests
         Assert.Equal({"v=|6.5000"}, Equation("1 - Linear Motion, v = u + at", "?", "2.5", "0.4", "10"))
         Assert.Equal({"I =|5.0000"}, Equation("49 - Three Phase AC, Star Current, I = (Iph)", "?", "5"))
         Assert.NotEqual("I =", TestHelp.Main().Text)
+        Assert.Equal({"V1 =|2.0000"}, Equation("24 - P1V1^n = P2V2^n, polytropic process", "1", "?", "4", "1", "2"))
+        Assert.Equal({"Xa =|.2500"}, Equation("2 - Moles of a present in the element at time t, t = (Nao)(1 - Xa)", "3", "4", "?"))
+        Assert.Equal({"Ea =|2.0000"}, Equation("3 - Proportionately with conversion, V = Vo(1 + (Ea)(Xa))", "8", "2", "?", "1.5"))
+        Assert.Equal({"a=|.8026"}, Equation("32 - Light reflection, nb/na = sin a/sin b", "1.5", "1", "?", "0.5"))
+        Assert.Equal({"a=|.7854"}, Equation("35 - Conical pendulum, tan a = rw^2/g", "?", "1", "3", "9"))
+        Assert.Equal({"a=|.7854"}, Equation("36 - Conical pendulum, tan a = r/h", "?", "1", "1"))
     End Sub
 
     <Fact>
@@ -230,6 +236,8 @@ Public Class SolverTests
         Assert.Equal({"a = ", "b = "}, {f._dis_x_0.Text, f._dis_x_1.Text})
         f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "12" : f.txt_x1.Text = "3" : f.txt_x2.Text = "3"
         Assert.Equal({"ra =|-6.0000", "moa =|-9.0000", "mob =|9.0000"}, Answers(f.tcal, messages))
+        TestHelp.PickNode("Beam : Fixed Supports")
+        Assert.Equal({"x1 =", "x2 =", "x3 ="}, {f._dis_x_0.Text, f._dis_x_1.Text, f._dis_x_2.Text})
     End Sub
 
     <Fact>
