@@ -267,7 +267,7 @@ Partial Class Alkane
 		Me._Line1_1.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line1_1.Location = New System.Drawing.Point(6, 96)
 		Me._Line1_1.Name = "_Line1_1"
-		Me._Line1_1.Size = New System.Drawing.Size(16, 0)
+		Me._Line1_1.Size = New System.Drawing.Size(16, 1)
 		Me._Line1_1.TabIndex = 29
 		Me._Label1_1.BackColor = System.Drawing.SystemColors.Control
 		Me._Label1_1.Cursor = System.Windows.Forms.Cursors.Default
@@ -297,7 +297,7 @@ Partial Class Alkane
 		Me._Line3_0.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line3_0.Location = New System.Drawing.Point(9, 129)
 		Me._Line3_0.Name = "_Line3_0"
-		Me._Line3_0.Size = New System.Drawing.Size(16, 0)
+		Me._Line3_0.Size = New System.Drawing.Size(16, 1)
 		Me._Line3_0.TabIndex = 31
 		Me.Line4.BackColor = System.Drawing.SystemColors.WindowText
 		Me.Line4.Location = New System.Drawing.Point(41, 148)
@@ -422,7 +422,7 @@ Partial Class Alkane
 		Me._Line18_0.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line18_0.Location = New System.Drawing.Point(48, 305)
 		Me._Line18_0.Name = "_Line18_0"
-		Me._Line18_0.Size = New System.Drawing.Size(8, 0)
+		Me._Line18_0.Size = New System.Drawing.Size(8, 1)
 		Me._Line18_0.TabIndex = 46
 		Me._Line19_0.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line19_0.Location = New System.Drawing.Point(48, 309)

@@ -214,7 +214,7 @@ Partial Class hal_gen
         Me._Line50_1.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line50_1.Location = New System.Drawing.Point(52, 81)
         Me._Line50_1.Name = "_Line50_1"
-        Me._Line50_1.Size = New System.Drawing.Size(8, 0)
+        Me._Line50_1.Size = New System.Drawing.Size(8, 1)
         Me._Line50_1.TabIndex = 13
         '
         '_Label1_33

@@ -238,7 +238,7 @@ Partial Class in_a_ring
         Me.Line26.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line26.Location = New System.Drawing.Point(134, 188)
         Me.Line26.Name = "Line26"
-        Me.Line26.Size = New System.Drawing.Size(0, 8)
+        Me.Line26.Size = New System.Drawing.Size(1, 8)
         Me.Line26.TabIndex = 18
         '
         'Line27
@@ -254,7 +254,7 @@ Partial Class in_a_ring
         Me.Line28.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line28.Location = New System.Drawing.Point(134, 214)
         Me.Line28.Name = "Line28"
-        Me.Line28.Size = New System.Drawing.Size(0, 17)
+        Me.Line28.Size = New System.Drawing.Size(1, 17)
         Me.Line28.TabIndex = 20
         '
         'Label8
@@ -275,7 +275,7 @@ Partial Class in_a_ring
         Me._Line2_1.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line2_1.Location = New System.Drawing.Point(38, 57)
         Me._Line2_1.Name = "_Line2_1"
-        Me._Line2_1.Size = New System.Drawing.Size(0, 8)
+        Me._Line2_1.Size = New System.Drawing.Size(1, 8)
         Me._Line2_1.TabIndex = 21
         '
         '_Label1_10
@@ -304,7 +304,7 @@ Partial Class in_a_ring
         Me.Line21.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line21.Location = New System.Drawing.Point(62, 74)
         Me.Line21.Name = "Line21"
-        Me.Line21.Size = New System.Drawing.Size(8, 0)
+        Me.Line21.Size = New System.Drawing.Size(8, 1)
         Me.Line21.TabIndex = 23
         '
         'Line22

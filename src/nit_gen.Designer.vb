@@ -229,7 +229,7 @@
 		Me._Line41_4.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line41_4.Location = New System.Drawing.Point(28, 218)
 		Me._Line41_4.Name = "_Line41_4"
-		Me._Line41_4.Size = New System.Drawing.Size(8, 0)
+		Me._Line41_4.Size = New System.Drawing.Size(8, 1)
 		Me._Line41_4.TabIndex = 25
 		Me._Line51_0.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line51_0.Location = New System.Drawing.Point(58, 215)
@@ -269,7 +269,7 @@
 		Me._Line51_1.BackColor = System.Drawing.SystemColors.WindowText
 		Me._Line51_1.Location = New System.Drawing.Point(61, 250)
 		Me._Line51_1.Name = "_Line51_1"
-		Me._Line51_1.Size = New System.Drawing.Size(10, 0)
+		Me._Line51_1.Size = New System.Drawing.Size(10, 1)
 		Me._Line51_1.TabIndex = 29
 		Me._Label1_45.BackColor = System.Drawing.SystemColors.Control
 		Me._Label1_45.Cursor = System.Windows.Forms.Cursors.Default

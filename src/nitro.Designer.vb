@@ -337,7 +337,7 @@ Partial Class nitro
         Me._Line1_5.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line1_5.Location = New System.Drawing.Point(6, 244)
         Me._Line1_5.Name = "_Line1_5"
-        Me._Line1_5.Size = New System.Drawing.Size(11, 0)
+        Me._Line1_5.Size = New System.Drawing.Size(11, 1)
         Me._Line1_5.TabIndex = 26
         '
         '_Line2_1

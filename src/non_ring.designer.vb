@@ -425,7 +425,7 @@ Partial Class non_ring
         Me._Line1_8.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line1_8.Location = New System.Drawing.Point(127, 146)
         Me._Line1_8.Name = "_Line1_8"
-        Me._Line1_8.Size = New System.Drawing.Size(10, 0)
+        Me._Line1_8.Size = New System.Drawing.Size(10, 1)
         Me._Line1_8.TabIndex = 31
         '
         'Line8
@@ -433,7 +433,7 @@ Partial Class non_ring
         Me.Line8.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line8.Location = New System.Drawing.Point(168, 114)
         Me.Line8.Name = "Line8"
-        Me.Line8.Size = New System.Drawing.Size(19, 0)
+        Me.Line8.Size = New System.Drawing.Size(19, 1)
         Me.Line8.TabIndex = 32
         '
         '_Line7_1
@@ -515,7 +515,7 @@ Partial Class non_ring
         Me._Line1_6.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line1_6.Location = New System.Drawing.Point(131, 68)
         Me._Line1_6.Name = "_Line1_6"
-        Me._Line1_6.Size = New System.Drawing.Size(10, 0)
+        Me._Line1_6.Size = New System.Drawing.Size(10, 1)
         Me._Line1_6.TabIndex = 39
         '
         '_Line6_0
@@ -531,7 +531,7 @@ Partial Class non_ring
         Me._Line5_1.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line5_1.Location = New System.Drawing.Point(4, 257)
         Me._Line5_1.Name = "_Line5_1"
-        Me._Line5_1.Size = New System.Drawing.Size(11, 0)
+        Me._Line5_1.Size = New System.Drawing.Size(11, 1)
         Me._Line5_1.TabIndex = 41
         '
         '_Label1_5
@@ -589,7 +589,7 @@ Partial Class non_ring
         Me.Line4.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line4.Location = New System.Drawing.Point(37, 185)
         Me.Line4.Name = "Line4"
-        Me.Line4.Size = New System.Drawing.Size(19, 0)
+        Me.Line4.Size = New System.Drawing.Size(19, 1)
         Me.Line4.TabIndex = 45
         '
         '_Line3_1
@@ -692,7 +692,7 @@ Partial Class non_ring
         Me._Line1_1.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line1_1.Location = New System.Drawing.Point(7, 107)
         Me._Line1_1.Name = "_Line1_1"
-        Me._Line1_1.Size = New System.Drawing.Size(10, 0)
+        Me._Line1_1.Size = New System.Drawing.Size(10, 1)
         Me._Line1_1.TabIndex = 53
         '
         '_Label1_0

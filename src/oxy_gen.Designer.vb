@@ -267,7 +267,7 @@ Partial Class oxy_gen
         Me.Line46.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line46.Location = New System.Drawing.Point(237, 58)
         Me.Line46.Name = "Line46"
-        Me.Line46.Size = New System.Drawing.Size(0, 11)
+        Me.Line46.Size = New System.Drawing.Size(1, 11)
         Me.Line46.TabIndex = 30
         '
         'Line47
@@ -283,7 +283,7 @@ Partial Class oxy_gen
         Me.Line48.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line48.Location = New System.Drawing.Point(237, 89)
         Me.Line48.Name = "Line48"
-        Me.Line48.Size = New System.Drawing.Size(0, 12)
+        Me.Line48.Size = New System.Drawing.Size(1, 12)
         Me.Line48.TabIndex = 32
         '
         '_Label1_30
@@ -305,7 +305,7 @@ Partial Class oxy_gen
         Me.Line49.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line49.Location = New System.Drawing.Point(217, 120)
         Me.Line49.Name = "Line49"
-        Me.Line49.Size = New System.Drawing.Size(11, 0)
+        Me.Line49.Size = New System.Drawing.Size(11, 1)
         Me.Line49.TabIndex = 33
         '
         '_Label1_31
@@ -327,7 +327,7 @@ Partial Class oxy_gen
         Me._Line50_0.BackColor = System.Drawing.SystemColors.WindowText
         Me._Line50_0.Location = New System.Drawing.Point(217, 153)
         Me._Line50_0.Name = "_Line50_0"
-        Me._Line50_0.Size = New System.Drawing.Size(11, 0)
+        Me._Line50_0.Size = New System.Drawing.Size(11, 1)
         Me._Line50_0.TabIndex = 34
         '
         '_Label1_15
@@ -689,7 +689,7 @@ Partial Class oxy_gen
         Me.Line44.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line44.Location = New System.Drawing.Point(29, 335)
         Me.Line44.Name = "Line44"
-        Me.Line44.Size = New System.Drawing.Size(13, 0)
+        Me.Line44.Size = New System.Drawing.Size(13, 1)
         Me.Line44.TabIndex = 54
         '
         'Line45

@@ -489,7 +489,7 @@ Partial Class periodic
 		Me.Line11.BackColor = System.Drawing.SystemColors.WindowText
 		Me.Line11.Location = New System.Drawing.Point(480, 275)
 		Me.Line11.Name = "Line11"
-		Me.Line11.Size = New System.Drawing.Size(186, 0)
+		Me.Line11.Size = New System.Drawing.Size(186, 1)
 		Me.Line11.TabIndex = 158
 		'
 		'Line10
@@ -497,7 +497,7 @@ Partial Class periodic
 		Me.Line10.BackColor = System.Drawing.SystemColors.WindowText
 		Me.Line10.Location = New System.Drawing.Point(129, 275)
 		Me.Line10.Name = "Line10"
-		Me.Line10.Size = New System.Drawing.Size(154, 0)
+		Me.Line10.Size = New System.Drawing.Size(154, 1)
 		Me.Line10.TabIndex = 159
 		'
 		'Line9
@@ -561,7 +561,7 @@ Partial Class periodic
 		Me.Line2.BackColor = System.Drawing.SystemColors.WindowText
 		Me.Line2.Location = New System.Drawing.Point(450, 102)
 		Me.Line2.Name = "Line2"
-		Me.Line2.Size = New System.Drawing.Size(36, 0)
+		Me.Line2.Size = New System.Drawing.Size(36, 1)
 		Me.Line2.TabIndex = 167
 		'
 		'Line1

@@ -178,7 +178,7 @@ Me.Label5.Text = "Enter a value for each of the required groups. Click the ""Oka
 Me._Line1_6.BackColor = System.Drawing.SystemColors.WindowText
 Me._Line1_6.Location = New System.Drawing.Point(71, 198)
 Me._Line1_6.Name = "_Line1_6"
-Me._Line1_6.Size = New System.Drawing.Size(10, 0)
+Me._Line1_6.Size = New System.Drawing.Size(10, 1)
 Me._Line1_6.TabIndex = 15
 '
 '_Label1_6
@@ -289,7 +289,7 @@ Me._Line5_4.TabIndex = 23
 Me.Line9.BackColor = System.Drawing.SystemColors.WindowText
 Me.Line9.Location = New System.Drawing.Point(104, 276)
 Me.Line9.Name = "Line9"
-Me.Line9.Size = New System.Drawing.Size(11, 0)
+Me.Line9.Size = New System.Drawing.Size(11, 1)
 Me.Line9.TabIndex = 24
 '
 'Line10
@@ -371,7 +371,7 @@ Me._Line3_0.TabIndex = 30
 Me._Line1_3.BackColor = System.Drawing.SystemColors.WindowText
 Me._Line1_3.Location = New System.Drawing.Point(71, 146)
 Me._Line1_3.Name = "_Line1_3"
-Me._Line1_3.Size = New System.Drawing.Size(10, 0)
+Me._Line1_3.Size = New System.Drawing.Size(10, 1)
 Me._Line1_3.TabIndex = 31
 '
 '_Label1_3

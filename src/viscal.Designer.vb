@@ -758,7 +758,7 @@ Partial Class viscal
         Me.Line16.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line16.Location = New System.Drawing.Point(307, 354)
         Me.Line16.Name = "Line16"
-        Me.Line16.Size = New System.Drawing.Size(27, 0)
+        Me.Line16.Size = New System.Drawing.Size(27, 1)
         Me.Line16.TabIndex = 80
         '
         'Line15
@@ -1082,7 +1082,7 @@ Partial Class viscal
         Me.Line7.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line7.Location = New System.Drawing.Point(86, 393)
         Me.Line7.Name = "Line7"
-        Me.Line7.Size = New System.Drawing.Size(23, 0)
+        Me.Line7.Size = New System.Drawing.Size(23, 1)
         Me.Line7.TabIndex = 89
         '
         'Line6
@@ -1098,7 +1098,7 @@ Partial Class viscal
         Me.Line5.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line5.Location = New System.Drawing.Point(52, 393)
         Me.Line5.Name = "Line5"
-        Me.Line5.Size = New System.Drawing.Size(14, 0)
+        Me.Line5.Size = New System.Drawing.Size(14, 1)
         Me.Line5.TabIndex = 91
         '
         '_st_9
