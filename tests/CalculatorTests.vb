@@ -49,7 +49,7 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
-    Public Sub Mended_slips_X_item_Rydberg_neutron_mass()
+    Public Sub X_item_Rydberg_and_neutron_mass_give_their_values()
         Assert.Equal("42", Keys(c._Number_6, c.mnux, c._Number_7, c._Operator_4))
         Assert.Equal("10973731.534", Keys(c.Cancel, c.rybergcon, c._Operator_4))
         Assert.Equal("1.6749286*10^-27", Keys(c.Cancel, c.mve, c._Operator_4))

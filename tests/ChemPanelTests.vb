@@ -122,8 +122,6 @@ Public Class ChemPanelTests
                      {f._Label7_1.Text, f._Label8_6.Text, f._Label7_2.Text, f._Label8_5.Text, f._Label7_3.Text, f._Label8_3.Text, f._Label9_3.Text})
     End Sub
 
-    ' The mended slips.
-
     <Fact>
     Public Sub Heat_streams_count_their_own_components_and_totals_keep_fractions()
         Dim f = Open("Heat calculations")

@@ -69,11 +69,11 @@ Public Class MatrixTests
     End Sub
 
     ''' <summary>
-    ''' Mended slips: N = 9 shows x9 (Lal7); N = 10 shows x9 and x10 in their own labels; the 2x2
-    ''' solve keeps fractional determinants (x1 + x2 = 1.25, x1 - x2 = 0.25 gave x1 1.0000).
+    ''' N = 9 shows x9 (Lal7); N = 10 shows x9 and x10 in their own labels; the 2x2 solve keeps
+    ''' fractional determinants (x1 + x2 = 1.25, x1 - x2 = 0.25 gives x1 .7500, not 1.0000).
     ''' </summary>
     <Fact>
-    Public Sub Mended_slips_x9_x10_and_fractional_2x2()
+    Public Sub Solutions_show_x9_x10_and_fractional_2x2()
         For Each n In {9, 10}
             ' 2 on the diagonal, b(r) = 2(r + 1): x(r + 1) = r + 1 from the first pass.
             Dim f = Open(n)

@@ -97,7 +97,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_heat_electrical_and_batch_solvers()
+    Public Sub Heat_electrical_batch_and_physics_solve_the_unknown_box()
         Assert.Equal({"P1 =|50.0000"}, Equation("23 - P1V1 = P2V2, isothermal process", "?", "2", "100", "1"))
         Assert.Equal({"P=|12.0000"}, Equation("45 - Single Phase AC, Active power, P = I^2R", "?", "2", "3"))
         Assert.Equal({"Ca =|.6667"}, Equation("6 - Ca = Cao(1 - Xa)/(1 + (Ea)(Xa))", "?", "2", "0.5", "1"))
@@ -114,7 +114,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_labels_of_heat_and_electrical_equations()
+    Public Sub Heat_and_electrical_equations_label_their_boxes()
         Dim f = TestHelp.Main()
         TestHelp.ClickMenu("Equations")
         TestHelp.PickNode("28 - kn = y/l, Knudsen number")
@@ -126,7 +126,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_maths_solvers()
+    Public Sub Maths_solvers_answer_the_unknown_box()
         Assert.Equal({"b=|2.0000"}, Equation("Maths Fractions, a/b + c/d = X", "1", "?", "1", "4", "0.75"))
         Assert.Equal({"c=|1.0000"}, Equation("Maths Fractions, a/b - c/d = X", "3", "4", "?", "4", "0.5"))
         Assert.Equal({"d=|4.0000"}, Equation("Maths Fractions, a/b / c/d = X", "1", "2", "1", "?", "2"))
@@ -140,7 +140,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_situation_answers_show_every_row()
+    Public Sub Situation_answers_show_every_row()
         Assert.Equal(4, Solve("Situation solvers", "Heat Exchanger, Cross Flow", "Heat", "20", "60", "150", "100", "500", "30", "4.2", "2", "0.9").Length)
         Assert.Equal(6, Solve("Situation solvers", "Mass Flow through a Ducted Pipe", "Mass Flow", "0.5", "0.4", "10", "1.2", "0.1", "0.8", "1").Length)
     End Sub
@@ -151,7 +151,7 @@ Public Class SolverTests
     End Function
 
     <Fact>
-    Public Sub Mended_heat_situations_give_what_their_labels_name()
+    Public Sub Heat_situations_give_what_their_labels_name()
         Dim rows = Solve("Situation solvers", "Heat Temperature Rise, Q", Nothing, "500", "20", "50", "0.9", "1000", "4.18", "10", "100", "2257")
         Assert.Equal({"Sensible Heat of vessel, J|13500.0000", "Sensible Heat of Fluid, J|125400.0000", "Total Heat, J|138900.0000"}, rows.Take(3))
         Assert.Equal("Latent Heat Required for Fliud, J|225700.0000", rows(5))
@@ -167,7 +167,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_mechanics_situations_and_weight_comparison()
+    Public Sub Mechanics_situations_and_weight_comparison_answer()
         Assert.Equal({"1.5000", "4.0000", "12.0000"}, Situation("Cable towing", "500", "750", "6"))
         Assert.Equal({"-4.0000", "-4800.0000"}, Situation("Stopping Force", "1200", "20", "50"))
         Assert.Equal({"-2.0000", "-10.0000"}, Situation("Sliding Object", "5", "10", "4", "3"))
@@ -196,7 +196,7 @@ Public Class SolverTests
     End Function
 
     <Fact>
-    Public Sub Mended_design_and_pump_equations()
+    Public Sub Design_and_pump_equations_answer_the_unknown_box()
         Assert.Equal({".7918"}, Values(Equation("Direct Stress, Weight", "?", "50000", "2000", "10")))
         Assert.Equal({"114.0512"}, Values(Equation("Principal Stress 1", "?", "100", "50", "30")))
         Assert.Equal({"35.9488"}, Values(Equation("Principal Stress 2", "?", "100", "50", "30")))
@@ -212,7 +212,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_series_area_and_geometry_solvers()
+    Public Sub Series_area_and_geometry_solvers_answer()
         Assert.Equal({"5.0000"}, Values(Equation("GS : Sum n terms: Sn=a(1-r^n)/(1-r)", "31", "1", "?", "2")))
         Assert.Equal({"Area, Dodecagon =|44.7848", "R, Circum. Circle =|3.8637", "r, inscribed Circle =|3.7321"}, Equation("Dodecagon", "2"))
         Assert.Equal("Volume =|20.9440", Equation("Sphere section", "3", "2", "1")(0))
@@ -223,7 +223,7 @@ Public Class SolverTests
     End Sub
 
     <Fact>
-    Public Sub Mended_force_diagrams()
+    Public Sub Force_diagrams_answer_and_label_their_boxes()
         Dim messages As List(Of String) = Nothing
         Dim f = TestHelp.Main()
         TestHelp.ClickMenu("Equations")

@@ -57,7 +57,7 @@ Public Class UnitsTests
     End Sub
 
     <Fact>
-    Public Sub Mended_captions_and_factors_convert()
+    Public Sub Captions_and_factors_convert()
         Dim f = Main()
         Assert.Equal("101.3300", Convert("Pressure", "1", f.radioButton19))
         Assert.Equal("1.0000", Convert("Heat Trans", "1", f.radioButton3))
