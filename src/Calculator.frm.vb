@@ -388,7 +388,7 @@ eh:
 			Readout.Text = CStr(ic / iss)
 		Else
 			y = ((System.Math.Atan(-1 * CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)) + 1.5708) / System.Math.Atan(CDbl(Readout.Text) / System.Math.Pow(-1 * CDbl(Readout.Text) * CDbl(Readout.Text) + 1, 0.5)))
-			Readout.Text = CStr(y * 180 / System.Math.PI)
+			Readout.Text = CStr(y * 180 / pi)
 		End If
 		Exit Sub
 eh: 
