@@ -46,13 +46,11 @@ Partial Module mod_common
         End If
     End Sub
     ''' <summary>
-    ''' The backspace is sent only after the message box closes, and it goes to whichever control
-    ''' then has focus.
+    ''' Only warns: each caller keeps the rejected key out of its box by setting KeyAscii = 0.
     ''' </summary>
     Public Sub ascii_check()
         ' Print mesg - Enter a numeric number and try again.
         MsgBox("A Incorrect key has been pressed.(Only alpha-numeric numbers are allowed), Enter a numeric number ad try again. ", MsgBoxStyle.Exclamation, "ChemMaths")
-        SendKeys.Send("{backspace}") 'This back space removes the typed string in the textbox and allows only number on the screen !
     End Sub
     ''' <summary>
     ''' Hides all 21 unit radio buttons together with the unit combo box and its time/temperature
