@@ -221,8 +221,8 @@ eh:
 			' When the text has no point, spcpos is 0 and Left is passed -1, which raises an error
 			' that no handler in this sub catches.
 			lword = VB.Left(Readout.Text, spcpos - 1)
-			sword = VB.Right(Readout.Text, Len(Readout.Text) - spcpos)
-			Readout.Text = ((((lword & "'") & Fix((Val(Readout.Text) - Val(lword)) * 60)) & "'") & (((Val(Readout.Text) - Val(lword)) * 60 - Fix((Val(Readout.Text) - Val(lword)) * 60)) * 60)) 'convert decimal to minutes and seconds
+			sword = (Val(Readout.Text) - Val(lword)) * 60 'the decimal part as minutes
+			Readout.Text = ((((lword & "'") & Fix(sword)) & "'") & ((sword - Fix(sword)) * 60)) 'convert decimal to minutes and seconds
 		Else
 			' With no decimal part recorded, zero minutes are appended.
 			Readout.Text = Readout.Text & "'00"
