@@ -59,7 +59,7 @@ e0:
 		' This routine solves the limiting reactants problem in chemical equation.
 		'-------------------------------------------------------------------------
 		Dim prod_chk As Double
-		Dim lm_swap As Boolean
+		Dim lm_swap As Boolean = mmswap.Checked
 		Dim r1, r2 As Double
 		Dim diff_ch1, diff_ch2 As Double
 		Dim remain As Double

@@ -120,6 +120,9 @@ Public Class ChemPanelTests
         Assert.True(Frame_alone(f, f.Frame9))
         Assert.Equal({"1.6", "5", "2.5000", "3.2000", "0", "1.8000", "1.6000"},
                      {f._Label7_1.Text, f._Label8_6.Text, f._Label7_2.Text, f._Label8_5.Text, f._Label7_3.Text, f._Label8_3.Text, f._Label9_3.Text})
+        f.mmswap.Checked = True
+        f.calch.PerformClick()
+        Assert.Equal({"Mass Given", "40", "62.5", "36", "96"}, {f.Label12.Text, f._Label7_1.Text, f._Label7_2.Text, f._Label8_3.Text, f._Label9_3.Text})
     End Sub
 
     <Fact>
