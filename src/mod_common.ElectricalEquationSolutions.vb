@@ -293,7 +293,7 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
                         sum1 = CStr(q0 / (q1 ^ 2 * q3))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        sum1 = CStr(q0 / (q2 / q1 ^ 2))
+                        sum1 = CStr(q0 / (q1 ^ 2 * q2))
                     End If
                 Case 35
                     If CStr(.TextBox_equ1.Text) = "?" Then
@@ -578,7 +578,7 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
                         sum1 = CStr((-(CDbl(.TextBox_equ1.Text))) - (-(CDbl(.TextBox_equ2.Text))) - (-(CDbl(.TextBox_equ3.Text))) - (-(CDbl(.TextBox_equ5.Text))))
                     ElseIf CStr(.TextBox_equ5.Text) = "?" Then
-                        sum1 = CStr((-(CDbl(.TextBox_equ1.Text))) - (-(CDbl(.TextBox_equ2.Text))) - (-(CDbl(.TextBox_equ3.Text))) - (-(CDbl(.TextBox_equ5.Text))))
+                        sum1 = CStr(CDbl(.TextBox_equ1.Text) - CDbl(.TextBox_equ2.Text) - CDbl(.TextBox_equ3.Text) - (-(CDbl(.TextBox_equ4.Text))))
                     End If
                 Case 23
                     If CStr(.TextBox_equ1.Text) = "?" Then
@@ -588,9 +588,9 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
                         sum1 = CStr((((CDbl(.TextBox_equ1.Text) * ((CDbl(.TextBox_equ4.Text) * CDbl(.TextBox_equ5.Text)) ^ 0.75)) / CDbl(.TextBox_equ2.Text)) ^ 2))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        sum1 = CStr((((((CDbl(.TextBox_equ2.Text) * ((CDbl(.TextBox_equ3.Text) ^ 0.5)) / ((CDbl(.TextBox_equ5.Text)) ^ 0.75)) * CDbl(.TextBox_equ1.Text)) ^ 4) / 3)))
+                        sum1 = CStr((((((CDbl(.TextBox_equ2.Text) * ((CDbl(.TextBox_equ3.Text) ^ 0.5)) / ((CDbl(.TextBox_equ5.Text)) ^ 0.75)) / CDbl(.TextBox_equ1.Text)) ^ (4 / 3)))))
                     ElseIf CStr(.TextBox_equ5.Text) = "?" Then
-                        sum1 = CStr((((((CDbl(.TextBox_equ2.Text) * ((CDbl(.TextBox_equ3.Text) ^ 0.5)) / ((CDbl(.TextBox_equ4.Text)) ^ 0.75)) * CDbl(.TextBox_equ1.Text)) ^ 4) / 3)))
+                        sum1 = CStr((((((CDbl(.TextBox_equ2.Text) * ((CDbl(.TextBox_equ3.Text) ^ 0.5)) / ((CDbl(.TextBox_equ4.Text)) ^ 0.75)) / CDbl(.TextBox_equ1.Text)) ^ (4 / 3)))))
                     End If
                 Case 25
                     If CStr(.TextBox_equ1.Text) = "?" Then
@@ -614,7 +614,7 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
                         sum1 = CStr(((CDbl(.TextBox_equ1.Text) * (CDbl(.TextBox_equ4.Text) ^ 0.75)) / CDbl(.TextBox_equ2.Text)) ^ 2)
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
-                        sum1 = CStr((((CDbl(.TextBox_equ2.Text) * (CDbl(.TextBox_equ3.Text) ^ 0.5)) / CDbl(.TextBox_equ1.Text)) ^ 1) / 0.75)
+                        sum1 = CStr((((CDbl(.TextBox_equ2.Text) * (CDbl(.TextBox_equ3.Text) ^ 0.5)) / CDbl(.TextBox_equ1.Text)) ^ (4 / 3)))
                     End If
                 Case 27
                     If CStr(.TextBox_equ1.Text) = "?" Then

@@ -111,6 +111,7 @@ Public Class SolverTests
         Assert.Equal({"a=|.8026"}, Equation("32 - Light reflection, nb/na = sin a/sin b", "1.5", "1", "?", "0.5"))
         Assert.Equal({"a=|.7854"}, Equation("35 - Conical pendulum, tan a = rw^2/g", "?", "1", "3", "9"))
         Assert.Equal({"a=|.7854"}, Equation("36 - Conical pendulum, tan a = r/h", "?", "1", "1"))
+        Assert.Equal({"t=|2.0000"}, Equation("20 - Electrical Work, W = I^2Rt", "24", "2", "3", "?"))
     End Sub
 
     <Fact>
@@ -209,6 +210,8 @@ Public Class SolverTests
         Assert.Equal({"2102.3725"}, Values(Equation("Condensation inside horizontal tubes, (hc)s", film)))
         Assert.Equal({".4975"}, Values(Equation("Pipe Thickness, t", "?", "10", "100", "100")))
         Assert.Equal({"1.0003"}, Values(Equation("Pumps, Power Output", "?", "1800000", "2")))
+        Assert.Equal({"4.0000"}, Values(Equation("Pumps, (NPSH), new", "10", "5", "3", "2", "?")))
+        Assert.Equal({"16.0000"}, Values(Equation("Compressors, Specific Speed, Ns", "4", "16", "4", "?")))
     End Sub
 
     <Fact>
