@@ -30,9 +30,9 @@ Partial Module mod_common
                     '' T= (q1)^2-1+((2*(q1)^2-q2*q3)/((q1)^2*(2*q2/(PI*q4)^2)-1)), solved for t
                     b = Pow(q1, 2.0#) - 1.0# + (2.0# * Pow(q1, 2.0#) - q2 * q3) / (Pow(q1, 2.0#) * (2.0# * q2 / Pow(pi * q4, 2.0#)) - 1.0#)
                     If (.TextBox_equ1.Text = "?") Then
-                        ' This is the same expression as case 364. A denominator of zero, 2*q4*q5
-                        ' + q1*(q3 - 0.2) = 0, gives Infinity, not an error.
-                        sum1 = CDbl(q1 * q2 * q3 / (2 * q4 * q5 + q1 * (q3 - 0.2)))
+                        ' The value of the equation above, b. A zero inner denominator gives
+                        ' Infinity, not an error.
+                        sum1 = CDbl(b)
 
                     Else
                         MsgBox("Only e is solved for in this equation ")
@@ -627,9 +627,9 @@ Partial Module mod_common
                     ElseIf (.TextBox_equ4.Text = "?") Then
                         sum1 = CDbl((q1 * q2) / (q0 * Cos(q4)))
                     ElseIf (.TextBox_equ5.Text = "?") Then
-                        ' This quotient equals Cos(q4), so the value returned is a cosine and not
-                        ' an angle. No Acos is applied.
-                        sum1 = CDbl((q1 * q2) / (q0 * q3))
+                        ' This quotient equals Cos(q4); Acos gives the angle in radians, as the
+                        ' other branches read it.
+                        sum1 = CDbl(Acos((q1 * q2) / (q0 * q3)))
 
                     End If
 
@@ -646,7 +646,7 @@ Partial Module mod_common
                     ElseIf (.TextBox_equ4.Text = "?") Then
                         sum1 = CDbl((q1 * q2) / (2 * q0 * Cos(q4)))
                     ElseIf (.TextBox_equ5.Text = "?") Then
-                        sum1 = CDbl((q1 * q2) / (2 * q0 * q3))
+                        sum1 = CDbl(Acos((q1 * q2) / (2 * q0 * q3)))
 
                     End If
                 Case 378 '*******************************************************************************

@@ -212,6 +212,8 @@ Public Class SolverTests
         Assert.Equal({"1.0003"}, Values(Equation("Pumps, Power Output", "?", "1800000", "2")))
         Assert.Equal({"4.0000"}, Values(Equation("Pumps, (NPSH), new", "10", "5", "3", "2", "?")))
         Assert.Equal({"16.0000"}, Values(Equation("Compressors, Specific Speed, Ns", "4", "16", "4", "?")))
+        Assert.Equal({"1.0472"}, Values(Equation("Cone, Shear Stress 2", "2", "1", "1", "1", "?")))
+        Assert.Equal({"1.0472"}, Values(Equation("Cone, Shear Stress 1", "1", "1", "1", "1", "?")))
     End Sub
 
     <Fact>
