@@ -312,7 +312,7 @@ Partial Module mod_common
                             strans2 = "f1 ="
                             strans3 = "fbh ="
                         Case "345"
-                            temp = (-x_3 * val_1 + (x_5 - x_1) * val_3 * sx3) / -(x_3 - x_2)
+                            temp = (-x_3 * val_1 + (x_3 - x_1) * val_3 * sx3) / -(x_3 - x_2)
                             sum1 = temp
                             sum2 = -val_1 + val_3 * sx3 + temp * sx4
                             sum3 = -temp * cos_4 - val_3 * cos_3 + val_2

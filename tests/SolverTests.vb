@@ -238,6 +238,9 @@ Public Class SolverTests
         Assert.Equal({"ra =|-6.0000", "moa =|-9.0000", "mob =|9.0000"}, Answers(f.tcal, messages))
         TestHelp.PickNode("Beam : Fixed Supports")
         Assert.Equal({"x1 =", "x2 =", "x3 ="}, {f._dis_x_0.Text, f._dis_x_1.Text, f._dis_x_2.Text})
+        f.txt_f1.Text = "13.75" : f.txt_f2.Text = "0" : f.txt_f3.Text = "10" : f.txt_f4.Text = "?" : f.txt_f5.Text = "?" : f.txt_f6.Text = "?"
+        f.txt_a3.Text = "90" : f.txt_a4.Text = "90" : f.txt_x1.Text = "3" : f.txt_x2.Text = "1" : f.txt_x3.Text = "4"
+        Assert.Equal({"f2 =|15.0000", "fbv =|11.2500"}, Answers(f.tcal, messages).Take(2))
     End Sub
 
     <Fact>
