@@ -609,7 +609,7 @@ Partial Module mod_common
                             sum1 = -val_1 - val_5 + val_4
                             temp = Val(sum1)
                             sum2 = CStr((-x_3 * val_4 - x_2 * temp) / x_1)
-                            sum3 = CStr(-Val(sum3))
+                            sum3 = CStr(-Val(sum2))
                             strans1 = "fah ="
                             strans2 = "f1 ="
                             strans3 = "fbh ="
@@ -660,12 +660,12 @@ Partial Module mod_common
                             strans1 = "fbh ="
                             strans2 = "x3 ="
                         Case "025"
-                            ' f1 comes from the moment balance with f3 as the unknown. fav uses f3
-                            ' read as 0 from its "?" field.
+                            ' f1 comes from the moment balance with f3 as the unknown. fav uses that
+                            ' f1 through temp, as f3 reads 0 from its "?" field.
                             sum1 = CStr((-x_1 * val_2 - x_3 * val_4) / x_2)
                             temp = Val(sum1)
                             sum2 = -val_2
-                            sum3 = val_4 + val_3 - val_5
+                            sum3 = val_4 + temp - val_5
                             strans1 = "f1 ="
                             strans2 = "fbh ="
                             strans3 = "fav ="
@@ -673,7 +673,7 @@ Partial Module mod_common
                             sum1 = CStr((-x_1 * val_2 - x_2 * val_3) / x_3)
                             temp = Val(sum1)
                             sum2 = -val_2
-                            sum3 = val_4 + val_3 - val_5
+                            sum3 = temp + val_3 - val_5
                             strans1 = "f2 ="
                             strans2 = "fbh ="
                             strans3 = "fav ="

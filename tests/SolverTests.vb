@@ -236,6 +236,14 @@ Public Class SolverTests
         Assert.Equal({"a = ", "b = "}, {f._dis_x_0.Text, f._dis_x_1.Text})
         f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "12" : f.txt_x1.Text = "3" : f.txt_x2.Text = "3"
         Assert.Equal({"ra =|-6.0000", "moa =|-9.0000", "mob =|9.0000"}, Answers(f.tcal, messages))
+        TestHelp.PickNode("Beam : Structure 1")
+        f.txt_f1.Text = "5" : f.txt_f2.Text = "?" : f.txt_f3.Text = "?" : f.txt_f4.Text = "10" : f.txt_f5.Text = "5" : f.txt_f6.Text = "?"
+        f.txt_x1.Text = "2" : f.txt_x2.Text = "1" : f.txt_x3.Text = "3"
+        Assert.Equal("fbh =|15.0000", Answers(f.tcal, messages)(2))
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "-20"
+        Assert.Equal("fav =|15.0000", Answers(f.tcal, messages)(2))
+        f.txt_f3.Text = "10" : f.txt_f4.Text = "?"
+        Assert.Equal("fav =|15.0000", Answers(f.tcal, messages)(2))
         TestHelp.PickNode("Beam : Fixed Supports")
         Assert.Equal({"x1 =", "x2 =", "x3 ="}, {f._dis_x_0.Text, f._dis_x_1.Text, f._dis_x_2.Text})
         f.txt_f1.Text = "13.75" : f.txt_f2.Text = "0" : f.txt_f3.Text = "10" : f.txt_f4.Text = "?" : f.txt_f5.Text = "?" : f.txt_f6.Text = "?"
