@@ -255,7 +255,7 @@ Partial Module mod_common
                         Case "2"
                             'can not divide by zero
                             If sx3 = 0 Then
-                                sum1 = CStr((-val_4 * cos_4 + val_6 - val_2) / cos_3)
+                                sum1 = CStr((-val_4 * cos_4 - val_6 + val_2) / cos_3)
                             Else
                                 sum1 = CStr(-(val_4 * sx4 - val_5 - val_1) / sx3)
                             End If
@@ -263,7 +263,7 @@ Partial Module mod_common
                         Case "3"
                             'can not divide by zero
                             If sx4 = 0 Then
-                                sum1 = CStr((-val_3 * cos_3 + val_6 - val_2) / cos_4)
+                                sum1 = CStr((-val_3 * cos_3 - val_6 + val_2) / cos_4)
                             Else
                                 sum1 = CStr(-(val_3 * sx3 - val_5 - val_1) / sx4)
                             End If
@@ -312,7 +312,7 @@ Partial Module mod_common
                             strans2 = "f1 ="
                             strans3 = "fbh ="
                         Case "345"
-                            temp = (-x_3 * val_1 + (x_3 - x_1) * val_3 * sx3) / -(x_3 - x_2)
+                            temp = (-x_3 * val_1 + (x_3 - x_1) * val_3 * sx3) / (-(x_3 - x_2) * sx4)
                             sum1 = temp
                             sum2 = -val_1 + val_3 * sx3 + temp * sx4
                             sum3 = -temp * cos_4 - val_3 * cos_3 + val_2
@@ -389,7 +389,7 @@ Partial Module mod_common
                             strans1 = "f2v ="
                             strans2 = "f1 ="
                         Case "34"
-                            temp = (-x_3 * val_1 + (x_3 - x_1) * val_3 * sx3) / -(x_3 - x_2)
+                            temp = (-x_3 * val_1 + (x_3 - x_1) * val_3 * sx3) / (-(x_3 - x_2) * sx4)
                             sum1 = temp
                             sum2 = -val_1 + val_3 * sx3 + temp * sx4
                             strans1 = "f2 ="
@@ -560,12 +560,12 @@ Partial Module mod_common
                             strans2 = "fbv ="
                         Case "12"
                             sum1 = -val_6
-                            sum2 = -val_1 - val_5 + val_4
+                            sum2 = val_1 + val_5 - val_4
                             strans1 = "fah ="
                             strans2 = "f1 ="
                         Case "13"
                             sum1 = -val_6
-                            sum2 = -val_1 - val_5 + val_3
+                            sum2 = val_1 + val_5 - val_3
                             strans1 = "fah ="
                             strans2 = "f2 ="
                         Case "1x12"
@@ -606,20 +606,20 @@ Partial Module mod_common
                             strans2 = "fbh ="
                             strans3 = "fbv ="
                         Case "125"
-                            sum1 = -val_1 - val_5 + val_4
+                            sum1 = val_1 + val_5 - val_4
                             temp = Val(sum1)
                             sum2 = CStr((-x_3 * val_4 - x_2 * temp) / x_1)
                             sum3 = CStr(-Val(sum2))
-                            strans1 = "fah ="
-                            strans2 = "f1 ="
+                            strans1 = "f1 ="
+                            strans2 = "fah ="
                             strans3 = "fbh ="
                         Case "135"
-                            sum1 = -val_1 - val_5 + val_3
+                            sum1 = val_1 + val_5 - val_3
                             temp = Val(sum1)
                             sum2 = CStr((-x_3 * temp - x_2 * val_3) / x_1)
                             sum3 = CStr(-Val(sum2))
-                            strans1 = "fah ="
-                            strans2 = "f2 ="
+                            strans1 = "f2 ="
+                            strans2 = "fah ="
                             strans3 = "fbh ="
                         Case "05"
                             sum1 = -val_2
@@ -633,12 +633,12 @@ Partial Module mod_common
                             strans2 = "fbv ="
                         Case "25"
                             sum1 = -val_2
-                            sum2 = -val_1 - val_5 + val_4
+                            sum2 = val_1 + val_5 - val_4
                             strans1 = "fbh ="
                             strans2 = "f1 ="
                         Case "35"
                             sum1 = -val_2
-                            sum2 = -val_1 - val_5 + val_3
+                            sum2 = val_1 + val_5 - val_3
                             strans1 = "fbh ="
                             strans2 = "f2 ="
                         Case "5x12"

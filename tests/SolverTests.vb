@@ -245,7 +245,9 @@ Public Class SolverTests
         f.txt_f1.Text = "5" : f.txt_f2.Text = "?" : f.txt_f3.Text = "?" : f.txt_f4.Text = "10" : f.txt_f5.Text = "5" : f.txt_f6.Text = "?"
         f.txt_x1.Text = "2" : f.txt_x2.Text = "1" : f.txt_x3.Text = "3"
         Assert.Equal("fbh =|15.0000", Answers(f.tcal, messages)(2))
-        f.txt_f1.Text = "?" : f.txt_f2.Text = "-20"
+        f.txt_f4.Text = "4"
+        Assert.Equal({"f1 =|6.0000", "fah =|-9.0000", "fbh =|9.0000"}, Answers(f.tcal, messages))
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "-20" : f.txt_f4.Text = "10"
         Assert.Equal("fav =|15.0000", Answers(f.tcal, messages)(2))
         f.txt_f3.Text = "10" : f.txt_f4.Text = "?"
         Assert.Equal("fav =|15.0000", Answers(f.tcal, messages)(2))
@@ -254,6 +256,10 @@ Public Class SolverTests
         f.txt_f1.Text = "13.75" : f.txt_f2.Text = "0" : f.txt_f3.Text = "10" : f.txt_f4.Text = "?" : f.txt_f5.Text = "?" : f.txt_f6.Text = "?"
         f.txt_a3.Text = "90" : f.txt_a4.Text = "90" : f.txt_x1.Text = "3" : f.txt_x2.Text = "1" : f.txt_x3.Text = "4"
         Assert.Equal({"f2 =|15.0000", "fbv =|11.2500"}, Answers(f.tcal, messages).Take(2))
+        f.txt_a4.Text = "30"
+        Assert.Equal({"f2 =|30.0000", "fbv =|11.2500"}, Answers(f.tcal, messages).Take(2))
+        f.txt_f1.Text = "0" : f.txt_f2.Text = "10" : f.txt_f3.Text = "?" : f.txt_f4.Text = "0" : f.txt_f5.Text = "0" : f.txt_f6.Text = "4" : f.txt_a3.Text = "0"
+        Assert.Equal({"f1 =|6.0000"}, Answers(f.tcal, messages))
     End Sub
 
     <Fact>
