@@ -578,7 +578,7 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
                         sum1 = CStr((-(CDbl(.TextBox_equ1.Text))) - (-(CDbl(.TextBox_equ2.Text))) - (-(CDbl(.TextBox_equ3.Text))) - (-(CDbl(.TextBox_equ5.Text))))
                     ElseIf CStr(.TextBox_equ5.Text) = "?" Then
-                        sum1 = CStr(CDbl(.TextBox_equ1.Text) - CDbl(.TextBox_equ2.Text) - CDbl(.TextBox_equ3.Text) - (-(CDbl(.TextBox_equ4.Text))))
+                        sum1 = CStr(CDbl(.TextBox_equ1.Text) - CDbl(.TextBox_equ2.Text) - CDbl(.TextBox_equ3.Text) + CDbl(.TextBox_equ4.Text))
                     End If
                 Case 23
                     If CStr(.TextBox_equ1.Text) = "?" Then
