@@ -455,7 +455,7 @@ Partial Module mod_common
                     ElseIf CStr(.TextBox_equ2.Text) = "?" Then
                         sum1 = CStr(CDbl(.TextBox_equ1.Text) / (CDbl(.TextBox_equ3.Text) * Math.Sqrt(2 * (CDbl(.TextBox_equ4.Text) / CDbl(.TextBox_equ5.Text)))))
                     ElseIf CStr(.TextBox_equ3.Text) = "?" Then
-                        sum1 = CStr(CDbl(.TextBox_equ1.Text) / CDbl(.TextBox_equ2.Text) * Math.Sqrt(2 * (CDbl(.TextBox_equ4.Text) / CDbl(.TextBox_equ5.Text))))
+                        sum1 = CStr(CDbl(.TextBox_equ1.Text) / (CDbl(.TextBox_equ2.Text) * Math.Sqrt(2 * (CDbl(.TextBox_equ4.Text) / CDbl(.TextBox_equ5.Text)))))
                     ElseIf CStr(.TextBox_equ4.Text) = "?" Then
                         sum1 = CStr(((CDbl(.TextBox_equ1.Text) / (CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text))) ^ 2) * CDbl(.TextBox_equ5.Text) / 2)
                     ElseIf CStr(.TextBox_equ5.Text) = "?" Then

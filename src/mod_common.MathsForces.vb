@@ -819,7 +819,7 @@ Partial Module mod_common
                         Case "04"
                             sum1 = CStr((-val_2 * sx2 - val_3 * sx1 + val_4) / sx3)
                             temp = Val(sum1)
-                            sum2 = -(-val_5 * cos_3 - val_2 * cos_2 - val_3 * cos_1 - val_6)
+                            sum2 = -(-temp * cos_3 - val_2 * cos_2 - val_3 * cos_1 - val_6)
                             strans1 = "f5 ="
                             strans2 = "f1 ="
                         Case "56"
@@ -840,7 +840,7 @@ Partial Module mod_common
                             strans1 = "Angle 2 ="
                             strans2 = "f6 ="
                         Case "58"
-                            temp = (-val_5 * sx3 - val_2 * sx2 + val_4) / val_5
+                            temp = (-val_3 * sx1 - val_2 * sx2 + val_4) / val_5
                             sum1 = CStr(Atan(temp / Sqrt(-temp * temp + 1)))
                             temp = Val(sum1)
                             sum2 = val_1 - val_3 * cos_1 - val_2 * cos_2 - val_5 * Cos(temp)
@@ -856,7 +856,7 @@ Partial Module mod_common
                             strans1 = "Angle 1 ="
                             strans2 = "f1 ="
                         Case "07"
-                            temp = (-val_5 * sx3 - val_2 * sx2 + val_4) / val_2
+                            temp = (-val_5 * sx3 - val_3 * sx1 + val_4) / val_2
                             sum1 = CStr(Atan(temp / Sqrt(-temp * temp + 1)))
                             temp = Val(sum1)
                             sum2 = -(-val_5 * cos_3 - val_2 * Cos(temp) - val_3 * cos_1 - val_6)

@@ -1639,8 +1639,8 @@ Partial Module mod_common
                     mainform.DefInstance.RichText_instruct.Text = strinst
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
-                    sum1 = (q1 * q3 - q2 * q0 * q3) / (q0 + q1)
-                    sum2 = q2 * q0 * q3 + (q0 * sum1)
+                    sum1 = (q1 * q3 - q2) / (q0 + q1)
+                    sum2 = q2 + (q0 * sum1)
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Acceleration ,(m/s^2)"
@@ -1659,7 +1659,7 @@ Partial Module mod_common
                 ' This case sets no strinst, so the instruction box is left empty.
                 If TypeOf sender_type Is TreeView Then
                     filename = "\sliding_block_inclined_plane.gif"
-                    heat_options_true(7)
+                    heat_options_true(6)
                     mainform.DefInstance.Lab_equs1.Text = "Mass of Object,(kg)"
                     mainform.DefInstance.Lab_equs2.Text = "Velocity of Object(m/s)"
                     mainform.DefInstance.Lab_equs3.Text = "Inclined angle,(Degrees)"
@@ -1668,7 +1668,7 @@ Partial Module mod_common
                     mainform.DefInstance.Lab_equs6.Text = "Gravity,(m/s^2)"
                 ElseIf TypeOf sender_type Is System.Windows.Forms.Button Then
 
-                    sum1 = ((q2 ^ 2) - (q1 ^ 2)) / ((2 * q6 * Math.Sin(q3) - q5 * Math.Cos(q3)))
+                    sum1 = (q1 ^ 2) / (2 * q5 * (Math.Sin(q2 * pi / 180) - q4 * Math.Cos(q2 * pi / 180)))
 
                     With frmsolutions.DefInstance
                         .lab_ans_1.Text = "Distance travelled ,(m)"

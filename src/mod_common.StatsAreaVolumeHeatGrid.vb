@@ -377,8 +377,8 @@ error_handler:
 				Case 42
 					strans1 = "Volume ="
 					strans2 = "Surface Area ="
-					strsum1 = 0.4714 * Val(q0) ^ 3
-					strsum2 = 3.3641 * Val(q0) ^ 2
+					strsum1 = 3.0792 * Val(q0) ^ 3
+					strsum2 = 11.3137 * Val(q0) ^ 2
                     'end of Rhombic Dodecahedron()(item(42))
 				Case 43
 					strans1 = "Volume ="
@@ -437,8 +437,9 @@ error_handler:
 			' "- -" adds, so _Text5_5 keeps a running feed total across calls. CDbl reads back the
 			' text just written to the cell.
 			._Text5_5.Text = CStr(Val(._Text5_5.Text) - -CDbl(.AxMSFlexGrid_heat.Text))
-			' feed(1, n) takes the running total at this call, which includes entries made earlier
-			' for other streams. feed must be sized for at least fstreams columns.
+			' feed(1, n) takes the running total at this call. next_comp_Click sets _Text5_5 back to
+			' 0 for each new stream, so it holds this stream's entries only. feed must be sized for
+			' at least fstreams columns.
 			feed(1, Val(.nstream.Text)) = Val(._Text5_5.Text)
 		End With
 	End Sub

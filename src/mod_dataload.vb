@@ -903,8 +903,7 @@ herror:
 
                             'Calculating the liquid vapor pressure 
                             If (string21 = "?" Or string22 = "?" Or string18 = "?" Or string19 = "?" Or string20 = "?") Then
-                                ' With both limits at 0, any non-zero vptemp fails the range check
-                                ' below. vptemp is then reset to 0 and Label24 keeps "No Data".
+                                ' Label24's "No Data" makes the range check below skip vptemp.
                                 .Label23.Text = 0
                                 .Label7.Text = 0
                                 .Label24.Text = "No Data"
@@ -939,7 +938,7 @@ herror:
                                 If IsNothing(.vptemp.Text) = True Then
                                     .vptemp.Text = 298
                                 Else
-                                    If .Label23.Text = "?" Then
+                                    If .Label24.Text = "No Data" Then
                                     Else
                                         ' Out-of-range input is clamped by putting the minimum
                                         ' back into vptemp. Label24 then keeps the value from

@@ -179,6 +179,7 @@ Public Class SolverTests
         Assert.Equal({"2.4961", "22.2032"}, Situation("Objects on a pulley, on a inclined plane", "3", "5", "30", "45", "9.81"))
         Assert.Equal({"1.0332", "17.5536"}, Situation("Objects on a pulley, on a plane", "4", "2", "20", "9.81"))
         Assert.Equal({"98.1000", "16.2000"}, Situation("Weight Comparison", "10", "9.81", "1.62"))
+        Assert.Equal({"4.8860", "14.7720"}, Situation("Objects connected via pulley, friction exists", "2", "3", "5", "9.81"))
     End Sub
 
     <Fact>
@@ -212,6 +213,7 @@ Public Class SolverTests
         Assert.Equal({"1.0003"}, Values(Equation("Pumps, Power Output", "?", "1800000", "2")))
         Assert.Equal({"4.0000"}, Values(Equation("Pumps, (NPSH), new", "10", "5", "3", "2", "?")))
         Assert.Equal({"16.0000"}, Values(Equation("Compressors, Specific Speed, Ns", "4", "16", "4", "?")))
+        Assert.Equal({"3.0000"}, Values(Equation("Excess pressure on surface of Liquid, Outlet Volume Flow, V", "12", "2", "?", "8", "4")))
         Assert.Equal({"1.0472"}, Values(Equation("Cone, Shear Stress 2", "2", "1", "1", "1", "?")))
         Assert.Equal({"1.0472"}, Values(Equation("Cone, Shear Stress 1", "1", "1", "1", "1", "?")))
     End Sub
@@ -260,6 +262,14 @@ Public Class SolverTests
         Assert.Equal({"f2 =|30.0000", "fbv =|11.2500"}, Answers(f.tcal, messages).Take(2))
         f.txt_f1.Text = "0" : f.txt_f2.Text = "10" : f.txt_f3.Text = "?" : f.txt_f4.Text = "0" : f.txt_f5.Text = "0" : f.txt_f6.Text = "4" : f.txt_a3.Text = "0"
         Assert.Equal({"f1 =|6.0000"}, Answers(f.tcal, messages))
+        TestHelp.PickNode("6 forces joint")
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "0" : f.txt_f3.Text = "0" : f.txt_f4.Text = "10" : f.txt_f5.Text = "?" : f.txt_f6.Text = "0"
+        f.txt_a1.Text = "0" : f.txt_a2.Text = "0" : f.txt_a3.Text = "30"
+        Assert.Equal({"f5 =|20.0000", "f1 =|17.3205"}, Answers(f.tcal, messages))
+        f.txt_f1.Text = "30" : f.txt_f3.Text = "10" : f.txt_f4.Text = "15" : f.txt_f5.Text = "20" : f.txt_f6.Text = "?" : f.txt_a1.Text = "30" : f.txt_a3.Text = "?"
+        Assert.Equal({"Angle 3 =|.5236", "f6 =|4.0192"}, Answers(f.tcal, messages))
+        f.txt_f1.Text = "?" : f.txt_f2.Text = "10" : f.txt_f4.Text = "20" : f.txt_f5.Text = "10" : f.txt_f6.Text = "0" : f.txt_a1.Text = "90" : f.txt_a2.Text = "?" : f.txt_a3.Text = "30"
+        Assert.Equal({"Angle 2 =|.5236", "f1 =|17.3205"}, Answers(f.tcal, messages))
     End Sub
 
     <Fact>
